@@ -112,6 +112,150 @@ Partial Public Class frmMT1210
     '項目バッファ数の定義
 
     '項目データ型の定義
+    Public Structure 項目
+        Public mstrName As String
+        Public mintLevel As Integer
+        Public mintTag As Integer
+        Public mintLine As Integer
+        Public mintPos1 As Integer
+        Public mintPos2 As Integer
+        Public mintPos3 As Integer
+        Public mintPos4 As Integer
+        Public mintIndex As Integer
+        Public mintTabStop As Integer
+        Public mintHome As Integer
+        Public mstrNewSet As String
+        Public mstrMemo1 As String
+        Public mstrMemo2 As String
+    End Structure
+
+    '画面定義Fileの内容 (項目ごとに "名称,レベル,タグ,行,位置1..4,インデックス,タブストップ,Home,新規値,メモ1,メモ2")
+    Public Class XmlData
+        Public Property Xml会社 As String
+        Public Property Xml店舗 As String
+        Public Property Xml商品 As String
+        Public Property Xml登録日 As String
+        Public Property Xml最終買上日 As String
+        Public Property Xml削除日 As String
+        Public Property Xmlサブ商品 As String
+        Public Property Xml商品名 As String
+        Public Property Xmlカナ As String
+        Public Property Xml規格 As String
+        Public Property Xmlクラス As String
+        Public Property Xml部門 As String
+        Public Property Xmlメーカー As String
+        Public Property Xml定価 As String
+        Public Property Xml移動平均原価 As String
+        Public Property Xml税区分売上 As String
+        Public Property Xml税区分仕入 As String
+        Public Property Xml委託区分 As String
+        Public Property Xmlセット物区分 As String
+        Public Property Xmlミックスマッチ As String
+        Public Property Xml棚番号 As String
+        Public Property Xml酒級 As String
+        Public Property Xml度数 As String
+        Public Property Xml容量 As String
+        Public Property Xml入り数 As String
+        Public Property Xml単位 As String
+        Public Property Xml担当者 As String
+        Public Property Xmlレポート As String
+        Public Property Xml仕入先1 As String
+        Public Property Xml仕入先名1 As String
+        Public Property Xml仕入単品CD1 As String
+        Public Property Xml税込売単価1 As String
+        Public Property Xml税抜売単価1 As String
+        Public Property Xml税込原単価1 As String
+        Public Property Xml税抜原単価1 As String
+        Public Property Xml税込特売価 As String
+        Public Property Xml税抜特売価 As String
+        Public Property Xml税込特原価 As String
+        Public Property Xml税抜特原価 As String
+        Public Property Xml仕入先2 As String
+        Public Property Xml仕入先名2 As String
+        Public Property Xml仕入単品CD2 As String
+        Public Property Xml税込売単価2 As String
+        Public Property Xml税抜売単価2 As String
+        Public Property Xml税込原単価2 As String
+        Public Property Xml税抜原単価2 As String
+        Public Property Xml仕入先3 As String
+        Public Property Xml仕入先名3 As String
+        Public Property Xml仕入単品CD3 As String
+        Public Property Xml税込売単価3 As String
+        Public Property Xml税抜売単価3 As String
+        Public Property Xml税込原単価3 As String
+        Public Property Xml税抜原単価3 As String
+        Public Property Xml商品名発注 As String
+        Public Property Xml部門名発注 As String
+        Public Property Xml発注区分 As String
+        Public Property Xml発注点 As String
+        Public Property Xml発注単位数 As String
+        Public Property Xml適正在庫 As String
+        Public Property Xml発注停止日 As String
+        Public Property Xml前回発注日 As String
+        Public Property Xml商品名セット物 As String
+        Public Property Xml部門名セット物 As String
+        Public Property Xml数量計 As String
+        Public Property Xml原価計 As String
+        Public Property Xml売価計 As String
+        Public Property Xml商品名その他 As String
+        Public Property Xml部門名その他 As String
+        Public Property Xml品番 As String
+        Public Property Xmlカラー As String
+        Public Property Xmlサイズ As String
+        Public Property Xmlカラー番号 As String
+        Public Property Xmlサイズ番号 As String
+        Public Property Xml季節番号 As String
+        Public Property Xml原価 As String
+        Public Property Xmlプレス検品金額 As String
+        Public Property Xml値引対象1 As String
+        Public Property Xml値引対象2 As String
+        Public Property Xmlポイント倍数 As String
+        Public Property Xml企画コード1 As String
+        Public Property Xml企画コード2 As String
+        Public Property Xml企画コード3 As String
+        Public Property Xml企画コード4 As String
+        Public Property Xml企画コード5 As String
+        Public Property Xml企画コード6 As String
+        Public Property Xml顧客販売単価1 As String
+        Public Property Xml顧客販売単価2 As String
+        Public Property Xml顧客販売単価3 As String
+        Public Property Xml品番区分1 As String
+        Public Property Xml品番区分2 As String
+        Public Property XmlOPEN1 As String
+        Public Property Xml最初仕入 As String
+        Public Property Xml最終仕入 As String
+        Public Property Xml緊急登録 As String
+        Public Property Xml在庫数 As String
+        Public Property Xml決済日付 As String
+        Public Property Xml免税区分 As String
+        Public Property Xml税分類コード売単価1 As String
+        Public Property Xml税分類名称売単価1 As String
+        Public Property Xml税率売単価1 As String
+        Public Property Xml税分類コード原単価1 As String
+        Public Property Xml税分類名称原単価1 As String
+        Public Property Xml税率原単価1 As String
+        Public Property Xml税分類コード売単価2 As String
+        Public Property Xml税分類名称売単価2 As String
+        Public Property Xml税率売単価2 As String
+        Public Property Xml税分類コード原単価2 As String
+        Public Property Xml税分類名称原単価2 As String
+        Public Property Xml税率原単価2 As String
+        Public Property Xml税分類コード売単価3 As String
+        Public Property Xml税分類名称売単価3 As String
+        Public Property Xml税率売単価3 As String
+        Public Property Xml税分類コード原単価3 As String
+        Public Property Xml税分類名称原単価3 As String
+        Public Property Xml税率原単価3 As String
+        Public Property Xml最小発注数 As String
+        Public Property Xml最大発注数 As String
+        Public Property Xmlメモ As String
+        Public Property Xmlメモ2 As String
+        Public Property Xmlメモ3 As String
+        Public Property Xml画像ファイル名 As String
+        Public Property Xml発売日 As String
+        Public Property Xml締切日 As String
+        Public Property Xml付与ポイント As String
+    End Class
 
     '項目表示設定フラグ
 
@@ -121,6 +265,16 @@ Partial Public Class frmMT1210
 
     ' @(e)
     'Xmlデータ定義 終了
+
+    'Fキーパネルの表示切替
+    Public Enum switch_Renamed
+        OP_NEW = 5
+    End Enum
+
+    'VB6 の通貨型変換
+    Private Function CCur(ByVal objValue As Object) As Decimal
+        Return CDec(objValue)
+    End Function
 
     Private mblnChk_Cancel As Boolean
     Private mblnERR_On As Boolean

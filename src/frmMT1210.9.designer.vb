@@ -8,7 +8,7 @@ Partial Class frmMT1210
     Friend WithEvents lbl売価計 As System.Windows.Forms.Label
     Friend WithEvents lbl原価計 As System.Windows.Forms.Label
     Friend WithEvents lbl数量計 As System.Windows.Forms.Label
-    Private WithEvents txt数量計 As WelvolorTextBox.WelvolorTextBox
+    Private WithEvents txt数量計 As NnsTextBox.NnsTextBox
     Friend WithEvents tabその他 As System.Windows.Forms.TabPage
     Friend WithEvents lbl顧客販売単価３ As System.Windows.Forms.Label
     Friend WithEvents lbl顧客販売単価２ As System.Windows.Forms.Label
@@ -18,26 +18,26 @@ Partial Class frmMT1210
     Friend WithEvents lbl値引対象１ As System.Windows.Forms.Label
     Friend WithEvents lbl部門名その他 As System.Windows.Forms.Label
     Friend WithEvents lbl商品名その他 As System.Windows.Forms.Label
-    Private WithEvents txt顧客販売単価3 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txt顧客販売単価2 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txt顧客販売単価1 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txtポイント倍数 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txt値引対象２ As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txt値引対象１ As WelvolorTextBox.WelvolorTextBox
+    Private WithEvents txt顧客販売単価3 As NnsTextBox.NnsTextBox
+    Private WithEvents txt顧客販売単価2 As NnsTextBox.NnsTextBox
+    Private WithEvents txt顧客販売単価1 As NnsTextBox.NnsTextBox
+    Private WithEvents txtポイント倍数 As NnsTextBox.NnsTextBox
+    Private WithEvents txt値引対象２ As NnsTextBox.NnsTextBox
+    Private WithEvents txt値引対象１ As NnsTextBox.NnsTextBox
     Friend WithEvents lbl値引対象２コメント As System.Windows.Forms.Label
     Friend WithEvents lbl処理区分 As System.Windows.Forms.Label
-    Private WithEvents txt商品名発注 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txt部門名発注 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txt部門名セット物 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txt商品名セット物 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txt商品名その他 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txt部門名その他 As WelvolorTextBox.WelvolorTextBox
+    Private WithEvents txt商品名発注 As NnsTextBox.NnsTextBox
+    Private WithEvents txt部門名発注 As NnsTextBox.NnsTextBox
+    Private WithEvents txt部門名セット物 As NnsTextBox.NnsTextBox
+    Private WithEvents txt商品名セット物 As NnsTextBox.NnsTextBox
+    Private WithEvents txt商品名その他 As NnsTextBox.NnsTextBox
+    Private WithEvents txt部門名その他 As NnsTextBox.NnsTextBox
     Friend WithEvents lbl担当者名 As System.Windows.Forms.Label
-    Private WithEvents txt担当者 As WelvolorTextBox.WelvolorTextBox
+    Private WithEvents txt担当者 As NnsTextBox.NnsTextBox
     Friend WithEvents lbl担当者 As System.Windows.Forms.Label
-    Private WithEvents txt規格 As WelvolorTextBox.WelvolorTextBox
+    Private WithEvents txt規格 As NnsTextBox.NnsTextBox
     Friend WithEvents lbl規格 As System.Windows.Forms.Label
-    Private WithEvents txtレポート As WelvolorTextBox.WelvolorTextBox
+    Private WithEvents txtレポート As NnsTextBox.NnsTextBox
     Friend WithEvents lblレポート As System.Windows.Forms.Label
     Friend WithEvents lblプレス検品金額 As System.Windows.Forms.Label
     Friend WithEvents lbl企画コード6 As System.Windows.Forms.Label
@@ -46,30 +46,30 @@ Partial Class frmMT1210
     Friend WithEvents lbl企画コード3 As System.Windows.Forms.Label
     Friend WithEvents lbl企画コード2 As System.Windows.Forms.Label
     Friend WithEvents lbl企画コード1 As System.Windows.Forms.Label
-    Private WithEvents txtプレス検品金額 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txt企画コード4 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txt企画コード3 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txt企画コード2 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txt企画コード1 As WelvolorTextBox.WelvolorTextBox
+    Private WithEvents txtプレス検品金額 As NnsTextBox.NnsTextBox
+    Private WithEvents txt企画コード4 As NnsTextBox.NnsTextBox
+    Private WithEvents txt企画コード3 As NnsTextBox.NnsTextBox
+    Private WithEvents txt企画コード2 As NnsTextBox.NnsTextBox
+    Private WithEvents txt企画コード1 As NnsTextBox.NnsTextBox
     Friend WithEvents lbl品番区分2 As System.Windows.Forms.Label
     Friend WithEvents lbl品番区分1 As System.Windows.Forms.Label
-    Private WithEvents txt品番区分2 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txt品番区分1 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txt企画コード6 As WelvolorTextBox.WelvolorTextBox
-    Private WithEvents txt企画コード5 As WelvolorTextBox.WelvolorTextBox
+    Private WithEvents txt品番区分2 As NnsTextBox.NnsTextBox
+    Private WithEvents txt品番区分1 As NnsTextBox.NnsTextBox
+    Private WithEvents txt企画コード6 As NnsTextBox.NnsTextBox
+    Private WithEvents txt企画コード5 As NnsTextBox.NnsTextBox
     Friend WithEvents lbl品番区分名２ As System.Windows.Forms.Label
     Friend WithEvents lbl品番区分名1 As System.Windows.Forms.Label
     Friend WithEvents lblMemo1 As System.Windows.Forms.Label
-    Private WithEvents txt原価 As WelvolorTextBox.WelvolorTextBox
+    Private WithEvents txt原価 As NnsTextBox.NnsTextBox
     Friend WithEvents lbl原価 As System.Windows.Forms.Label
-    Private WithEvents txtOpen1 As WelvolorTextBox.WelvolorTextBox
+    Private WithEvents txtOpen1 As NnsTextBox.NnsTextBox
     Friend WithEvents lblOpen1 As System.Windows.Forms.Label
-    Private WithEvents txt最終仕入 As WelvolorTextBox.WelvolorTextBox
+    Private WithEvents txt最終仕入 As NnsTextBox.NnsTextBox
     Friend WithEvents lbl最終仕入 As System.Windows.Forms.Label
-    Private WithEvents txt最初仕入 As WelvolorTextBox.WelvolorTextBox
+    Private WithEvents txt最初仕入 As NnsTextBox.NnsTextBox
     Friend WithEvents lbl最初仕入 As System.Windows.Forms.Label
     Friend WithEvents lbl緊急登録ｺﾒﾝﾄ As System.Windows.Forms.Label
-    Private WithEvents txt緊急登録 As WelvolorTextBox.WelvolorTextBox
+    Private WithEvents txt緊急登録 As NnsTextBox.NnsTextBox
     Friend WithEvents lbl緊急登録 As System.Windows.Forms.Label
     Friend WithEvents CntHP As cntHaedPanel.cntHeadPanel
 End Class
