@@ -151,7 +151,7 @@ Partial Public Class frmMT1210
 							lbl商品.Left = mudt項目Data(lngWork).mintPos1
 							txt商品.Left = mudt項目Data(lngWork).mintPos2
 							lbl商品コメント.Left = mudt項目Data(lngWork).mintPos3
-							lbl商品.TabIndex = mudt項目Data(lngWork).mintIndex
+							txt商品.TabIndex = mudt項目Data(lngWork).mintIndex
 							txt商品.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt商品.Tag = mudt項目Data(lngWork).mintTag
 
@@ -1024,7 +1024,7 @@ Partial Public Class frmMT1210
 							txt税抜売単価1_0.Tag = mudt項目Data(lngWork).mintTag
 
 
-							gobjSyohn.mbln有効(C_税込原単価1) = True
+							gobjSyohn.mbln有効(C_税抜売単価1) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfMain) Then
 								mintLastFieldOfMain = mudt項目Data(lngWork).mintIndex
@@ -1531,7 +1531,7 @@ Partial Public Class frmMT1210
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
 							lbl発注区分.Visible = True
 							txt発注区分.Visible = True
-							lbl発注区分.Visible = True
+							lbl発注区分コメント.Visible = True
 							lbl発注区分.Text = mudt項目Data(lngWork).mstrName
 							lbl発注区分.Top = mudt項目Data(lngWork).mintLine
 							txt発注区分.Top = mudt項目Data(lngWork).mintLine
@@ -2873,7 +2873,7 @@ Partial Public Class frmMT1210
 					lbl税分類3_売価.Visible = False
 					txt税分類3_1_売価.Visible = False
 					txt税分類3_2_売価.Visible = False
-					gobjSyohn.mbln有効(C_税抜売単価1) = False
+					gobjSyohn.mbln有効(C_税分類コード売単価3) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -2884,7 +2884,7 @@ Partial Public Class frmMT1210
 							txt税分類3_1_売価.TabIndex = mudt項目Data(lngWork).mintIndex
 							txt税分類3_1_売価.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt税分類3_1_売価.Tag = mudt項目Data(lngWork).mintTag
-							gobjSyohn.mbln有効(C_税抜売単価1) = True
+							gobjSyohn.mbln有効(C_税分類コード売単価3) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfMain) Then
 								mintLastFieldOfMain = mudt項目Data(lngWork).mintIndex

@@ -351,10 +351,10 @@ Partial Class frmMT1210
         'Tab商品
         '
         Me.Tab商品.Controls.Add(Me.tabメイン)
-        Me.Tab商品.Controls.Add(Me.tab価格設定)
         Me.Tab商品.Controls.Add(Me.tab発注)
         Me.Tab商品.Controls.Add(Me.tabセット物)
         Me.Tab商品.Controls.Add(Me.tabその他)
+        Me.Tab商品.Controls.Add(Me.tab価格設定)
         Me.Tab商品.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Tab商品.ItemSize = New System.Drawing.Size(254, 22)
         Me.Tab商品.Location = New System.Drawing.Point(-4, 180)

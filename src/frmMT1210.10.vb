@@ -11,7 +11,7 @@ Partial Public Class frmMT1210
     ''' the class to tax classes 2 and 3. While mblnChk_Cancel is True the lookup is skipped, but
     ''' the price is still recomputed from whatever rate the label already shows.
     ''' </summary>
-    Private Sub txt税分類1_1_原価_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txt税分類1_1_原価_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt税分類1_1_原価.LostFocus
         Dim objTax As cls共通.mclsTAX
         Dim decRitu As Decimal
         Dim decPrice As Decimal

@@ -610,6 +610,7 @@ Partial Public Class frmMT1210
             Call SubLOG_WRITE()
             CntFP.cntsubFP_Disp(5)
         Else
+            gtrnOracle.Rollback()
             Call gobjCommDB.FncGET_MSG(C_税率原単価1, C_税分類コード売単価3)
             CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1 & " : " & Format(gobjSyohn.mudtSYOHN(0).mintTENPO, "###0") & gobjCommDB.mstrMsg_2 & " : " & Format(gobjSyohn.mudtSYOHN(0).mlngCD, "#############0")
             Call gobjCommDB.FncGET_MSG(C_品番区分1, 0)

@@ -129,7 +129,7 @@ Partial Public Class frmMT1210
                 '売上単価２（税込み）
                 If mbln有効(C_税込売単価2) Then .mdecUKINS1 = CCur(txt税込売単価2.Text.Trim) : If txt税込売単価2_2.Text.Length > 0 Then .mdecUKINS1_K2 = CCur(txt税込売単価2_2.Text.Trim)
                 '売上単価２(税抜き)
-                If mbln有効(C_税抜売単価2) Then .mdecUKIN1 = CCur(txt税抜売単価2.Text.Trim) : If txt税込売単価2_2.Text.Length > 0 Then .mdecUKIN1_K2 = CCur(txt税抜売単価2_2.Text.Trim)
+                If mbln有効(C_税抜売単価2) Then .mdecUKIN1 = CCur(txt税抜売単価2.Text.Trim) : If txt税抜売単価2_2.Text.Length > 0 Then .mdecUKIN1_K2 = CCur(txt税抜売単価2_2.Text.Trim)
                 '原単価２（税込み）
                 If mbln有効(C_税込原単価2) Then .mdecDKINS1 = CCur(txt税込原単価2.Text.Trim)
                 '原単価２(税抜き)
@@ -311,15 +311,15 @@ Partial Public Class frmMT1210
                 End If
                 '前回発注日
                 If mbln有効(C_前回発注日) Then
-                    .mbln有効(8) = mbln有効(C_前回発注日)
+                    .mbln有効(9) = mbln有効(C_前回発注日)
                     ' Dates are stored as numbers with the slashes removed: YYYY/MM/DD becomes
                     ' YYYYMMDD.
                     .mudtSYOHN_H(0).mintZHADATE = CInt(Replace(txt前回発注日.Text, "/", ""))
                 End If
                 '発注停止日
-                If mbln有効(C_前回発注日) Then
-                    ' Slot 9 of the reorder flags carries the order stop date.
-                    .mbln有効(9) = mbln有効(C_前回発注日)
+                If mbln有効(C_発注停止日) Then
+                    ' Slot 8 of the reorder flags carries the order stop date.
+                    .mbln有効(8) = mbln有効(C_発注停止日)
                     .mudtSYOHN_H(0).mintHATDATE = CInt(Replace(txt発注停止日.Text, "/", ""))
                 End If
 

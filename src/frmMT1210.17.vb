@@ -597,7 +597,7 @@ Partial Public Class frmMT1210
         With gobjSyohn
             ' Puts back the flags turned off for other stores in the loop, copying values from the
             ' form's own mbln有効 so the next run does not start with them off.
-            .mbln有効(C_商品名発注) = mbln有効(C_商品名発注)
+            .mbln有効(C_商品名発注) = mbln有効(C_最終買上日)
             .mbln有効(C_部門名発注) = mbln有効(C_最初仕入)
             .mbln有効(C_発注区分) = mbln有効(C_最終仕入)
 

@@ -330,7 +330,7 @@ Partial Public Class frmMT1210
             .txt顧客販売単価2.Text = Format(CDec(Val(mudt項目Data(C_顧客販売単価2).mstrNewSet)), "#,##0.00")
 
             ''顧客販売単価3	
-            .txt顧客販売単価3.Text = Format(CInt(Val(mudt項目Data(C_顧客販売単価3).mstrNewSet)), "#,##0.00")
+            .txt顧客販売単価3.Text = Format(CDec(Val(mudt項目Data(C_顧客販売単価3).mstrNewSet)), "#,##0.00")
 
             ' 品番区分1
             .txt品番区分1.Text = Format(CInt(Val(mudt項目Data(C_品番区分1).mstrNewSet)), "#0")

@@ -35,6 +35,7 @@ Partial Public Class frmMT1210
         If strError_1 <> "" Then
             MessageBox.Show(strError_1, "確認", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Me.Close()
+            Exit Sub
         End If
 
         chkUseLabel.Visible = gblnUseLabel
@@ -415,7 +416,7 @@ Partial Public Class frmMT1210
             ' While Shift is held, every footer key is turned off. Only F14 stays on, and only in
             ' new mode with free numbering. KeyUp restores the keys and clears gblnFreeNumber, so
             ' that flag is True only while Shift is down.
-            If Me.txt商品.Focus = True Then
+            If Me.txt商品.Focused = True Then
                 '変更003-------------------------------------START
                 For intF_Guide = 1 To C_容量
                     CntFP.mcntFPintF_FUNC(intF_Guide) = False

@@ -97,9 +97,6 @@ Partial Public Class frmMT1210
                     CType(mrsセット物一覧, System.Windows.Forms.Control).Focus()
                     ' Totals are recalculated each time the tab is entered.
                     Call SubＭrs計算()
-                    '   最初の入力欄にフォーカスを置く
-                    mblnChk_Cancel = True
-                    Me.SelectNextControl(cntTextBox(i), True, True, True, True)
                 End If
 
 

@@ -423,7 +423,7 @@ Partial Public Class frmMT1210
         mblnEnd = True '強制終了
         mblnChk_Cancel = False
     End Sub
-    Private Sub txt仕入先１＿０_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txt仕入先１＿０_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt仕入先1_0.LostFocus
 
         Dim lngCd As Integer
         Dim strSiire As String
@@ -453,7 +453,7 @@ Partial Public Class frmMT1210
         mblnChk_Cancel = False
 
     End Sub
-    Private Sub txt仕入先２＿０_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txt仕入先２＿０_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt仕入先2_0.LostFocus
 
         Dim lngCd As Integer
         Dim strSiire As String
@@ -461,7 +461,7 @@ Partial Public Class frmMT1210
 
         If Not mblnChk_Cancel And Not txt仕入先2_0.NnsErrValue Then                         'NumTextでデータ範囲エラー時は処理をしない
             lngCd = Val(txt仕入先2_0.Text)
-            txt仕入先1.Text = CStr(Format(lngCd, "#####0"))
+            txt仕入先2.Text = CStr(Format(lngCd, "#####0"))
             strSiire = fncGetSiireName(lngCd)
             If strSiire = vbNullString Then
                 If lngCd = 0 Then
@@ -476,7 +476,7 @@ Partial Public Class frmMT1210
             Else
                 txt仕入先名2_0.Text = strSiire.Trim
 
-                SubEOSCD_AutoGet(1, lngCd)  'EOSCDの取得
+                SubEOSCD_AutoGet(2, lngCd)  'EOSCDの取得
 
             End If
         End If
@@ -484,14 +484,14 @@ Partial Public Class frmMT1210
         mblnChk_Cancel = False
     End Sub
 
-    Private Sub txt仕入先３＿０_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txt仕入先３＿０_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt仕入先3_0.LostFocus
         Dim lngCd As Integer
         Dim strSiire As String
         mblnERR_On = False
 
         If Not mblnChk_Cancel And Not txt仕入先3_0.NnsErrValue Then                         'NumTextでデータ範囲エラー時は処理をしない
             lngCd = Val(txt仕入先3_0.Text)
-            txt仕入先1.Text = CStr(Format(lngCd, "#####0"))
+            txt仕入先3.Text = CStr(Format(lngCd, "#####0"))
             strSiire = fncGetSiireName(lngCd)
             If strSiire = vbNullString Then
                 If lngCd = 0 Then
@@ -506,7 +506,7 @@ Partial Public Class frmMT1210
             Else
                 txt仕入先名3_0.Text = strSiire.Trim
 
-                SubEOSCD_AutoGet(1, lngCd)  'EOSCDの取得
+                SubEOSCD_AutoGet(3, lngCd)  'EOSCDの取得
 
             End If
         End If
@@ -674,7 +674,7 @@ Partial Public Class frmMT1210
 #Region "共通処理文"
 
 #Region "消費税計算"
-    Private Sub txt税込売単価1_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txt税込売単価1_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt税込売単価1.LostFocus
         Dim objDotnetTax As New cls共通.mclsTAX
         Dim 税込売単価1 As Decimal
         Dim 税抜売単価1 As Decimal
@@ -701,7 +701,7 @@ Partial Public Class frmMT1210
         End If
     End Sub
 
-    Private Sub txt税込売単価1_0_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txt税込売単価1_0_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt税込売単価1_0.LostFocus
         '消費税算出
         gobjTax.mdecTAXInData = CDec(Val(Replace(txt税込売単価1_0.Text, ",", "")))
         ' Same rule as the first price: it is filled only while zero, and tax class 2 copies the
@@ -720,7 +720,7 @@ Partial Public Class frmMT1210
             End If
         End If
     End Sub
-    Private Sub txt税込売単価1_2_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txt税込売単価1_2_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt税込売単価1_2.LostFocus
         Dim objDotnetTax As New cls共通.mclsTAX
         Dim 税込売単価1 As Decimal
         Dim 税抜売単価1 As Decimal

@@ -79,7 +79,7 @@ Partial Public Class frmMT1210
 
 
     '税込原単価1の値➞税抜原単価1にセット
-    Private Sub txt税込原単価1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt税込原単価1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt税込原単価1.LostFocus
         Dim objTax As New cls共通.mclsTAX
 
         'TextBox内の値の書式を確認
@@ -109,7 +109,7 @@ Partial Public Class frmMT1210
     End Sub
 
     '税込原単価1_0の値➞税抜原単価1_0にセット
-    Private Sub txt税込原単価1_0_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt税込原単価1_0_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt税込原単価1_0.LostFocus
         'TextBox内の値の書式を確認
         gobjTax.mdecTAXInData = CDec(Val(Replace(txt税込原単価1_0.Text, ",", "")))
 
@@ -133,7 +133,7 @@ Partial Public Class frmMT1210
     End Sub
 
     '税込特売価の値➞税抜特売価にセット
-    Private Sub txt税込特売価_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt税込特売価_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt税込特売価.LostFocus
         'TextBox内の値の書式を確認
         gobjTax.mdecTAXInData = CDec(Val(Replace(txt税込特売価.Text, ",", "")))
 
@@ -155,7 +155,7 @@ Partial Public Class frmMT1210
     End Sub
 
     '税込特売価_0の値➞税抜特売価_0にセット
-    Private Sub txt税込特売価_0_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt税込特売価_0_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt税込特売価_0.LostFocus
         'TextBox内の値の書式を確認
         gobjTax.mdecTAXInData = CDec(Val(Replace(txt税込特売価_0.Text, ",", "")))
 
@@ -197,7 +197,7 @@ Partial Public Class frmMT1210
     End Sub
 
     '税込特原価_0の値➞税抜特原価_0にセット
-    Private Sub txt税込特原価_0_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt税込特原価_0_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt税込特原価_0.LostFocus
         'TextBox内の値の書式を確認
         gobjTax.mdecTAXInData = CDec(Val(Replace(txt税込特原価_0.Text, ",", "")))
 
@@ -244,7 +244,7 @@ Partial Public Class frmMT1210
     End Sub
 
     '税込売単価2_0の値➞税抜売単価2_0にセット
-    Private Sub txt税込売単価2_0_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt税込売単価2_0_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt税込売単価2_0.LostFocus
         'TextBox内の値の書式を確認
         gobjTax.mdecTAXInData = CDec(Val(Replace(txt税込売単価2_0.Text, ",", "")))
 
@@ -263,7 +263,7 @@ Partial Public Class frmMT1210
     End Sub
 
     '税込売単価2_2の値➞税抜売単価2_2にセット
-    Private Sub txt税込売単価2_2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt税込売単価2_2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt税込売単価2_2.LostFocus
         Dim objTax As New cls共通.mclsTAX
 
         'TextBox内の値の書式を確認
@@ -307,7 +307,7 @@ Partial Public Class frmMT1210
     End Sub
 
     '税込原単価2_0の値➞税抜原単価2_0にセット
-    Private Sub txt税込原単価2_0_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt税込原単価2_0_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt税込原単価2_0.LostFocus
         gobjTax.mdecTAXInData = CDec(Val(Replace(txt税込原単価2_0.Text, ",", "")))
         If CDec(Val(Replace(txt税抜原単価2_0.Text, ",", ""))) <> 0 Then Exit Sub
 
@@ -348,7 +348,7 @@ Partial Public Class frmMT1210
     End Sub
 
     '税込売単価3_0の値➞税抜売単価3_0にセット
-    Private Sub txt税込売単価3_0_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt税込売単価3_0_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt税込売単価3_0.LostFocus
         'TextBox内の値の書式を確認
         gobjTax.mdecTAXInData = CDec(Val(Replace(txt税込売単価3_0.Text, ",", "")))
         If CDec(Val(Replace(txt税抜売単価3_0.Text, ",", ""))) <> 0 Then Exit Sub
@@ -367,7 +367,7 @@ Partial Public Class frmMT1210
     End Sub
 
     '税込売単価3_2の値➞税抜売単価3_2にセット
-    Private Sub txt税込売単価3_2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt税込売単価3_2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt税込売単価3_2.LostFocus
         Dim objTax As New cls共通.mclsTAX
 
         'TextBox内の値の書式を確認
@@ -412,7 +412,7 @@ Partial Public Class frmMT1210
     End Sub
 
     '税込原単価3_0の値➞税抜原単価3_0にセット
-    Private Sub txt税込原単価3_0_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt税込原単価3_0_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt税込原単価3_0.LostFocus
         'TextBox内の値の書式を確認
         gobjTax.mdecTAXInData = CDec(Val(Replace(txt税込原単価3_0.Text, ",", "")))
         If CDec(Val(Replace(txt税抜原単価3_0.Text, ",", ""))) <> 0 Then Exit Sub
@@ -438,7 +438,7 @@ Partial Public Class frmMT1210
 
     End Sub
 
-    Private Sub txt税抜売単価1_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txt税抜売単価1_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt税抜売単価1.LostFocus
         Dim objTax As New cls共通.mclsTAX
 
         'TextBox内の値の書式を確認
@@ -461,7 +461,7 @@ Partial Public Class frmMT1210
         End If
     End Sub
 
-    Private Sub txt税抜売単価1_0_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txt税抜売単価1_0_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt税抜売単価1_0.LostFocus
         ' The tax-exclusive amount is loaded as subTAXIN's input before the early-exit check. It
         ' is only used if the call below runs.
         gobjTax.mdecTAXOutData = CDec(Val(Replace(txt税抜売単価1_0.Text, ",", "")))
@@ -482,7 +482,7 @@ Partial Public Class frmMT1210
         End If
     End Sub
 
-    Private Sub txt税抜売単価1_2_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txt税抜売単価1_2_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt税抜売単価1_2.LostFocus
         Dim objTax As New cls共通.mclsTAX
 
         'TextBox内の値の書式を確認

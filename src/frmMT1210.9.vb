@@ -5,7 +5,7 @@ Partial Public Class frmMT1210
 
 #Region " メソッド "
 
-    Private Sub txt税抜原単価1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt税抜原単価1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt税抜原単価1.LostFocus
         Dim A1 As New cls共通.mclsTAX
         Dim sngRitu As Decimal
         Dim sngPr As Decimal
@@ -33,7 +33,7 @@ Partial Public Class frmMT1210
         End If
     End Sub
 
-    Private Sub txt税抜原単価1_0_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt税抜原単価1_0_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt税抜原単価1_0.LostFocus
 
         ' The shared gobjTax takes this price even when the exit below skips the calculation.
         gobjTax.mdecTAXOutData = Val(Replace(txt税抜原単価1_0.Text, ",", ""))
@@ -54,7 +54,7 @@ Partial Public Class frmMT1210
 
     End Sub
 
-    Private Sub txt税抜特売価_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt税抜特売価_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt税抜特売価.LostFocus
 
         gobjTax.mdecTAXOutData = Val(Replace(txt税抜特売価.Text, ",", ""))
         If Val(Replace(txt税込特売価.Text, ",", "")) <> 0 Then Exit Sub
@@ -74,7 +74,7 @@ Partial Public Class frmMT1210
     End Sub
 
 
-    Private Sub txt税抜特売価_0_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt税抜特売価_0_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt税抜特売価_0.LostFocus
 
         gobjTax.mdecTAXOutData = Val(Replace(txt税抜特売価_0.Text, ",", ""))
         If Val(Replace(txt税込特売価_0.Text, ",", "")) <> 0 Then Exit Sub
@@ -92,7 +92,7 @@ Partial Public Class frmMT1210
 
     End Sub
 
-    Private Sub txt税抜特原価_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt税抜特原価_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt税抜特原価.LostFocus
 
         gobjTax.mdecTAXOutData = Val(Replace(txt税抜特原価.Text, ",", ""))
         If Val(Replace(txt税込特原価.Text, ",", "")) <> 0 Then Exit Sub
@@ -110,7 +110,7 @@ Partial Public Class frmMT1210
 
     End Sub
 
-    Private Sub txt税抜特原価_0_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt税抜特原価_0_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt税抜特原価_0.LostFocus
 
         gobjTax.mdecTAXOutData = Val(Replace(txt税抜特原価_0.Text, ",", ""))
         If Val(Replace(txt税込特原価_0.Text, ",", "")) <> 0 Then Exit Sub
@@ -151,7 +151,7 @@ Partial Public Class frmMT1210
     End Sub
 
 
-    Private Sub txt税抜売単価2_0_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt税抜売単価2_0_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt税抜売単価2_0.LostFocus
 
         gobjTax.mdecTAXOutData = Val(Replace(txt税抜売単価2_0.Text, ",", ""))
         If Val(Replace(txt税込売単価2_0.Text, ",", "")) <> 0 Then Exit Sub
@@ -169,7 +169,7 @@ Partial Public Class frmMT1210
 
     End Sub
 
-    Private Sub txt税抜売単価2_2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt税抜売単価2_2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt税抜売単価2_2.LostFocus
         Dim A2 As New cls共通.mclsTAX
         Dim sngRitu As Decimal
         Dim sngPr As Decimal
@@ -210,7 +210,7 @@ Partial Public Class frmMT1210
 
     End Sub
 
-    Private Sub txt税抜原単価2_0_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt税抜原単価2_0_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt税抜原単価2_0.LostFocus
 
         gobjTax.mdecTAXOutData = Val(Replace(txt税抜原単価2_0.Text, ",", ""))
         If Val(Replace(txt税込原単価2_0.Text, ",", "")) <> 0 Then Exit Sub
@@ -251,7 +251,7 @@ Partial Public Class frmMT1210
     End Sub
 
 
-    Private Sub txt税抜売単価3_0_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt税抜売単価3_0_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt税抜売単価3_0.LostFocus
 
         gobjTax.mdecTAXOutData = Val(Replace(txt税抜売単価3_0.Text, ",", ""))
         If Val(Replace(txt税込売単価3_0.Text, ",", "")) <> 0 Then Exit Sub
@@ -269,7 +269,7 @@ Partial Public Class frmMT1210
 
     End Sub
 
-    Private Sub txt税抜売単価3_2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt税抜売単価3_2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt税抜売単価3_2.LostFocus
         Dim A3 As New cls共通.mclsTAX
         Dim sngRitu As Decimal
         Dim sngPr As Decimal
@@ -309,7 +309,7 @@ Partial Public Class frmMT1210
 
     End Sub
 
-    Private Sub txt税抜原単価3_0_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt税抜原単価3_0_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt税抜原単価3_0.LostFocus
 
         gobjTax.mdecTAXOutData = Val(Replace(txt税抜原単価3_0.Text, ",", ""))
         If Val(Replace(txt税込原単価3_0.Text, ",", "")) <> 0 Then Exit Sub
@@ -369,7 +369,7 @@ Partial Public Class frmMT1210
 
     End Sub
 
-    Private Sub txt税分類1_1_売価_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt税分類1_1_売価_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt税分類1_1_売価.LostFocus
         Dim A1 As cls共通.mclsTAX
         Dim sngRitu As Decimal
         Dim sngPr As Decimal
@@ -434,7 +434,7 @@ Partial Public Class frmMT1210
     End Sub
 
 
-    Private Sub txt税分類1_2_売価_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt税分類1_2_売価_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt税分類1_2_売価.LostFocus
         Dim A1 As cls共通.mclsTAX
         Dim sngRitu As Decimal
         Dim sngPr As Decimal
