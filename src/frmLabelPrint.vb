@@ -3,7 +3,7 @@ Option Explicit On
 Imports clsLabelTag
 Public Class frmLabelPrint
     Public gbln実行chk As Boolean
-    Const C_DIR_LABEL As String = "\Label"
+    Const C_DIR_LABEL As String = "/Label"
     Private mudtItem As typeSATO.Item
 
     Sub New()
@@ -121,7 +121,7 @@ Public Class frmLabelPrint
         intJoinA = 1
         ' The trailing backslash is needed because the layout file name is appended directly at
         ' the LayoutFile assignment. C_DIR_LABEL has no trailing separator.
-        strDirLabel = Application.StartupPath & "\Label\"
+        strDirLabel = Application.StartupPath & "/Label/"
 
         ' Validation must come first: with an empty list, SelectedItem below is Nothing and its
         ' ToString would throw.

@@ -59,7 +59,7 @@ Partial Public Class frmMT1210
 
 #Region " 共通設定宣言 "
 
-    Private mstr画面定義_File As String = "\INI\MT1210_商品マスタメンテ.xml"
+    Private mstr画面定義_File As String = "/INI/MT1210_商品マスタメンテ.xml"
     Private Shift_JIS As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift_JIS")
     Private mXml画面定義 As New XmlData
     Private serializer As New XmlSerializer(GetType(XmlData))

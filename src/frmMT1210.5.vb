@@ -168,7 +168,7 @@ Partial Public Class frmMT1210
     End Sub
     '--------------------------------------------------2015/04/15 --- 追加完了
 
-    Private Sub CntFP_cntFkey_Mouse(ByVal e As Boolean, ByVal intI As Integer)
+    Private Sub CntFP_cntFkey_Mouse(ByVal e As Boolean, ByVal intI As Integer) Handles CntFP.cntFkey_Mouse
         Select Case intI
             ' NnsExitCheckSh is Shared, so pressing these keys turns off the exit check for every
             ' NnsTextBox, not just one.

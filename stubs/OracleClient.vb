@@ -80,7 +80,15 @@ Namespace System.Data.OracleClient
             Dim dtb As New DataTable
             Using cmd As SqliteCommand = Command(strSQL, objValues)
                 Using rdr As SqliteDataReader = cmd.ExecuteReader()
-                    dtb.Load(rdr)
+                    ' Row by row: DataTable.Load would take the first key column as unique.
+                    For intI As Integer = 0 To rdr.FieldCount - 1
+                        dtb.Columns.Add(rdr.GetName(intI), rdr.GetFieldType(intI))
+                    Next
+                    Do While rdr.Read()
+                        Dim objRow(rdr.FieldCount - 1) As Object
+                        rdr.GetValues(objRow)
+                        dtb.Rows.Add(objRow)
+                    Loop
                 End Using
             End Using
             Return dtb

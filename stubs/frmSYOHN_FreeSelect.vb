@@ -1,9 +1,117 @@
 ' Stand-in for the maker's free product code dialog (another program).
 ' Called members only; written from the callers in src.
+Imports System.Data.OracleClient
+
 Namespace frmSYOHN_FreeSelect
 
+    ''' <summary>
+    ''' Lists unused in-store codes (13 digits, "2" first, valid check digit) that no product of the store
+    ''' (mintInTENPO; 99999 = any store) holds, from the start typed in the box; OK hands back mlngOutSYOHN.
+    ''' </summary>
     Public Class mFrmSYOHN_FreeSelect
         Inherits Form
+
+        Public mintInKaisya As Integer
+        Public CommDB As clsCommDB.mclsCommDB
+        Public mblnMultiSelect As Boolean
+        Public mintInTENPO As Integer
+        Public mbln初期表示 As Boolean
+        Public mblnOutFlag As Boolean
+        Public mlngOutSYOHN As Long
+
+        Private Const C_件数 As Integer = 100
+        Private Const C_開始 As Long = 200000000000      ' the 12 data digits of the first in-store code
+        Private Const C_終了 As Long = 299999999999
+        Private txt開始 As New TextBox With {.Dock = DockStyle.Top}
+        Private lvw As New ListView With {.Dock = DockStyle.Fill, .View = View.Details, .FullRowSelect = True,
+                                          .HideSelection = False}
+        Private btnOK As New Button With {.Text = "OK"}
+        Private btnCancel As New Button With {.Text = "キャンセル", .DialogResult = DialogResult.Cancel}
+
+        Public Sub New()
+            Size = New Size(360, 480)
+            StartPosition = FormStartPosition.CenterParent
+            Dim pnl As New FlowLayoutPanel With {.Dock = DockStyle.Bottom, .Height = 34, .FlowDirection = FlowDirection.RightToLeft}
+            pnl.Controls.AddRange({btnCancel, btnOK})
+            lvw.Columns.Add("空き商品コード", 200)
+            Controls.AddRange({lvw, txt開始, pnl})
+            lvw.BringToFront()
+            AcceptButton = btnOK
+            CancelButton = btnCancel
+            AddHandler btnOK.Click, AddressOf btnOK_Click
+            AddHandler lvw.DoubleClick, AddressOf btnOK_Click
+            AddHandler txt開始.TextChanged, Sub() subList()
+            AddHandler txt開始.KeyDown, AddressOf txt開始_KeyDown
+        End Sub
+
+        Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+            MyBase.OnLoad(e)
+            mblnOutFlag = False
+            mlngOutSYOHN = 0
+            lvw.MultiSelect = mblnMultiSelect
+            Text = "空き番号（" & If(mintInTENPO = 99999, "全店舗", "店舗 " & mintInTENPO) & "）　開始コードを入力"
+            ' The list is computed, not read in bulk, so it is shown at once whatever mbln初期表示 says.
+            subList()
+            txt開始.Select()
+        End Sub
+
+        ''' <summary>Modulus 10 check digit of the data digits (weights 3, 1, … from the right).</summary>
+        Private Shared Function fncCheckDigit(ByVal lngData As Long) As Integer
+            Dim intSum As Integer = 0
+            Dim intWeight As Integer = 3
+            Do While lngData > 0
+                intSum += CInt(lngData Mod 10) * intWeight
+                intWeight = 4 - intWeight
+                lngData \= 10
+            Loop
+            Return (10 - intSum Mod 10) Mod 10
+        End Function
+
+        Private Sub subList()
+            ' What is typed gives the leading digits of the start; the rest is filled with zeros.
+            Dim lngStart As Long = C_開始
+            Dim strStart As String = txt開始.Text.Trim()
+            If strStart <> "" AndAlso strStart.All(Function(c) Char.IsDigit(c)) Then
+                lngStart = Math.Max(CLng(Strings.Left(strStart, 12).PadRight(12, "0"c)), C_開始)
+            End If
+
+            Dim strSQL As String = "SELECT DISTINCT CD FROM SYOHN WHERE KAISYA = ? AND CD BETWEEN ? AND ?"
+            Dim lstValues As New List(Of Object) From {mintInKaisya, lngStart * 10, C_終了 * 10 + 9}
+            If mintInTENPO <> 99999 Then
+                strSQL &= " AND TENPO = ?"
+                lstValues.Add(mintInTENPO)
+            End If
+            Dim hshUsed As New HashSet(Of Long)
+            For Each row As DataRow In CommDB.mcnnMate.Query(strSQL, lstValues.ToArray()).Rows
+                hshUsed.Add(CLng(row("CD")))
+            Next
+
+            lvw.BeginUpdate()
+            lvw.Items.Clear()
+            Dim lngData As Long = lngStart
+            Do While lvw.Items.Count < C_件数 AndAlso lngData <= C_終了
+                Dim lngCD As Long = lngData * 10 + fncCheckDigit(lngData)
+                If Not hshUsed.Contains(lngCD) Then lvw.Items.Add(New ListViewItem(lngCD.ToString()) With {.Tag = lngCD})
+                lngData += 1
+            Loop
+            lvw.EndUpdate()
+            If lvw.Items.Count > 0 Then lvw.Items(0).Selected = True
+        End Sub
+
+        Private Sub txt開始_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+            If e.KeyCode = Keys.Down AndAlso lvw.Items.Count > 0 Then
+                lvw.Select()
+                e.Handled = True
+            End If
+        End Sub
+
+        Private Sub btnOK_Click(ByVal sender As Object, ByVal e As EventArgs)
+            If lvw.SelectedItems.Count = 0 Then Return
+            mlngOutSYOHN = CLng(lvw.SelectedItems(0).Tag)
+            mblnOutFlag = True
+            DialogResult = DialogResult.OK
+        End Sub
+
     End Class
 
 End Namespace
