@@ -199,8 +199,8 @@ Partial Public Class frmMT1210
                     '新規
                     '仕入先1
                     '仕入先１を各店に登録する
-                    lngBARCODE = Val(txt仕入単品CD1.Text)
-                    intSIIRE = Val(txt仕入先1.Text)
+                    lngBARCODE = Val(cntTextBox(C_仕入単品CD1).Text)
+                    intSIIRE = Val(cntTextBox(C_仕入先1).Text)
                     ' A pair is skipped when either the code or the supplier is 0, which Val also
                     ' returns for blank text.
                     If lngBARCODE = 0 Or intSIIRE = 0 Then
@@ -232,8 +232,8 @@ Partial Public Class frmMT1210
                     '仕入先2
                     '仕入先2を各店に登録する
                     If FncEOSCDマスター処理 = True Then
-                        lngBARCODE = Val(txt仕入単品CD2.Text)
-                        intSIIRE = Val(txt仕入先2.Text)
+                        lngBARCODE = Val(cntTextBox(C_仕入単品CD2).Text)
+                        intSIIRE = Val(cntTextBox(C_仕入先2).Text)
                         If lngBARCODE = 0 Or intSIIRE = 0 Then
                         Else
                             .sub仕入単品_Clear_All()
@@ -260,8 +260,8 @@ Partial Public Class frmMT1210
                     '仕入先3
                     '仕入先3を各店に登録する
                     If FncEOSCDマスター処理 = True Then
-                        lngBARCODE = Val(txt仕入単品CD3.Text)
-                        intSIIRE = Val(txt仕入先3.Text)
+                        lngBARCODE = Val(cntTextBox(C_仕入単品CD3).Text)
+                        intSIIRE = Val(cntTextBox(C_仕入先3).Text)
                         If lngBARCODE = 0 Or intSIIRE = 0 Then
                         Else
                             .sub仕入単品_Clear_All()

@@ -375,6 +375,9 @@ Partial Public Class frmMT1210
         txt仕入先名2_0.Text = Nothing
 
         txt仕入先名3_0.Text = Nothing
+        txt仕入単品CD1_0.Text = "0"
+        txt仕入単品CD2_0.Text = "0"
+        txt仕入単品CD3_0.Text = "0"
 
         '税込原単価1
         txt税込原単価1_0.Text = "0"

@@ -275,7 +275,8 @@ Partial Public Class frmMT1210
         Call sub画面初期化()     '変更018 2011/08/02
         Call sub画面項目セット処理() ' 画面共通情報設定処理 
         ' Passing False means no password is asked. This pass only checks that the code in header
-        ' slot 8 exists.
+        ' slot 8 exists. sub画面初期化 leaves mblnChk_Cancel set, which would skip the check.
+        mblnChk_Cancel = False
         Call subTANTO_Get(False)
 
         ' The stored staff code replaces the header value. For example, a stored 0 formats as "0",

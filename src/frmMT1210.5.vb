@@ -376,11 +376,11 @@ Partial Public Class frmMT1210
                 If intPos = 1 Then
                     ' "#0" gives plain digits with no separators, e.g. 1234567 gives "1234567" and
                     ' 0 gives "0".
-                    txt仕入単品CD1.Text = Format(lngEOSCD, "#0")
+                    cntTextBox(C_仕入単品CD1).Text = Format(lngEOSCD, "#0")
                 ElseIf intPos = 2 Then
-                    txt仕入単品CD2.Text = Format(lngEOSCD, "#0")
+                    cntTextBox(C_仕入単品CD2).Text = Format(lngEOSCD, "#0")
                 ElseIf intPos = 3 Then
-                    txt仕入単品CD3.Text = Format(lngEOSCD, "#0")
+                    cntTextBox(C_仕入単品CD3).Text = Format(lngEOSCD, "#0")
                 End If
 
             End If

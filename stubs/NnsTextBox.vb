@@ -1,6 +1,5 @@
 ' Stand-in for the maker's input text box control.
 ' Called members only; written from the callers in src.
-
 Namespace NnsTextBox
 
     ''' <summary>

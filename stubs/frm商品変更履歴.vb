@@ -31,15 +31,17 @@ Namespace frm商品変更履歴
         Private btnCancel As New Button With {.Text = "キャンセル", .DialogResult = DialogResult.Cancel}
 
         Public Sub New()
-            Size = New Size(760, 480)
+            Size = New Size(860, 480)
             StartPosition = FormStartPosition.CenterParent
             Dim pnlDate As New FlowLayoutPanel With {.Dock = DockStyle.Top, .Height = 30}
             pnlDate.Controls.AddRange({New Label With {.Text = "変更日:", .AutoSize = True, .Margin = New Padding(3, 6, 3, 0)},
                                        txtS_Date, New Label With {.Text = "～", .AutoSize = True, .Margin = New Padding(3, 6, 3, 0)}, txtE_Date})
             Dim pnl As New FlowLayoutPanel With {.Dock = DockStyle.Bottom, .Height = 34, .FlowDirection = FlowDirection.RightToLeft}
             pnl.Controls.AddRange({btnCancel, btnOK})
-            For Each str As String In {"店舗", "商品コード", "商品名", "区分", "変更日", "時刻", "端末", "担当者", "売単価", "原単価", "削除日"}
-                lvw.Columns.Add(str, If(str = "商品名", 180, If(str = "商品コード", 110, 60)))
+            Dim intWidth() As Integer = {45, 110, 180, 45, 75, 65, 45, 50, 65, 65, 75}
+            Dim strHead() As String = {"店舗", "商品コード", "商品名", "区分", "変更日", "時刻", "端末", "担当者", "売単価", "原単価", "削除日"}
+            For intIdx As Integer = 0 To strHead.Length - 1
+                lvw.Columns.Add(strHead(intIdx), intWidth(intIdx))
             Next
             Controls.AddRange({lvw, pnlDate, pnl})
             lvw.BringToFront()

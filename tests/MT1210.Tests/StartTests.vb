@@ -7,7 +7,7 @@ Public Class StartTests
         Using frm As New MT1210.frmMT1210
             Assert.Equal(5, frm.Tab商品.TabPages.Count)
             Assert.Equal("tab発注", frm.Tab商品.TabPages(1).Name)
-            Assert.NotNull(frm.mrsセット物一覧)
+            Assert.NotNull(Member(Of Control)(frm, "_mrsセット物一覧"))
         End Using
     End Sub
 
@@ -20,7 +20,7 @@ Public Class StartTests
             Assert.Equal("1", frm.CntHP.mcntHP_NAME(8))
             Assert.NotEqual("", frm.CntHP.mcntHP_NAME(9))
             Assert.Equal("終了", frm.CntFP.mcntFPstrB_NAME(1))
-            Assert.True(frm.txt店舗.Focused)
+            Assert.True(Member(Of Control)(frm, "_txt店舗").Focused)
 
             frm.CntFP.cntFkey_Down_Chk(1)
             Pump()
