@@ -1,6 +1,9 @@
 Imports System.IO
 Imports System.Reflection
 
+' One screen at a time: the tests share the output folder, its database and settings file.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>Starts the real screen on a fresh copy of the stand-in database and drives it as a user does.</summary>
 Public Module Harness
 
@@ -52,6 +55,49 @@ Public Module Harness
                                  Next
                              End Sub
         tmr.Start()
+    End Sub
+
+    Public Function Find(Of T As Control)(ByVal parent As Control) As T
+        For Each ctl As Control In parent.Controls
+            If TypeOf ctl Is T Then Return CType(ctl, T)
+            Dim found As T = Find(Of T)(ctl)
+            If found IsNot Nothing Then Return found
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>In a picker, selects the row whose first column is strCode and presses OK.</summary>
+    Public Sub PickRow(ByVal f As Form, ByVal strCode As String)
+        Dim lvw As ListView = Find(Of ListView)(f)
+        For Each itm As ListViewItem In lvw.Items
+            itm.Selected = (itm.Text.Trim() = strCode)
+        Next
+        CType(f.AcceptButton, Button).PerformClick()
+    End Sub
+
+    ''' <summary>Types text into the dialog's first text box and presses OK.</summary>
+    Public Sub Answer(ByVal f As Form, ByVal strText As String)
+        Find(Of TextBox)(f).Text = strText
+        CType(f.AcceptButton, Button).PerformClick()
+    End Sub
+
+    Public Function IsMessageBox(ByVal f As Form) As Boolean
+        Return f.GetType().Name = "MessageBoxForm"
+    End Function
+
+    ''' <summary>The text of a message box (Mono draws it; the form keeps it in a field).</summary>
+    Public Function MessageText(ByVal f As Form) As String
+        Return CStr(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f))
+    End Function
+
+    ''' <summary>Types into a field of the screen and leaves it, as Tab does.</summary>
+    Public Sub Enter(ByVal frm As Form, ByVal strField As String, ByVal strText As String)
+        Dim txt As Control = Member(Of Control)(frm, "_" & strField)
+        txt.Focus()
+        Pump(50)
+        txt.Text = strText
+        frm.SelectNextControl(txt, True, True, True, True)
+        Pump()
     End Sub
 
 End Module

@@ -1,0 +1,58 @@
+Public Class LookupTests
+
+    <Fact>
+    Public Sub Staff_change_picks_staff_asks_password_and_shows_the_new_staff()
+        Dim frm As MT1210.frmMT1210 = OpenScreen()
+        Try
+            WhenShown(Function(f) TypeOf f Is frmMASTER_GET.mfrmMASTER_GET, Sub(f) PickRow(f, "2"))
+            WhenShown(Function(f) TypeOf f Is cls共通.mFrmPassWord, Sub(f) Answer(f, "1234"))
+            frm.CntFP.cntFkey_Down_Chk(13)
+            Pump()
+            Assert.Equal("2", frm.CntHP.mcntHP_NAME(8))
+            Assert.Equal("佐藤　花子", frm.CntHP.mcntHP_NAME(9))
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Wrong_password_is_refused_with_the_message_and_the_staff_stays()
+        Dim frm As MT1210.frmMT1210 = OpenScreen()
+        Dim strMsg As String = Nothing
+        Try
+            WhenShown(Function(f) TypeOf f Is frmMASTER_GET.mfrmMASTER_GET,
+                      Sub(f)
+                          PickRow(f, "2")
+                          WhenShown(Function(g) IsMessageBox(g), Sub(g)
+                                                                     strMsg = MessageText(g)
+                                                                     g.Close()
+                                                                     WhenShown(Function(h) TypeOf h Is frmMASTER_GET.mfrmMASTER_GET, Sub(h) h.Close())
+                                                                 End Sub)
+                      End Sub)
+            WhenShown(Function(f) TypeOf f Is cls共通.mFrmPassWord, Sub(f) Answer(f, "1"))
+            frm.CntFP.cntFkey_Down_Chk(13)
+            Pump()
+            Assert.Contains("パスワード", strMsg)
+            Assert.Equal("山田　太郎", frm.CntHP.mcntHP_NAME(9))
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Store_code_shows_its_name_and_an_unknown_one_keeps_the_focus()
+        Dim frm As MT1210.frmMT1210 = OpenScreen()
+        Try
+            Dim txt As Control = Member(Of Control)(frm, "_txt店舗")
+            Enter(frm, "txt店舗", "9")
+            Assert.Equal("9 は未登録です", Member(Of Control)(frm, "_lbl店舗名").Text)
+            Assert.True(txt.Focused)
+            Enter(frm, "txt店舗", "2")
+            Assert.Equal("駅前店", Member(Of Control)(frm, "_lbl店舗名").Text)
+            Assert.True(CType(txt, TextBox).ReadOnly)
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
+End Class
