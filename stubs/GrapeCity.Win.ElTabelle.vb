@@ -188,21 +188,34 @@ Namespace GrapeCity.Win.ElTabelle
             Return fncKind(strKey) = "Check"
         End Function
 
-        Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+        ''' <summary>Enter, Tab, Home, and Space on a check cell are the sheet's keys (see the class).</summary>
+        Private Function fncIsSheetKey(ByVal keyData As Keys) As Boolean
             Dim keyCode As Keys = keyData And Keys.KeyCode
-            If (keyData And Keys.Alt) = 0 AndAlso CurrentCell IsNot Nothing AndAlso _
-               (keyCode = Keys.Enter OrElse keyCode = Keys.Tab OrElse keyCode = Keys.Home OrElse _
-                (keyCode = Keys.Space AndAlso fncIsCheck(mstrActiveKey))) Then
+            If (keyData And Keys.Alt) <> 0 OrElse CurrentCell Is Nothing Then Return False
+            Return keyCode = Keys.Enter OrElse keyCode = Keys.Tab OrElse keyCode = Keys.Home OrElse _
+                   (keyCode = Keys.Space AndAlso fncIsCheck(mstrActiveKey))
+        End Function
+
+        Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+            If fncIsSheetKey(keyData) Then
+                OnKeyDown(New KeyEventArgs(keyData))
+                Return True
+            End If
+            Return MyBase.ProcessCmdKey(msg, keyData)
+        End Function
+
+        Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
+            If fncIsSheetKey(e.KeyData) Then
                 ' Commit what was typed; an entry the cell cannot take is dropped.
                 If IsCurrentCellInEditMode AndAlso Not EndEdit() Then
                     CancelEdit()
                     EndEdit()
                 End If
-                RaiseEvent KeyDown(Me, New KeyEventArgs(keyData))
-                Return True
+                RaiseEvent KeyDown(Me, e)
+            Else
+                MyBase.OnKeyDown(e)
             End If
-            Return MyBase.ProcessCmdKey(msg, keyData)
-        End Function
+        End Sub
 
         Protected Overrides Sub OnCellMouseClick(ByVal e As DataGridViewCellMouseEventArgs)
             MyBase.OnCellMouseClick(e)

@@ -79,6 +79,7 @@ Namespace MT1299
             Dim objCmn As New clsCommDB.mclsCommDB
             objCmn.mstrPATH = Application.StartupPath
             objCmn.mstrPGMID = "MT1299"
+            objCmn.mbln起動終了No_Log = blnMT1210_In       ' opened from MT1210: no start entry of its own
             If Not objCmn.pfc共通開始() Then Return Nothing
             If objCmn.mcnnMate.State <> ConnectionState.Open AndAlso Not objCmn.pfcDBOpen() Then Return Nothing
             Return objCmn

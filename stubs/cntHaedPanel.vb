@@ -42,14 +42,14 @@ Namespace cntHaedPanel
             mlblName(1).SetBounds(440, 14, 200, 30)
             mlblName(2).SetBounds(640, 14, 160, 30)
             mlbl日付.SetBounds(800, 14, 200, 30)
-            ' Row 2: store, terminal, staff.
-            mlblName(3).SetBounds(12, 56, 70, 30)
-            mlblName(4).SetBounds(82, 56, 80, 30)
-            mlblName(5).SetBounds(180, 56, 70, 30)
-            mlblName(6).SetBounds(250, 56, 80, 30)
-            mlblName(7).SetBounds(350, 56, 60, 30)
-            mlblName(8).SetBounds(410, 56, 80, 30)
-            mlblName(9).SetBounds(490, 56, 300, 30)
+            ' Row 2: store, terminal, staff. The form puts its mode label over the left end of this row.
+            mlblName(3).SetBounds(250, 56, 80, 30)
+            mlblName(4).SetBounds(330, 56, 70, 30)
+            mlblName(5).SetBounds(410, 56, 80, 30)
+            mlblName(6).SetBounds(490, 56, 60, 30)
+            mlblName(7).SetBounds(560, 56, 70, 30)
+            mlblName(8).SetBounds(630, 56, 70, 30)
+            mlblName(9).SetBounds(700, 56, 300, 30)
             For Each intI As Integer In New Integer() {3, 5, 7}
                 mlblName(intI).TextAlign = ContentAlignment.MiddleRight
             Next

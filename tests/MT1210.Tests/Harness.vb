@@ -90,14 +90,39 @@ Public Module Harness
         Return CStr(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f))
     End Function
 
+    ''' <summary>Clicks into a field; a leave check of the field before may move the focus on first, so click again.</summary>
+    Public Function FocusField(ByVal frm As Form, ByVal strField As String) As Control
+        Dim txt As Control = Member(Of Control)(frm, "_" & strField)
+        For intTry As Integer = 1 To 3
+            If txt.Focus() Then Exit For
+            Pump(50)
+        Next
+        Pump(50)
+        Return txt
+    End Function
+
     ''' <summary>Types into a field of the screen and leaves it, as Tab does.</summary>
     Public Sub Enter(ByVal frm As Form, ByVal strField As String, ByVal strText As String)
-        Dim txt As Control = Member(Of Control)(frm, "_" & strField)
-        txt.Focus()
-        Pump(50)
+        Dim txt As Control = FocusField(frm, strField)
         txt.Text = strText
         frm.SelectNextControl(txt, True, True, True, True)
         Pump()
     End Sub
+
+    ''' <summary>A key as the form sees it first (KeyPreview), e.g. Home or End in the focused field.</summary>
+    Public Sub Press(ByVal frm As Form, ByVal key As Keys)
+        frm.GetType().GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, {New KeyEventArgs(key)})
+        Pump()
+    End Sub
+
+    ''' <summary>F6 (new) with a product code that is not registered yet, as the new-product setup begins.</summary>
+    Public Function NewProduct(ByVal strCode As String) As MT1210.frmMT1210
+        Dim frm As MT1210.frmMT1210 = OpenScreen()
+        Enter(frm, "txt店舗", "1")
+        frm.CntFP.cntFkey_Down_Chk(6)
+        Pump()
+        Enter(frm, "txt商品", strCode)
+        Return frm
+    End Function
 
 End Module

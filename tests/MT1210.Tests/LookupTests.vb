@@ -55,4 +55,39 @@ Public Class LookupTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Department_code_shows_its_name_and_Home_offers_the_department_picker()
+        Dim frm As MT1210.frmMT1210 = NewProduct("4901234567993")
+        Try
+            Enter(frm, "txt部門", "3")
+            Assert.Equal("衣料", Member(Of Control)(frm, "_lbl部門名").Text)
+            FocusField(frm, "txt部門")
+            WhenShown(Function(f) TypeOf f Is frmMASTER_GET.mfrmMASTER_GET, Sub(f) PickRow(f, "2"))
+            Press(frm, Keys.Home)
+            Assert.Equal("2", Member(Of Control)(frm, "_txt部門").Text.Trim())
+            Assert.Equal("雑貨", Member(Of Control)(frm, "_lbl部門名").Text)
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub F10_selects_copy_target_stores_and_the_screen_counts_them()
+        Dim frm As MT1210.frmMT1210 = OpenScreen()
+        Try
+            WhenShown(Function(f) TypeOf f Is Frm店舗選択.mFrm店舗選択,
+                      Sub(f)
+                          For Each itm As ListViewItem In Find(Of ListView)(f).Items
+                              itm.Checked = (itm.Text <> "1")
+                          Next
+                          CType(f.AcceptButton, Button).PerformClick()
+                      End Sub)
+            frm.CntFP.cntFkey_Down_Chk(10)
+            Pump()
+            Assert.Equal("対象は設定店舗＋ 2 店舗です。", Member(Of Control)(frm, "_lblCopyTenpo").Text)
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
 End Class
