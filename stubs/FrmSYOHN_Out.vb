@@ -238,30 +238,20 @@ Namespace FrmSYOHN_Out
                                         ByVal lstCol As List(Of String), ByVal strOrder As String,
                                         ByVal intKaisya As Integer, ByVal intTenpo As Integer) As Integer
             Dim strSQL As String = "SELECT " & String.Join(", ", lstCol) & " FROM " & strTable & " WHERE KAISYA = ?"
-            Dim objValues() As Object = {intKaisya}
-            Dim intCount As Integer = 0
-            Dim strItems(lstCol.Count - 1) As String
+            Dim dtb As DataTable
 
-            If intTenpo >= 0 Then
-                strSQL &= " AND TENPO = ?"
-                objValues = {intKaisya, intTenpo}
+            If intTenpo < 0 Then
+                dtb = objCommDB.mcnnMate.Query(strSQL & " ORDER BY " & strOrder, intKaisya)
+            Else
+                dtb = objCommDB.mcnnMate.Query(strSQL & " AND TENPO = ? ORDER BY " & strOrder, intKaisya, intTenpo)
             End If
-            ' Read row by row: a DataTable would take the first key column for a unique one.
-            Using cmd As Common.DbCommand = objCommDB.mcnnMate.Command(strSQL & " ORDER BY " & strOrder, objValues)
-                Using rdr As Common.DbDataReader = cmd.ExecuteReader()
-                    Using sw As New StreamWriter(strPath, False, Encoding.GetEncoding("shift_jis"))
-                        sw.WriteLine(String.Join(",", lstCol))
-                        Do While rdr.Read()
-                            For i As Integer = 0 To lstCol.Count - 1
-                                strItems(i) = FncCSV項目(rdr.GetValue(i))
-                            Next
-                            sw.WriteLine(String.Join(",", strItems))
-                            intCount += 1
-                        Loop
-                    End Using
-                End Using
+            Using sw As New StreamWriter(strPath, False, Encoding.GetEncoding("shift_jis"))
+                sw.WriteLine(String.Join(",", lstCol))
+                For Each row As DataRow In dtb.Rows
+                    sw.WriteLine(String.Join(",", row.ItemArray.Select(Function(v) FncCSV項目(v))))
+                Next
             End Using
-            Return intCount
+            Return dtb.Rows.Count
         End Function
 
         Private Shared Function FncCSV項目(ByVal objValue As Object) As String

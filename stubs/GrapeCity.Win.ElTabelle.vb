@@ -9,8 +9,8 @@ Namespace GrapeCity.Win.ElTabelle
     ''' The set-item sheet. Cells are addressed by row and key, mrs(row, "key"). The cell keys and
     ''' columns come from Data (the template in the form's resx). KeyDown is raised for Enter, Tab,
     ''' Home, and Space on a check cell, after the edited value is committed; the sheet itself does
-    ''' not move on those keys, the form moves ActiveCellKey. A click on a check cell flips it,
-    ''' then MouseClick is raised.
+    ''' not move on those keys, the form moves ActiveCellKey (OnKeyDown with such a key does the
+    ''' same). A click on a check cell flips it, then MouseClick is raised.
     ''' </summary>
     Public Class MultiRowSheet
         Inherits DataGridView
@@ -21,6 +21,7 @@ Namespace GrapeCity.Win.ElTabelle
         Private mobjData As TemplateData
         Private mintActiveMRow As Integer
         Private mstrActiveKey As String = ""
+        Private mblnRebinding As Boolean
         Private mblnHighlightEditText As Boolean
         Private mcolSingleBorderColor As Color
         Private mobjRowHeaders As New MRowHeaders(Me)
@@ -172,7 +173,7 @@ Namespace GrapeCity.Win.ElTabelle
 
         Protected Overrides Sub OnCurrentCellChanged(ByVal e As EventArgs)
             MyBase.OnCurrentCellChanged(e)
-            If CurrentCell IsNot Nothing Then
+            If CurrentCell IsNot Nothing AndAlso Not mblnRebinding Then
                 mintActiveMRow = CurrentCell.RowIndex
                 mstrActiveKey = Columns(CurrentCell.ColumnIndex).Name
             End If
@@ -183,6 +184,22 @@ Namespace GrapeCity.Win.ElTabelle
             If Not Columns.Contains(strKey) Then Return ""
             Return CStr(Columns(strKey).Tag)
         End Function
+
+        ' Mono's grid puts its current cell back on the first cell when its handle is made (the
+        ' sheet is first shown) or its binding context changes; the active cell is kept through that.
+        Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
+            mblnRebinding = True
+            MyBase.OnHandleCreated(e)
+            mblnRebinding = False
+            subMoveActive()
+        End Sub
+
+        Protected Overrides Sub OnBindingContextChanged(ByVal e As EventArgs)
+            mblnRebinding = True
+            MyBase.OnBindingContextChanged(e)
+            mblnRebinding = False
+            subMoveActive()
+        End Sub
 
         Private Function fncIsCheck(ByVal strKey As String) As Boolean
             Return fncKind(strKey) = "Check"
@@ -217,6 +234,18 @@ Namespace GrapeCity.Win.ElTabelle
             End If
         End Sub
 
+        ''' <summary>
+        ''' The sheet's keys reach the cell being edited only when no message loop pre-processes them
+        ''' (ProcessCmdKey is skipped, as under Application.DoEvents on Mono); they are handled here then.
+        ''' </summary>
+        Private Sub subEditingControl_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+            If fncIsSheetKey(e.KeyData) Then
+                e.Handled = True
+                e.SuppressKeyPress = True
+                OnKeyDown(New KeyEventArgs(e.KeyData))
+            End If
+        End Sub
+
         Protected Overrides Sub OnCellMouseClick(ByVal e As DataGridViewCellMouseEventArgs)
             MyBase.OnCellMouseClick(e)
             If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Exit Sub
@@ -245,6 +274,8 @@ Namespace GrapeCity.Win.ElTabelle
 
         Protected Overrides Sub OnEditingControlShowing(ByVal e As DataGridViewEditingControlShowingEventArgs)
             MyBase.OnEditingControlShowing(e)
+            RemoveHandler e.Control.KeyDown, AddressOf subEditingControl_KeyDown
+            AddHandler e.Control.KeyDown, AddressOf subEditingControl_KeyDown
             If mblnHighlightEditText AndAlso TypeOf e.Control Is TextBox Then
                 CType(e.Control, TextBox).SelectAll()
             End If

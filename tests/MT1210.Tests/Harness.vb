@@ -22,6 +22,10 @@ Public Module Harness
     ''' <summary>Opens the main screen as the program's start does and waits until Shown has run.</summary>
     Public Function OpenScreen() As MT1210.frmMT1210
         FreshData()
+        ' As the program's start does (My Project/Application.Designer.vb): ja-JP with the yen sign "\".
+        Dim culture As New Globalization.CultureInfo("ja-JP")
+        culture.NumberFormat.CurrencySymbol = "\"
+        Threading.Thread.CurrentThread.CurrentCulture = culture
         Dim frm As New MT1210.frmMT1210
         frm.Show()
         Pump()
@@ -124,5 +128,26 @@ Public Module Harness
         Enter(frm, "txt商品", strCode)
         Return frm
     End Function
+
+    ''' <summary>One value read straight from the stand-in database file.</summary>
+    Public Function Db(ByVal strSQL As String) As Object
+        Using cnn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine(OutDir, "MT1210.db"))
+            cnn.Open()
+            Using cmd As Mono.Data.Sqlite.SqliteCommand = cnn.CreateCommand()
+                cmd.CommandText = strSQL
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    Public Function Field(ByVal frm As Form, ByVal strField As String) As String
+        Return Member(Of Control)(frm, "_" & strField).Text
+    End Function
+
+    ''' <summary>A function key as the user presses it (slots 13-24 are the Shift bank).</summary>
+    Public Sub Key(ByVal frm As MT1210.frmMT1210, ByVal intSlot As Integer)
+        frm.CntFP.cntFkey_Down_Chk(intSlot)
+        Pump()
+    End Sub
 
 End Module
