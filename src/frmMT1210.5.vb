@@ -64,9 +64,9 @@ Partial Public Class frmMT1210
                     MsgBox(gobjCommDB.mstrMsg_1, MsgBoxStyle.OkOnly, "警告")
                     Tab商品.SelectedIndex = 0
                 Else
-                    ' The scan starts just past the main tab's last field, so the focus lands on
-                    ' this tab's own fields.
-                    For i = mintLastFieldOfMain + 1 To mintMax_項目
+                    ' The scan starts at this tab's first item, so the focus lands on this tab's
+                    ' own fields (mintLastFieldOfMain is a tab index, not an item number).
+                    For i = C_商品名発注 To mintMax_項目
                         If mbln有効(i) Then
                             mblnChk_Cancel = True
                             CType(cntTextBox(i), System.Windows.Forms.Control).Focus()

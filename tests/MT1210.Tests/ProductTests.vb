@@ -2,28 +2,41 @@ Public Class ProductTests
 
     Private Const NewCode As String = "4901234567993"
 
-    ''' <summary>F6, a new code and its main values, then F12.</summary>
-    Private Function SaveNewProduct(ByVal strName As String) As MT1210.frmMT1210
-        Dim frm As MT1210.frmMT1210 = NewProduct(NewCode)
-        Enter(frm, "txt商品名", strName)
-        Enter(frm, "txt部門", "3")
-        Enter(frm, "txt税分類1_1_売価", "1")
-        Enter(frm, "txt仕入先1", "1")
-        Enter(frm, "txt仕入単品CD1", "5001")
-        Enter(frm, "txt税込売単価1", "1100")
-        Key(frm, 12)
-        Return frm
-    End Function
-
     <Fact>
-    Public Sub New_product_is_saved_with_prices_by_the_department_rate_and_supplier_code()
-        Dim frm As MT1210.frmMT1210 = SaveNewProduct("TEST SHIRT")
+    Public Sub New_product_is_saved_for_the_store_and_the_F10_stores_with_prices_supplier_code_and_ordering()
+        Dim frm As MT1210.frmMT1210 = OpenScreen()
         Try
-            Assert.Equal("TEST SHIRT", Db("SELECT NM FROM SYOHN WHERE KAISYA=1 AND TENPO=1 AND CD=" & NewCode))
-            Assert.Equal(3L, Db("SELECT BUMON FROM SYOHN WHERE TENPO=1 AND CD=" & NewCode))
-            Assert.Equal(1100.0, CDbl(Db("SELECT UKINS FROM SYOHN WHERE TENPO=1 AND CD=" & NewCode)))
-            Assert.Equal(1000.0, CDbl(Db("SELECT UKIN FROM SYOHN WHERE TENPO=1 AND CD=" & NewCode)))
-            Assert.Equal(CLng(NewCode), Db("SELECT JAN FROM EOSCD WHERE TENPO=1 AND SIIRE=1 AND EOSCD=5001"))
+            WhenShown(Function(f) TypeOf f Is Frm店舗選択.mFrm店舗選択,
+                      Sub(f)
+                          For Each itm As ListViewItem In Find(Of ListView)(f).Items
+                              itm.Checked = (itm.Text = "2")
+                          Next
+                          CType(f.AcceptButton, Button).PerformClick()
+                      End Sub)
+            Key(frm, 10)
+            Enter(frm, "txt店舗", "1")
+            Key(frm, 6)
+            Enter(frm, "txt商品", NewCode)
+            Enter(frm, "txt商品名", "TEST SHIRT")
+            Enter(frm, "txt部門", "3")
+            Enter(frm, "txt税分類1_1_売価", "1")
+            Enter(frm, "txt仕入先1", "1")
+            Enter(frm, "txt仕入単品CD1", "5001")
+            Enter(frm, "txt税込売単価1", "1100")
+            Assert.Equal("1,000", Field(frm, "txt税抜売単価1"))
+            frm.Tab商品.SelectedIndex = 1
+            Pump()
+            Enter(frm, "txt発注点", "5")
+            Key(frm, 12)
+            For Each intTenpo As Integer In {1, 2}
+                Dim strKey As String = " WHERE KAISYA=1 AND TENPO=" & intTenpo & " AND CD=" & NewCode
+                Assert.Equal("TEST SHIRT", Db("SELECT NM FROM SYOHN" & strKey))
+                Assert.Equal(1100.0, CDbl(Db("SELECT UKINS FROM SYOHN" & strKey)))
+                Assert.Equal(1000.0, CDbl(Db("SELECT UKIN FROM SYOHN" & strKey)))
+                Assert.Equal(5L, Db("SELECT HATEN FROM SYOHN_H" & strKey))
+                Assert.Equal(CLng(NewCode), Db("SELECT JAN FROM EOSCD WHERE TENPO=" & intTenpo & " AND SIIRE=1 AND EOSCD=5001"))
+            Next
+            Assert.Null(Db("SELECT NM FROM SYOHN WHERE TENPO=3 AND CD=" & NewCode))
         Finally
             frm.Dispose()
         End Try
