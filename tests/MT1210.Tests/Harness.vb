@@ -20,13 +20,13 @@ Public Module Harness
     End Sub
 
     ''' <summary>Opens the main screen as the program's start does and waits until Shown has run.</summary>
-    Public Function OpenScreen() As MT1210.frmMT1210
-        FreshData()
+    Public Function OpenScreen(Optional ByVal frm As MT1210.frmMT1210 = Nothing, Optional ByVal blnFresh As Boolean = True) As MT1210.frmMT1210
+        If blnFresh Then FreshData()
         ' As the program's start does (My Project/Application.Designer.vb): ja-JP with the yen sign "\".
         Dim culture As New Globalization.CultureInfo("ja-JP")
         culture.NumberFormat.CurrencySymbol = "\"
         Threading.Thread.CurrentThread.CurrentCulture = culture
-        Dim frm As New MT1210.frmMT1210
+        If frm Is Nothing Then frm = New MT1210.frmMT1210
         frm.Show()
         Pump()
         Return frm

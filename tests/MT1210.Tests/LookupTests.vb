@@ -90,4 +90,24 @@ Public Class LookupTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Start_with_an_unregistered_staff_code_offers_the_staff_picker()
+        FreshData()
+        Dim strFile As String = IO.Path.Combine(OutDir, "INI", "初期設定.xml")
+        IO.File.WriteAllText(strFile, IO.File.ReadAllText(strFile).Replace("<Xml担当者>1</Xml担当者>", "<Xml担当者>9</Xml担当者>"))
+        Dim blnOffered As Boolean
+        WhenShown(Function(f) TypeOf f Is frmMASTER_GET.mfrmMASTER_GET, Sub(f)
+                                                                            blnOffered = True
+                                                                            PickRow(f, "3")
+                                                                        End Sub)
+        Dim frm As MT1210.frmMT1210 = OpenScreen(blnFresh:=False)
+        Try
+            Assert.True(blnOffered)
+            Assert.Equal("3", frm.CntHP.mcntHP_NAME(8))
+            Assert.Equal("鈴木　一郎", frm.CntHP.mcntHP_NAME(9))
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
 End Class

@@ -176,4 +176,48 @@ Public Class ProductTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Caller_hands_over_store_and_code_and_the_product_is_loaded()
+        Dim frm As New MT1210.frmMT1210(New clsCommDB.mclsCommDB, "MT1200")
+        frm.gintInTenpo = 2
+        frm.glngInJan = CLng(Pen)
+        OpenScreen(frm)
+        Try
+            Assert.Equal("2", Field(frm, "txt店舗"))
+            Assert.Equal("ボールペン　黒", Field(frm, "txt商品名"))
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Single_tax_layout_saves_and_shows_supplier_item_code_and_prices_of_the_visible_boxes()
+        FreshData()
+        Dim cdb As New clsCommDB.mclsCommDB
+        cdb.pfc共通開始()
+        Db("UPDATE SYSTM SET MULTI_TAX=0")
+        cdb.psb共通終了()
+        Dim frm As MT1210.frmMT1210 = OpenScreen(blnFresh:=False)
+        Try
+            Enter(frm, "txt店舗", "1")
+            Key(frm, 6)
+            Enter(frm, "txt商品", NewCode)
+            Enter(frm, "txt商品名", "SINGLE")
+            Enter(frm, "txt部門", "3")
+            Enter(frm, "txt仕入先1_0", "1")
+            Enter(frm, "txt仕入単品CD1_0", "5001")
+            Enter(frm, "txt税込売単価1_0", "1100")
+            Key(frm, 12)
+            Assert.Equal(1L, Db("SELECT SIIRE FROM SYOHN WHERE TENPO=1 AND CD=" & NewCode))
+            Assert.Equal(1100.0, CDbl(Db("SELECT UKINS FROM SYOHN WHERE TENPO=1 AND CD=" & NewCode)))
+            Assert.Equal(CLng(NewCode), Db("SELECT JAN FROM EOSCD WHERE TENPO=1 AND SIIRE=1 AND EOSCD=5001"))
+            LoadProduct(7, NewCode, frm)
+            Assert.Equal("1", Field(frm, "txt仕入先1_0"))
+            Assert.Equal("5001", Field(frm, "txt仕入単品CD1_0"))
+            Assert.Equal("1,100", Field(frm, "txt税込売単価1_0"))
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
 End Class
