@@ -272,6 +272,7 @@ Partial Public Class frmMT1210
         frmLabelPrintFrom = New frmLabelPrint(LabelUriage)
         frmLabelPrintFrom.gbln実行chk = Me.gblnIni実行chk
         frmLabelPrintFrom.ShowDialog()
+        frmLabelPrintFrom.Dispose()
     End Sub
 
 
