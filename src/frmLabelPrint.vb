@@ -119,7 +119,7 @@ Public Class frmLabelPrint
         Dim strDirLabel As String
 
         intJoinA = 1
-        ' The trailing backslash is needed because the layout file name is appended directly at
+        ' The trailing separator is needed because the layout file name is appended directly at
         ' the LayoutFile assignment. C_DIR_LABEL has no trailing separator.
         strDirLabel = Application.StartupPath & "/Label/"
 
