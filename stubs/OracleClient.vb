@@ -96,6 +96,14 @@ Namespace System.Data.OracleClient
 
     End Class
 
+    Friend Module DbValue
+        ''' <summary>A numeric database value (NULL gives 0).</summary>
+        Friend Function FncDbNumber(ByVal objValue As Object) As Decimal
+            If IsDBNull(objValue) Then Return 0
+            Return Convert.ToDecimal(objValue)
+        End Function
+    End Module
+
     Public NotInheritable Class OracleTransaction
         Private mcnnOwner As OracleConnection
         Friend mtrnSqlite As SqliteTransaction

@@ -39,21 +39,15 @@ Namespace clsBUMON
                     If dtb.Rows.Count = 0 Then Return False
                     Dim row As DataRow = dtb.Rows(0)
                     If Not IsDBNull(row("NM")) Then .mstrNM = CStr(row("NM"))
-                    .mintTAXNO = FncInt(row("TAXNO"))
-                    .mintTAXNO2 = FncInt(row("TAXNO2"))
-                    .mintTAXNO_D = FncInt(row("TAXNO_D"))
-                    .mintHINKUBN = FncInt(row("HINKUBN"))
+                    .mintTAXNO = FncDbNumber(row("TAXNO"))
+                    .mintTAXNO2 = FncDbNumber(row("TAXNO2"))
+                    .mintTAXNO_D = FncDbNumber(row("TAXNO_D"))
+                    .mintHINKUBN = FncDbNumber(row("HINKUBN"))
                     Return True
                 Catch ex As Exception
                     Return False
                 End Try
             End With
-        End Function
-
-        ''' <summary>A whole-number database value (NULL gives 0).</summary>
-        Private Shared Function FncInt(ByVal objValue As Object) As Integer
-            If IsDBNull(objValue) Then Return 0
-            Return Convert.ToInt32(objValue)
         End Function
 
     End Class

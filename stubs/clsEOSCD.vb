@@ -54,8 +54,8 @@ Namespace clsEOSCD
                 .mintTNMTNO = 0
                 .mstrPGMID = ""
                 If dtb.Rows.Count = 0 Then Return False
-                .mlngJAN = FncLong(dtb.Rows(0)("JAN"))
-                .mintTNMTNO = CInt(FncLong(dtb.Rows(0)("TNMTNO")))
+                .mlngJAN = FncDbNumber(dtb.Rows(0)("JAN"))
+                .mintTNMTNO = CInt(FncDbNumber(dtb.Rows(0)("TNMTNO")))
                 If Not IsDBNull(dtb.Rows(0)("PGMID")) Then .mstrPGMID = CStr(dtb.Rows(0)("PGMID"))
                 Return True
             End With
@@ -69,7 +69,7 @@ Namespace clsEOSCD
                 .mlngEOSCD = 0
                 If .mstrPGMID Is Nothing Then .mstrPGMID = ""
                 If dtb.Rows.Count = 0 Then Return False
-                .mlngEOSCD = FncLong(dtb.Rows(0)("EOSCD"))
+                .mlngEOSCD = FncDbNumber(dtb.Rows(0)("EOSCD"))
                 Return True
             End With
         End Function
@@ -78,7 +78,7 @@ Namespace clsEOSCD
         Public Function FncEOSCD_Auto_Get() As Long
             Dim dtb As DataTable = mcnnMate.Query("SELECT MAX(EOSCD) FROM EOSCD WHERE KAISYA = ? AND TENPO = ? AND SIIRE = ?",
                                                   mintKaisya, mintTenpo, mintSiire)
-            Return FncLong(dtb.Rows(0)(0)) + 1
+            Return FncDbNumber(dtb.Rows(0)(0)) + 1
         End Function
 
         ''' <summary>Deletes every code of product mlngJAN in store mintTenpo (company mintKaisya).</summary>
@@ -111,12 +111,6 @@ Namespace clsEOSCD
             Catch ex As Exception
                 Return False
             End Try
-        End Function
-
-        ''' <summary>A whole-number database value (NULL gives 0).</summary>
-        Private Shared Function FncLong(ByVal objValue As Object) As Long
-            If IsDBNull(objValue) Then Return 0
-            Return Convert.ToInt64(objValue)
         End Function
 
     End Class

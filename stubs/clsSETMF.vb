@@ -60,17 +60,17 @@ Namespace clsSETMF
             For intI As Integer = 0 To dtb.Rows.Count - 1
                 Dim row As DataRow = dtb.Rows(intI)
                 With mudtSETMF(intI)
-                    .mintKAISYA = CInt(FncNumber(row("KAISYA")))
-                    .mintTENPO = CInt(FncNumber(row("TENPO")))
-                    .mlngCD = CLng(FncNumber(row("CD")))
-                    .mintGYO = CInt(FncNumber(row("GYO")))
-                    .mlngJAN = CLng(FncNumber(row("JAN")))
-                    .mdecKOSU = FncNumber(row("KOSU"))
-                    .mdecDKINS = FncNumber(row("DKINS"))
-                    .mdecUKINS = FncNumber(row("UKINS"))
-                    .mdecDKIN = FncNumber(row("DKIN"))
-                    .mdecUKIN = FncNumber(row("UKIN"))
-                    .mintTNMTNO = CInt(FncNumber(row("TNMTNO")))
+                    .mintKAISYA = CInt(FncDbNumber(row("KAISYA")))
+                    .mintTENPO = CInt(FncDbNumber(row("TENPO")))
+                    .mlngCD = CLng(FncDbNumber(row("CD")))
+                    .mintGYO = CInt(FncDbNumber(row("GYO")))
+                    .mlngJAN = CLng(FncDbNumber(row("JAN")))
+                    .mdecKOSU = FncDbNumber(row("KOSU"))
+                    .mdecDKINS = FncDbNumber(row("DKINS"))
+                    .mdecUKINS = FncDbNumber(row("UKINS"))
+                    .mdecDKIN = FncDbNumber(row("DKIN"))
+                    .mdecUKIN = FncDbNumber(row("UKIN"))
+                    .mintTNMTNO = CInt(FncDbNumber(row("TNMTNO")))
                     .mstrPGMID = If(IsDBNull(row("PGMID")), "", CStr(row("PGMID")))
                 End With
             Next
@@ -86,10 +86,10 @@ Namespace clsSETMF
                                                      mintKaisya, lngJAN)
             For Each row As DataRow In dtbSet.Rows
                 Dim rowNew As DataRow = dtb.NewRow()
-                rowNew("TENPO") = CInt(FncNumber(row("TENPO")))
-                rowNew("SYOHN") = CLng(FncNumber(row("CD")))
-                rowNew("GYO") = CInt(FncNumber(row("GYO")))
-                rowNew("KOSU") = CInt(FncNumber(row("KOSU")))
+                rowNew("TENPO") = CInt(FncDbNumber(row("TENPO")))
+                rowNew("SYOHN") = CLng(FncDbNumber(row("CD")))
+                rowNew("GYO") = CInt(FncDbNumber(row("GYO")))
+                rowNew("KOSU") = CInt(FncDbNumber(row("KOSU")))
                 rowNew("SA") = 0D
                 dtb.Rows.Add(rowNew)
             Next
@@ -130,12 +130,6 @@ Namespace clsSETMF
             Catch ex As Exception
                 Return False
             End Try
-        End Function
-
-        ''' <summary>A numeric database value as Decimal (NULL gives 0).</summary>
-        Private Shared Function FncNumber(ByVal objValue As Object) As Decimal
-            If IsDBNull(objValue) Then Return 0
-            Return CDec(Convert.ToDecimal(objValue))
         End Function
 
     End Class

@@ -35,8 +35,8 @@ Namespace clsSNAME
                 Dim dtb As DataTable = mcnnMate.Query("SELECT VALUE1, VALUE2 FROM SNAME WHERE KAISYA = ? AND MAIN = ? AND SUB = ?",
                                                       mudtSNAME(0).mintKAISYA, mudtSNAME(0).mintMAIN, mudtSNAME(0).mlngSUB)
                 If dtb.Rows.Count = 0 Then Return False
-                mudtSNAME(0).mdecVALUE1 = FncDec(dtb.Rows(0)("VALUE1"))
-                mudtSNAME(0).mdecVALUE2 = FncDec(dtb.Rows(0)("VALUE2"))
+                mudtSNAME(0).mdecVALUE1 = FncDbNumber(dtb.Rows(0)("VALUE1"))
+                mudtSNAME(0).mdecVALUE2 = FncDbNumber(dtb.Rows(0)("VALUE2"))
                 Return True
             Catch ex As Exception
                 Return False
@@ -57,10 +57,6 @@ Namespace clsSNAME
             End Try
         End Function
 
-        Private Function FncDec(ByVal objValue As Object) As Decimal
-            If IsDBNull(objValue) Then Return 0
-            Return CDec(objValue)
-        End Function
     End Class
 
 End Namespace

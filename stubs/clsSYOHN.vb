@@ -355,23 +355,11 @@ Namespace clsSYOHN
             Do
                 lngBody += 1
                 If lngBody > lngHigh \ 10 Then Return 0
-                Dim lngCode As Long = lngBody * 10 + FncCheckDigit(lngBody)
+                Dim lngCode As Long = lngBody * 10 + cls共通.mClsＪＡＮ管理.FncCheckDigit(lngBody)
                 If mcnnMate.Query("SELECT 1 FROM SYOHN WHERE KAISYA = ? AND CD = ?", mintKaisya, lngCode).Rows.Count = 0 Then
                     Return lngCode
                 End If
             Loop
-        End Function
-
-        ''' <summary>Check digit for a code body: weights 3, 1, 3… from the rightmost body digit, modulus 10.</summary>
-        Private Shared Function FncCheckDigit(ByVal lngBody As Long) As Integer
-            Dim intSum As Integer = 0
-            Dim intWeight As Integer = 3
-            Do While lngBody > 0
-                intSum += CInt(lngBody Mod 10) * intWeight
-                intWeight = 4 - intWeight
-                lngBody \= 10
-            Loop
-            Return (10 - intSum Mod 10) Mod 10
         End Function
 
         Private Shared Sub subBlank(ByRef udt As Data)

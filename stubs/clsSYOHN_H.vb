@@ -63,13 +63,13 @@ Namespace clsSYOHN_H
                                                   udt.mintKAISYA, udt.mintTENPO, udt.mlngCD)
             If dtb.Rows.Count > 0 Then
                 Dim row As DataRow = dtb.Rows(0)
-                udt.mintHKUBN = CInt(FncNumber(row("HKUBN")))
-                udt.mintHATEN = CInt(FncNumber(row("HATEN")))
-                udt.mdblHALOT = CDbl(FncNumber(row("HALOT")))
-                udt.mdblTZAIKO = CDbl(FncNumber(row("TZAIKO")))
-                udt.mintHATDATE = CInt(FncNumber(row("HATDATE")))
-                udt.mintZHADATE = CInt(FncNumber(row("ZHADATE")))
-                udt.mintTNMTNO = CInt(FncNumber(row("TNMTNO")))
+                udt.mintHKUBN = CInt(FncDbNumber(row("HKUBN")))
+                udt.mintHATEN = CInt(FncDbNumber(row("HATEN")))
+                udt.mdblHALOT = CDbl(FncDbNumber(row("HALOT")))
+                udt.mdblTZAIKO = CDbl(FncDbNumber(row("TZAIKO")))
+                udt.mintHATDATE = CInt(FncDbNumber(row("HATDATE")))
+                udt.mintZHADATE = CInt(FncDbNumber(row("ZHADATE")))
+                udt.mintTNMTNO = CInt(FncDbNumber(row("TNMTNO")))
                 If Not IsDBNull(row("PGMID")) Then udt.mstrPGMID = CStr(row("PGMID"))
             End If
             mudtSYOHN_H(0) = udt
@@ -120,12 +120,6 @@ Namespace clsSYOHN_H
             Catch ex As Exception
                 Return False
             End Try
-        End Function
-
-        ''' <summary>A numeric database value as Decimal (NULL gives 0).</summary>
-        Private Shared Function FncNumber(ByVal objValue As Object) As Decimal
-            If IsDBNull(objValue) Then Return 0
-            Return CDec(Convert.ToDecimal(objValue))
         End Function
 
     End Class

@@ -36,10 +36,10 @@ Namespace clsTAXMF
                                                           .mintKAISYA, .mintCD)
                     If dtb.Rows.Count = 0 Then Return False
                     Dim row As DataRow = dtb.Rows(0)
-                    .mintZDATE = CInt(FncDec(row("ZDATE")))
-                    .mdecRITU1 = FncDec(row("RITU1"))
-                    .mdecRITU2 = FncDec(row("RITU2"))
-                    .mintHASU = CInt(FncDec(row("HASU")))
+                    .mintZDATE = CInt(FncDbNumber(row("ZDATE")))
+                    .mdecRITU1 = FncDbNumber(row("RITU1"))
+                    .mdecRITU2 = FncDbNumber(row("RITU2"))
+                    .mintHASU = CInt(FncDbNumber(row("HASU")))
                     Return True
                 Catch ex As Exception
                     Return False
@@ -65,22 +65,16 @@ Namespace clsTAXMF
                 Dim row As DataRow = dtb.Rows(0)
                 Dim objInfo As New TaxInfo
                 If Not IsDBNull(row("NM")) Then objInfo.NM = CStr(row("NM"))
-                Dim intZDATE As Integer = CInt(FncDec(row("ZDATE")))
+                Dim intZDATE As Integer = CInt(FncDbNumber(row("ZDATE")))
                 If intZDATE = 0 Or intZDATE > intYmd Then
-                    objInfo.RITU = FncDec(row("RITU1"))
+                    objInfo.RITU = FncDbNumber(row("RITU1"))
                 Else
-                    objInfo.RITU = FncDec(row("RITU2"))
+                    objInfo.RITU = FncDbNumber(row("RITU2"))
                 End If
                 Return objInfo
             Catch ex As Exception
                 Return Nothing
             End Try
-        End Function
-
-        ''' <summary>A number from the database (NULL gives 0).</summary>
-        Private Shared Function FncDec(ByVal objValue As Object) As Decimal
-            If IsDBNull(objValue) Then Return 0
-            Return Convert.ToDecimal(objValue)
         End Function
 
     End Class

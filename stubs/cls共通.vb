@@ -115,7 +115,7 @@ Namespace cls共通
         End Property
 
         ''' <summary>The modulus-10 check digit of lngBody: weights 3, 1, 3 … from its last digit.</summary>
-        Private Shared Function FncCheckDigit(ByVal lngBody As Long) As Integer
+        Friend Shared Function FncCheckDigit(ByVal lngBody As Long) As Integer
             Dim intSum As Integer = 0
             Dim intWeight As Integer = 3
             Do While lngBody > 0

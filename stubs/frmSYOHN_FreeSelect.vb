@@ -55,18 +55,6 @@ Namespace frmSYOHN_FreeSelect
             txt開始.Select()
         End Sub
 
-        ''' <summary>Modulus 10 check digit of the data digits (weights 3, 1, … from the right).</summary>
-        Private Shared Function fncCheckDigit(ByVal lngData As Long) As Integer
-            Dim intSum As Integer = 0
-            Dim intWeight As Integer = 3
-            Do While lngData > 0
-                intSum += CInt(lngData Mod 10) * intWeight
-                intWeight = 4 - intWeight
-                lngData \= 10
-            Loop
-            Return (10 - intSum Mod 10) Mod 10
-        End Function
-
         Private Sub subList()
             ' What is typed gives the leading digits of the start; the rest is filled with zeros.
             Dim lngStart As Long = C_開始
@@ -90,7 +78,7 @@ Namespace frmSYOHN_FreeSelect
             lvw.Items.Clear()
             Dim lngData As Long = lngStart
             Do While lvw.Items.Count < C_件数 AndAlso lngData <= C_終了
-                Dim lngCD As Long = lngData * 10 + fncCheckDigit(lngData)
+                Dim lngCD As Long = lngData * 10 + cls共通.mClsＪＡＮ管理.FncCheckDigit(lngData)
                 If Not hshUsed.Contains(lngCD) Then lvw.Items.Add(New ListViewItem(lngCD.ToString()) With {.Tag = lngCD})
                 lngData += 1
             Loop
