@@ -107,6 +107,7 @@ Public Class LookupTests
             Assert.Equal("鈴木　一郎", frm.CntHP.mcntHP_NAME(9))
         Finally
             frm.Dispose()
+            FreshData()
         End Try
     End Sub
 
