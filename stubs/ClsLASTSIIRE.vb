@@ -26,15 +26,10 @@ Namespace ClsLASTSIIRE
 
         ''' <summary>Writes (inserts or replaces) the last purchase of product mlngJAN from supplier mintSIIRE in the pending transaction.</summary>
         Public Function Fnc最終仕入書込み() As Boolean
-            Try
-                mcnnMate.Execute("INSERT OR REPLACE INTO LASTSIIRE (KAISYA, TENPO, JAN, SIIRE, LDATE, DKIN, DKINS, UKIN, UKINS, TNMTNO, PGMID) " &
-                                 "VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)",
-                                 mintKAISYA, mintTENPO, mlngJAN, mintSIIRE, mintLDATE, mdecDKIN, mdecDKINS, mdecUKIN, mdecUKINS,
-                                 mintTNMTNO, If(mstrPGMID, ""))
-                Return True
-            Catch ex As Exception
-                Return False
-            End Try
+            Return FncDbWrite(mcnnMate, "INSERT OR REPLACE INTO LASTSIIRE (KAISYA, TENPO, JAN, SIIRE, LDATE, DKIN, DKINS, UKIN, UKINS, TNMTNO, PGMID) " &
+                              "VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)",
+                              mintKAISYA, mintTENPO, mlngJAN, mintSIIRE, mintLDATE, mdecDKIN, mdecDKINS, mdecUKIN, mdecUKINS,
+                              mintTNMTNO, If(mstrPGMID, ""))
         End Function
 
     End Class

@@ -102,6 +102,29 @@ Namespace System.Data.OracleClient
             If IsDBNull(objValue) Then Return 0
             Return Convert.ToDecimal(objValue)
         End Function
+
+        ''' <summary>strName = the first column of the first row of strSQL ("" for none or NULL). False: no row, or the read failed.</summary>
+        Friend Function FncDbName(ByVal cnn As OracleConnection, ByVal strSQL As String, ByRef strName As String, ByVal ParamArray objValues() As Object) As Boolean
+            strName = ""
+            Try
+                Dim dtb As DataTable = cnn.Query(strSQL, objValues)
+                If dtb.Rows.Count = 0 Then Return False
+                If Not IsDBNull(dtb.Rows(0)(0)) Then strName = CStr(dtb.Rows(0)(0))
+                Return True
+            Catch ex As Exception
+                Return False
+            End Try
+        End Function
+
+        ''' <summary>Runs strSQL in the pending transaction. True also for 0 rows; False on an error.</summary>
+        Friend Function FncDbWrite(ByVal cnn As OracleConnection, ByVal strSQL As String, ByVal ParamArray objValues() As Object) As Boolean
+            Try
+                cnn.Execute(strSQL, objValues)
+                Return True
+            Catch ex As Exception
+                Return False
+            End Try
+        End Function
     End Module
 
     Public NotInheritable Class OracleTransaction

@@ -14,15 +14,7 @@ Namespace clsCLASS
 
         ''' <summary>mstrClass_Name = name of class mintKaisya/mintCd, "" when there is none.</summary>
         Public Function fncClass_Check() As Boolean
-            mstrClass_Name = ""
-            Try
-                Dim dtb As DataTable = mcnnMate.Query("SELECT NM FROM CLASS WHERE KAISYA = ? AND CD = ?", mintKaisya, mintCd)
-                If dtb.Rows.Count = 0 Then Return False
-                If Not IsDBNull(dtb.Rows(0)("NM")) Then mstrClass_Name = CStr(dtb.Rows(0)("NM"))
-                Return True
-            Catch ex As Exception
-                Return False
-            End Try
+            Return FncDbName(mcnnMate, "SELECT NM FROM CLASS WHERE KAISYA = ? AND CD = ?", mstrClass_Name, mintKaisya, mintCd)
         End Function
     End Class
 

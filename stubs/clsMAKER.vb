@@ -44,15 +44,7 @@ Namespace clsMAKER
 
         ''' <summary>mstrMaker_Name = name of maker mintKaisya/mintCd, "" when there is none.</summary>
         Public Function fncMaker_Check() As Boolean
-            mstrMaker_Name = ""
-            Try
-                Dim dtb As DataTable = mcnnMate.Query("SELECT NM FROM MAKER WHERE KAISYA = ? AND CD = ?", mintKaisya, mintCd)
-                If dtb.Rows.Count = 0 Then Return False
-                If Not IsDBNull(dtb.Rows(0)("NM")) Then mstrMaker_Name = CStr(dtb.Rows(0)("NM"))
-                Return True
-            Catch ex As Exception
-                Return False
-            End Try
+            Return FncDbName(mcnnMate, "SELECT NM FROM MAKER WHERE KAISYA = ? AND CD = ?", mstrMaker_Name, mintKaisya, mintCd)
         End Function
 
         ''' <summary>Deletes the maker of mudtMAKER(0)'s key (KAISYA, CD).</summary>
@@ -71,12 +63,7 @@ Namespace clsMAKER
 
         ''' <summary>Runs the statement of the last Sub…_SQL in the pending transaction. True also for 0 rows.</summary>
         Public Function FncSQL_write_Exec_No(ByVal strSQL As String) As Boolean
-            Try
-                mcnnMate.Execute(strSQL, mobjValues)
-                Return True
-            Catch ex As Exception
-                Return False
-            End Try
+            Return FncDbWrite(mcnnMate, strSQL, mobjValues)
         End Function
 
     End Class

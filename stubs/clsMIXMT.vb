@@ -15,16 +15,7 @@ Namespace clsMIXMT
 
         ''' <summary>mstrMixmt_Name = name of mix-match mintCD in store mintTENPO, "" when there is none.</summary>
         Public Function fncMixmt_Check() As Boolean
-            mstrMixmt_Name = ""
-            Try
-                Dim dtb As DataTable = mcnnMate.Query("SELECT NM FROM MIXMT WHERE KAISYA = ? AND TENPO = ? AND CD = ?",
-                                                      mintKAISYA, mintTENPO, mintCD)
-                If dtb.Rows.Count = 0 Then Return False
-                If Not IsDBNull(dtb.Rows(0)("NM")) Then mstrMixmt_Name = CStr(dtb.Rows(0)("NM"))
-                Return True
-            Catch ex As Exception
-                Return False
-            End Try
+            Return FncDbName(mcnnMate, "SELECT NM FROM MIXMT WHERE KAISYA = ? AND TENPO = ? AND CD = ?", mstrMixmt_Name, mintKAISYA, mintTENPO, mintCD)
         End Function
     End Class
 

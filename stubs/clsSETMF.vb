@@ -97,13 +97,8 @@ Namespace clsSETMF
 
         ''' <summary>Sets the costs of component lngJAN on every set line of store intTenpo.</summary>
         Public Function FncSETMF_DKIN_UPdate(ByVal intTenpo As Integer, ByVal lngJAN As Long, ByVal decDkin As Decimal, ByVal decDkinS As Decimal) As Boolean
-            Try
-                mcnnMate.Execute("UPDATE SETMF SET DKIN = ?, DKINS = ? WHERE KAISYA = ? AND TENPO = ? AND JAN = ?",
-                                 decDkin, decDkinS, mintKaisya, intTenpo, lngJAN)
-                Return True
-            Catch ex As Exception
-                Return False
-            End Try
+            Return FncDbWrite(mcnnMate, "UPDATE SETMF SET DKIN = ?, DKINS = ? WHERE KAISYA = ? AND TENPO = ? AND JAN = ?",
+                              decDkin, decDkinS, mintKaisya, intTenpo, lngJAN)
         End Function
 
         ''' <summary>Deletes every line of set product mintKaisya/mintTenpo/mlngCd.</summary>
@@ -124,12 +119,7 @@ Namespace clsSETMF
 
         ''' <summary>Runs the statement of the last Sub…_SQL in the pending transaction. True also for 0 rows.</summary>
         Public Function FncSQL_write_Exec_No(ByVal strSQL As String) As Boolean
-            Try
-                mcnnMate.Execute(strSQL, mobjValues)
-                Return True
-            Catch ex As Exception
-                Return False
-            End Try
+            Return FncDbWrite(mcnnMate, strSQL, mobjValues)
         End Function
 
     End Class

@@ -14,15 +14,7 @@ Namespace clsSIIRE
 
         ''' <summary>mstrSIIRE_Name = name of supplier mintKAISYA/mintCD, "" when there is none.</summary>
         Public Function fncSIIRE_Check() As Boolean
-            mstrSIIRE_Name = ""
-            Try
-                Dim dtb As DataTable = mcnnMate.Query("SELECT NM FROM SIIRE WHERE KAISYA = ? AND CD = ?", mintKAISYA, mintCD)
-                If dtb.Rows.Count = 0 Then Return False
-                If Not IsDBNull(dtb.Rows(0)("NM")) Then mstrSIIRE_Name = CStr(dtb.Rows(0)("NM"))
-                Return True
-            Catch ex As Exception
-                Return False
-            End Try
+            Return FncDbName(mcnnMate, "SELECT NM FROM SIIRE WHERE KAISYA = ? AND CD = ?", mstrSIIRE_Name, mintKAISYA, mintCD)
         End Function
     End Class
 

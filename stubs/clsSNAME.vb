@@ -45,16 +45,7 @@ Namespace clsSNAME
 
         ''' <summary>mstrSname_Name = name of mintKaisya/mintMain/mlngSub, "" when there is none.</summary>
         Public Function fncSname_Check() As Boolean
-            mstrSname_Name = ""
-            Try
-                Dim dtb As DataTable = mcnnMate.Query("SELECT NM FROM SNAME WHERE KAISYA = ? AND MAIN = ? AND SUB = ?",
-                                                      mintKaisya, mintMain, mlngSub)
-                If dtb.Rows.Count = 0 Then Return False
-                If Not IsDBNull(dtb.Rows(0)("NM")) Then mstrSname_Name = CStr(dtb.Rows(0)("NM"))
-                Return True
-            Catch ex As Exception
-                Return False
-            End Try
+            Return FncDbName(mcnnMate, "SELECT NM FROM SNAME WHERE KAISYA = ? AND MAIN = ? AND SUB = ?", mstrSname_Name, mintKaisya, mintMain, mlngSub)
         End Function
 
     End Class

@@ -315,25 +315,15 @@ Namespace clsSYOHN
 
         ''' <summary>Queues the product mintKaisya/mintTenpo/mlngCd for sending to the stores (kbn 1 = data, 3 = delete).</summary>
         Public Function Fnc送信商品ファイル処理(ByVal intKbn As Integer) As Boolean
-            Try
-                mcnnMate.Execute("INSERT INTO SOSIN (KAISYA, TENPO, CD, KBN, YMD, HMS, TNMTNO, PGMID) VALUES (?, ?, ?, ?, ?, ?, ?, ?)",
-                                 mintKaisya, mintTenpo, mlngCd, intKbn, CInt(Format(Now, "yyyyMMdd")), CInt(Format(Now, "HHmmss")),
-                                 mudtSYOHN(0).mintTNMTNO, FncParam(mudtSYOHN(0).mstrPGMID))
-                Return True
-            Catch ex As Exception
-                Return False
-            End Try
+            Return FncDbWrite(mcnnMate, "INSERT INTO SOSIN (KAISYA, TENPO, CD, KBN, YMD, HMS, TNMTNO, PGMID) VALUES (?, ?, ?, ?, ?, ?, ?, ?)",
+                              mintKaisya, mintTenpo, mlngCd, intKbn, CInt(Format(Now, "yyyyMMdd")), CInt(Format(Now, "HHmmss")),
+                              mudtSYOHN(0).mintTNMTNO, FncParam(mudtSYOHN(0).mstrPGMID))
         End Function
 
         ''' <summary>Adds the cost changes to the set product mintKaisya/mintTenpo/mlngCd. Leaves mudtSYOHN alone.</summary>
         Public Function Fnc親原価_Update(ByVal decDkin As Decimal, ByVal decDkinS As Decimal) As Boolean
-            Try
-                mcnnMate.Execute("UPDATE SYOHN SET DKIN = DKIN + ?, DKINS = DKINS + ? WHERE KAISYA = ? AND TENPO = ? AND CD = ?",
-                                 decDkin, decDkinS, mintKaisya, mintTenpo, mlngCd)
-                Return True
-            Catch ex As Exception
-                Return False
-            End Try
+            Return FncDbWrite(mcnnMate, "UPDATE SYOHN SET DKIN = DKIN + ?, DKINS = DKINS + ? WHERE KAISYA = ? AND TENPO = ? AND CD = ?",
+                              decDkin, decDkinS, mintKaisya, mintTenpo, mlngCd)
         End Function
 
         ''' <summary>

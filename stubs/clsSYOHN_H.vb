@@ -114,12 +114,7 @@ Namespace clsSYOHN_H
 
         ''' <summary>Runs the statement of the last Sub…_SQL in the pending transaction. True also for 0 rows.</summary>
         Public Function FncSQL_write_Exec_No(ByVal strSQL As String) As Boolean
-            Try
-                mcnnMate.Execute(strSQL, mobjValues)
-                Return True
-            Catch ex As Exception
-                Return False
-            End Try
+            Return FncDbWrite(mcnnMate, strSQL, mobjValues)
         End Function
 
     End Class

@@ -14,15 +14,7 @@ Namespace clsTENPO
 
         ''' <summary>mstrTENPO_Name = name of store mintKAISYA/mintCD, "" when there is none.</summary>
         Public Function fncTENPO_Check() As Boolean
-            mstrTENPO_Name = ""
-            Try
-                Dim dtb As DataTable = mcnnMate.Query("SELECT NM FROM TENPO WHERE KAISYA = ? AND CD = ?", mintKAISYA, mintCD)
-                If dtb.Rows.Count = 0 Then Return False
-                If Not IsDBNull(dtb.Rows(0)("NM")) Then mstrTENPO_Name = CStr(dtb.Rows(0)("NM"))
-                Return True
-            Catch ex As Exception
-                Return False
-            End Try
+            Return FncDbName(mcnnMate, "SELECT NM FROM TENPO WHERE KAISYA = ? AND CD = ?", mstrTENPO_Name, mintKAISYA, mintCD)
         End Function
     End Class
 

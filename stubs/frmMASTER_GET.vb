@@ -1,6 +1,7 @@
 ' Stand-in for the maker's master picker dialog (another program).
 ' Called members only; written from the callers in src.
 Imports System.Data.OracleClient
+Imports frmSYOHN_SELECT
 
 Namespace frmMASTER_GET
 
@@ -43,11 +44,9 @@ Namespace frmMASTER_GET
         Public mlngOutCD As Long
 
         Private lblCond As New Label With {.Dock = DockStyle.Top, .Height = 20}
-        Private txt検索 As New TextBox With {.Dock = DockStyle.Top}
-        Private lvw As New ListView With {.Dock = DockStyle.Fill, .View = View.Details, .FullRowSelect = True,
-                                          .HideSelection = False, .MultiSelect = False}
-        Private btnOK As New Button With {.Text = "OK"}
-        Private btnCancel As New Button With {.Text = "キャンセル", .DialogResult = DialogResult.Cancel}
+        Private mobj画面 As 一覧画面
+        Private txt検索 As TextBox
+        Private lvw As ListView
 
         ''' <summary>This picker's own version: 2.0 and later take the display order settings (6.vb:69).</summary>
         Public Shadows ReadOnly Property ProductVersion As String
@@ -58,20 +57,14 @@ Namespace frmMASTER_GET
 
         Public Sub New()
             Text = "マスター検索"
-            Size = New Size(480, 450)
-            StartPosition = FormStartPosition.CenterParent
-            Dim pnl As New FlowLayoutPanel With {.Dock = DockStyle.Bottom, .Height = 34, .FlowDirection = FlowDirection.RightToLeft}
-            pnl.Controls.AddRange({btnCancel, btnOK})
+            mobj画面 = New 一覧画面(Me, New Size(480, 450), AddressOf subList, AddressOf subOK)
+            txt検索 = mobj画面.txt検索
+            lvw = mobj画面.lvw
+            lvw.MultiSelect = False
             lvw.Columns.Add("コード", 120)
             lvw.Columns.Add("名称", 320)
-            Controls.AddRange({lvw, txt検索, lblCond, pnl})
-            lvw.BringToFront()
-            AcceptButton = btnOK
-            CancelButton = btnCancel
-            AddHandler btnOK.Click, AddressOf btnOK_Click
-            AddHandler lvw.DoubleClick, AddressOf btnOK_Click
-            AddHandler txt検索.TextChanged, Sub() subList()
-            AddHandler txt検索.KeyDown, AddressOf txt検索_KeyDown
+            ' Added last, it is docked first: above the search box.
+            Controls.Add(lblCond)
         End Sub
 
         Protected Overrides Sub OnLoad(ByVal e As EventArgs)
@@ -178,19 +171,10 @@ Namespace frmMASTER_GET
                 itm.Tag = CLng(row("CD"))
                 lvw.Items.Add(itm)
             Next
-            lvw.EndUpdate()
-            If lvw.Items.Count > 0 Then lvw.Items(0).Selected = True
+            mobj画面.Sub一覧終了()
         End Sub
 
-        Private Sub txt検索_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
-            If e.KeyCode = Keys.Down AndAlso lvw.Items.Count > 0 Then
-                lvw.Select()
-                e.Handled = True
-            End If
-        End Sub
-
-        Private Sub btnOK_Click(ByVal sender As Object, ByVal e As EventArgs)
-            If lvw.SelectedItems.Count = 0 Then Return
+        Private Sub subOK()
             mlngOutCD = CLng(lvw.SelectedItems(0).Tag)
             mblnOutFlag = True
             DialogResult = DialogResult.OK

@@ -1,6 +1,7 @@
 ' Stand-in for the maker's free product code dialog (another program).
 ' Called members only; written from the callers in src.
 Imports System.Data.OracleClient
+Imports frmSYOHN_SELECT
 
 Namespace frmSYOHN_FreeSelect
 
@@ -22,26 +23,15 @@ Namespace frmSYOHN_FreeSelect
         Private Const C_件数 As Integer = 100
         Private Const C_開始 As Long = 200000000000      ' the 12 data digits of the first in-store code
         Private Const C_終了 As Long = 299999999999
-        Private txt開始 As New TextBox With {.Dock = DockStyle.Top}
-        Private lvw As New ListView With {.Dock = DockStyle.Fill, .View = View.Details, .FullRowSelect = True,
-                                          .HideSelection = False}
-        Private btnOK As New Button With {.Text = "OK"}
-        Private btnCancel As New Button With {.Text = "キャンセル", .DialogResult = DialogResult.Cancel}
+        Private mobj画面 As 一覧画面
+        Private txt開始 As TextBox
+        Private lvw As ListView
 
         Public Sub New()
-            Size = New Size(360, 480)
-            StartPosition = FormStartPosition.CenterParent
-            Dim pnl As New FlowLayoutPanel With {.Dock = DockStyle.Bottom, .Height = 34, .FlowDirection = FlowDirection.RightToLeft}
-            pnl.Controls.AddRange({btnCancel, btnOK})
+            mobj画面 = New 一覧画面(Me, New Size(360, 480), AddressOf subList, AddressOf subOK)
+            txt開始 = mobj画面.txt検索
+            lvw = mobj画面.lvw
             lvw.Columns.Add("空き商品コード", 200)
-            Controls.AddRange({lvw, txt開始, pnl})
-            lvw.BringToFront()
-            AcceptButton = btnOK
-            CancelButton = btnCancel
-            AddHandler btnOK.Click, AddressOf btnOK_Click
-            AddHandler lvw.DoubleClick, AddressOf btnOK_Click
-            AddHandler txt開始.TextChanged, Sub() subList()
-            AddHandler txt開始.KeyDown, AddressOf txt開始_KeyDown
         End Sub
 
         Protected Overrides Sub OnLoad(ByVal e As EventArgs)
@@ -82,19 +72,10 @@ Namespace frmSYOHN_FreeSelect
                 If Not hshUsed.Contains(lngCD) Then lvw.Items.Add(New ListViewItem(lngCD.ToString()) With {.Tag = lngCD})
                 lngData += 1
             Loop
-            lvw.EndUpdate()
-            If lvw.Items.Count > 0 Then lvw.Items(0).Selected = True
+            mobj画面.Sub一覧終了()
         End Sub
 
-        Private Sub txt開始_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
-            If e.KeyCode = Keys.Down AndAlso lvw.Items.Count > 0 Then
-                lvw.Select()
-                e.Handled = True
-            End If
-        End Sub
-
-        Private Sub btnOK_Click(ByVal sender As Object, ByVal e As EventArgs)
-            If lvw.SelectedItems.Count = 0 Then Return
+        Private Sub subOK()
             mlngOutSYOHN = CLng(lvw.SelectedItems(0).Tag)
             mblnOutFlag = True
             DialogResult = DialogResult.OK

@@ -1,5 +1,7 @@
 ' Stand-in for the maker's product search dialog (another program).
 ' Called members only; written from the callers in src.
+' 一覧画面 at the end is the frame shared by the three picker stand-ins (frmSYOHN_SELECT,
+' frmMASTER_GET, frmSYOHN_FreeSelect): a box to type in, the list under it and OK/キャンセル.
 Imports System.Data.OracleClient
 
 Namespace frmSYOHN_SELECT
@@ -28,33 +30,22 @@ Namespace frmSYOHN_SELECT
         Public mudtOutSYOHN() As OutSYOHN = New OutSYOHN(0) {}
 
         Private Const C_最大件数 As Integer = 500
-        Private txt検索 As New TextBox With {.Dock = DockStyle.Top}
-        Private lvw As New ListView With {.Dock = DockStyle.Fill, .View = View.Details, .FullRowSelect = True,
-                                          .HideSelection = False}
-        Private btnOK As New Button With {.Text = "OK"}
-        Private btnCancel As New Button With {.Text = "キャンセル", .DialogResult = DialogResult.Cancel}
+        Private mobj画面 As 一覧画面
+        Private txt検索 As TextBox
+        Private lvw As ListView
 
         Public Sub New()
             Text = "商品検索"
             mudtOutSYOHN(0).strTenpo = ""
             mudtOutSYOHN(0).strNM = ""
-            Size = New Size(640, 480)
-            StartPosition = FormStartPosition.CenterParent
-            Dim pnl As New FlowLayoutPanel With {.Dock = DockStyle.Bottom, .Height = 34, .FlowDirection = FlowDirection.RightToLeft}
-            pnl.Controls.AddRange({btnCancel, btnOK})
+            mobj画面 = New 一覧画面(Me, New Size(640, 480), AddressOf subList, AddressOf subOK)
+            txt検索 = mobj画面.txt検索
+            lvw = mobj画面.lvw
             lvw.Columns.Add("店舗", 50)
             lvw.Columns.Add("商品コード", 130)
             lvw.Columns.Add("商品名", 260)
             lvw.Columns.Add("売単価", 80, HorizontalAlignment.Right)
             lvw.Columns.Add("削除日", 80)
-            Controls.AddRange({lvw, txt検索, pnl})
-            lvw.BringToFront()
-            AcceptButton = btnOK
-            CancelButton = btnCancel
-            AddHandler btnOK.Click, AddressOf btnOK_Click
-            AddHandler lvw.DoubleClick, AddressOf btnOK_Click
-            AddHandler txt検索.TextChanged, Sub() subList()
-            AddHandler txt検索.KeyDown, AddressOf txt検索_KeyDown
         End Sub
 
         Protected Overrides Sub OnLoad(ByVal e As EventArgs)
@@ -102,6 +93,52 @@ Namespace frmSYOHN_SELECT
                 itm.Tag = udt
                 lvw.Items.Add(itm)
             Next
+            mobj画面.Sub一覧終了()
+        End Sub
+
+        Private Sub subOK()
+            Dim udtOut(lvw.SelectedItems.Count - 1) As OutSYOHN
+            For intIdx As Integer = 0 To lvw.SelectedItems.Count - 1
+                udtOut(intIdx) = CType(lvw.SelectedItems(intIdx).Tag, OutSYOHN)
+            Next
+            mudtOutSYOHN = udtOut
+            mblnOutFlag = True
+            DialogResult = DialogResult.OK
+        End Sub
+
+    End Class
+
+    ''' <summary>
+    ''' The frame of a picker: txt検索 on top, lvw under it, OK and キャンセル at the bottom. Typing runs
+    ''' subList again, Down goes into the list, and OK or a double click runs subOK when a row is selected.
+    ''' </summary>
+    Friend Class 一覧画面
+        Friend txt検索 As New TextBox With {.Dock = DockStyle.Top}
+        Friend lvw As New ListView With {.Dock = DockStyle.Fill, .View = View.Details, .FullRowSelect = True,
+                                         .HideSelection = False}
+        Private btnOK As New Button With {.Text = "OK"}
+        Private btnCancel As New Button With {.Text = "キャンセル", .DialogResult = DialogResult.Cancel}
+
+        Friend Sub New(ByVal frm As Form, ByVal size As Size, ByVal subList As Action, ByVal subOK As Action)
+            frm.Size = size
+            frm.StartPosition = FormStartPosition.CenterParent
+            Dim pnl As New FlowLayoutPanel With {.Dock = DockStyle.Bottom, .Height = 34, .FlowDirection = FlowDirection.RightToLeft}
+            pnl.Controls.AddRange({btnCancel, btnOK})
+            frm.Controls.AddRange({lvw, txt検索, pnl})
+            lvw.BringToFront()
+            frm.AcceptButton = btnOK
+            frm.CancelButton = btnCancel
+            Dim subPick As EventHandler = Sub(sender, e)
+                                              If lvw.SelectedItems.Count > 0 Then subOK()
+                                          End Sub
+            AddHandler btnOK.Click, subPick
+            AddHandler lvw.DoubleClick, subPick
+            AddHandler txt検索.TextChanged, Sub() subList()
+            AddHandler txt検索.KeyDown, AddressOf txt検索_KeyDown
+        End Sub
+
+        ''' <summary>Ends a refill of lvw (begun with BeginUpdate) and selects its first row.</summary>
+        Friend Sub Sub一覧終了()
             lvw.EndUpdate()
             If lvw.Items.Count > 0 Then lvw.Items(0).Selected = True
         End Sub
@@ -112,18 +149,6 @@ Namespace frmSYOHN_SELECT
                 e.Handled = True
             End If
         End Sub
-
-        Private Sub btnOK_Click(ByVal sender As Object, ByVal e As EventArgs)
-            If lvw.SelectedItems.Count = 0 Then Return
-            Dim udtOut(lvw.SelectedItems.Count - 1) As OutSYOHN
-            For intIdx As Integer = 0 To lvw.SelectedItems.Count - 1
-                udtOut(intIdx) = CType(lvw.SelectedItems(intIdx).Tag, OutSYOHN)
-            Next
-            mudtOutSYOHN = udtOut
-            mblnOutFlag = True
-            DialogResult = DialogResult.OK
-        End Sub
-
     End Class
 
 End Namespace
