@@ -514,7 +514,7 @@ Partial Class frmMT1210
         Me.txt店舗.NnsErrValue = False
         Me.txt店舗.NnsExitCheck = True
         Me.txt店舗.NnsFormat = ""
-        Me.txt店舗.NnsMaxByte = CType(4, Short)
+        Me.txt店舗.NnsMaxByte = CType(5, Short)
         Me.txt店舗.NnsMaxValue = New Decimal(New Integer() {99998, 0, 0, 0})
         Me.txt店舗.NnsMinValue = New Decimal(New Integer() {1, 0, 0, 0})
         Me.txt店舗.NnsMode = CType(1, Short)
