@@ -153,22 +153,31 @@ Public Class frmLabelPrint
             Me.Cursor = Cursors.WaitCursor
             lblMessage.Text = " タグ発行中・・・"
 
-            mudtItem.intMAISUU = CInt(Me.txt枚数.Text)
+            Try
+                mudtItem.intMAISUU = CInt(Me.txt枚数.Text)
 
-            intRtn = sato.SetItemData(mudtItem)
-            If intRtn <> 0 Then
-                strMsg = "レイアウト。" & intRtn.ToString
-                MessageBox.Show(strMsg, "確認", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            Else
-                intRtn = MLmeControl1.Output
-            End If
-            ' The port is closed whether or not the layout data was accepted.
-            MLmeControl1.ClosePort()
+                intRtn = sato.SetItemData(mudtItem)
+                If intRtn <> 0 Then
+                    strMsg = "レイアウト。" & intRtn.ToString
+                    MessageBox.Show(strMsg, "確認", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                Else
+                    intRtn = MLmeControl1.Output
+                    If intRtn <> 0 Then
+                        strMsg = "プリンター 出力エラー。" & intRtn.ToString
+                        MessageBox.Show(strMsg, "確認", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    End If
+                End If
+            Catch ex As InvalidCastException
+                MessageBox.Show(" 印刷枚数を設定して下さい", "確認", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Finally
+                ' The port is closed whether or not the layout data was accepted.
+                MLmeControl1.ClosePort()
 
-            '終了処理
-            lblMessage.Text = ""
-            lblMessage.Refresh()
-            Me.Cursor = Cursors.Default
+                '終了処理
+                lblMessage.Text = ""
+                lblMessage.Refresh()
+                Me.Cursor = Cursors.Default
+            End Try
         End If
     End Sub
 
