@@ -228,6 +228,7 @@ Partial Public Class frmMT1210
 
                 If objFrmSYOHN_SELECT.mblnOutFlag = True Then
                     mrs.ActiveCell.Text = Format(objFrmSYOHN_SELECT.mudtOutSYOHN(0).lngCD, "#0")
+                    objFrmSYOHN_SELECT.Dispose()
                     objFrmSYOHN_SELECT = Nothing
 
                     lngINJAN = Val(mrs.ActiveCell.Value)
@@ -284,6 +285,7 @@ Partial Public Class frmMT1210
                     mrs.ActiveCellKey = "数量"
                     e.Handled = True
                 Else
+                    objFrmSYOHN_SELECT.Dispose()
                     objFrmSYOHN_SELECT = Nothing
                     e.Handled = True
                 End If
