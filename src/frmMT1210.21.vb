@@ -452,6 +452,7 @@ Partial Public Class frmMT1210
                 Call Sub商品参照表示_Get(.mudtOutSYOHN(0).intTENPO, .mudtOutSYOHN(0).lngCD)
                 fram検索 = Nothing
             End If
+            .Dispose()
         End With
     End Sub
 
@@ -472,9 +473,9 @@ Partial Public Class frmMT1210
             .mudtSYOHN(0).mintTENPO = intTENPO
             .mudtSYOHN(0).mlngCD = lngSyohn
             blnRes = .fnc商品_get()
-            ' This snapshot is taken before blnRes is checked, so gmudtOldSyohn is replaced even
-            ' when the lookup fails.
-            gmudtOldSyohn = .mudtSYOHN(0)
+            ' This snapshot is taken only when the lookup succeeds, so gmudtOldSyohn keeps the
+            ' displayed product when it fails.
+            If blnRes = True Then gmudtOldSyohn = .mudtSYOHN(0)
         End With
         ' The detail display runs only when the lookup succeeds; otherwise the screen keeps what
         ' it showed before.
