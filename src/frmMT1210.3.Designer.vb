@@ -443,7 +443,7 @@ Partial Class frmMT1210
         Me.txtサブ商品.HideSelection = False
         Me.txtサブ商品.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.txtサブ商品.Location = New System.Drawing.Point(172, 13)
-        Me.txtサブ商品.MaxLength = 13
+        Me.txtサブ商品.MaxLength = 14
         Me.txtサブ商品.Name = "txtサブ商品"
         Me.txtサブ商品.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.Num
         Me.txtサブ商品.NnsDecimal = 0
