@@ -415,7 +415,7 @@ Partial Public Class frmMT1210
         mconCONTROL = Me.ActiveControl '//アクティブコントロールの格納
 
         With txt店舗
-            If .NnsErrValue = False Then  '//入力チェック処理
+            If mblnChk_Cancel = False And .NnsErrValue = False Then  '//入力チェック処理
                 ' An empty store keeps focus here and flags an error.
                 If txt店舗.Text = vbNullString Then
                     '//未入力の場合
