@@ -256,7 +256,7 @@ Partial Public Class frmMT1210
         Else
             gobjTax.mintTAX = gdecTax
             gobjTax.mintInType = gintHasuu
-            gobjTax.mintInKeta = 2
+            gobjTax.mintInKeta = 0
             gobjTax.subTAXOut()
             txt税抜売単価2_0.Text = Format(gobjTax.mdecTAXOutData, "#,##0")
         End If
@@ -311,7 +311,7 @@ Partial Public Class frmMT1210
         gobjTax.mdecTAXInData = CDec(Val(Replace(txt税込原単価2_0.Text, ",", "")))
         If CDec(Val(Replace(txt税抜原単価2_0.Text, ",", ""))) <> 0 Then Exit Sub
 
-        If CInt(txt税区分売上.Text) = 2 Then
+        If CInt(txt税区分仕入.Text) = 2 Then
             txt税抜原単価2_0.Text = txt税込原単価2_0.Text
 
         Else
@@ -417,7 +417,7 @@ Partial Public Class frmMT1210
         gobjTax.mdecTAXInData = CDec(Val(Replace(txt税込原単価3_0.Text, ",", "")))
         If CDec(Val(Replace(txt税抜原単価3_0.Text, ",", ""))) <> 0 Then Exit Sub
 
-        If CInt(txt税区分売上.Text) = 2 Then
+        If CInt(txt税区分仕入.Text) = 2 Then
             txt税抜原単価3_0.Text = txt税込原単価3_0.Text
 
         Else
