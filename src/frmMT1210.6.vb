@@ -59,6 +59,7 @@ Partial Public Class frmMT1210
                     Call Subtxt商品_Lost() '19990823 byお客様 追加
                     fsssyohn = Nothing
                 End If
+                .Dispose()
 
             End With
 
