@@ -125,4 +125,30 @@ Public Class OutputTests
         Assert.Empty(strFiles)
     End Sub
 
+    <Fact>
+    Public Sub Empty_copy_count_asks_for_the_count_and_prints_nothing()
+        Dim strMsg As String = Nothing
+        Dim cursor As Cursor = Nothing
+        Dim strFiles() As String = LabelJobs(
+            Sub()
+                LabelPrint(Sub(f)
+                               Dim lbl As MT1210.frmLabelPrint = CType(f, MT1210.frmLabelPrint)
+                               WhenShown(AddressOf IsMessageBox, Sub(g)
+                                                                     strMsg = MessageText(g)
+                                                                     g.Close()
+                                                                 End Sub)
+                               lbl.txt枚数.Text = ""
+                               Try
+                                   lbl.btn実行.PerformClick()
+                               Catch ex As InvalidCastException
+                               End Try
+                               cursor = lbl.Cursor
+                               lbl.Close()
+                           End Sub)
+            End Sub)
+        Assert.Contains("印刷枚数を設定して下さい", strMsg)
+        Assert.Equal(Cursors.Default, cursor)
+        Assert.Empty(strFiles)
+    End Sub
+
 End Class

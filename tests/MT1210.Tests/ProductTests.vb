@@ -190,18 +190,24 @@ Public Class ProductTests
         End Try
     End Sub
 
-    <Fact>
-    Public Sub Single_tax_layout_saves_and_shows_supplier_item_code_and_prices_of_the_visible_boxes()
+    ''' <summary>The single-tax layout (SYSTM.MULTI_TAX 0), store 1, F6 and the new code.</summary>
+    Private Function SingleTaxNewProduct() As MT1210.frmMT1210
         FreshData()
         Dim cdb As New clsCommDB.mclsCommDB
         cdb.pfc共通開始()
         Db("UPDATE SYSTM SET MULTI_TAX=0")
         cdb.psb共通終了()
         Dim frm As MT1210.frmMT1210 = OpenScreen(blnFresh:=False)
+        Enter(frm, "txt店舗", "1")
+        Key(frm, 6)
+        Enter(frm, "txt商品", NewCode)
+        Return frm
+    End Function
+
+    <Fact>
+    Public Sub Single_tax_layout_saves_and_shows_supplier_item_code_and_prices_of_the_visible_boxes()
+        Dim frm As MT1210.frmMT1210 = SingleTaxNewProduct()
         Try
-            Enter(frm, "txt店舗", "1")
-            Key(frm, 6)
-            Enter(frm, "txt商品", NewCode)
             Enter(frm, "txt商品名", "SINGLE")
             Enter(frm, "txt部門", "3")
             Enter(frm, "txt仕入先1_0", "1")
@@ -215,6 +221,22 @@ Public Class ProductTests
             Assert.Equal("1", Field(frm, "txt仕入先1_0"))
             Assert.Equal("5001", Field(frm, "txt仕入単品CD1_0"))
             Assert.Equal("1,100", Field(frm, "txt税込売単価1_0"))
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Single_tax_cost_without_tax_follows_the_purchase_tax_class()
+        Dim frm As MT1210.frmMT1210 = SingleTaxNewProduct()
+        Try
+            Enter(frm, "txt部門", "3")
+            Enter(frm, "txt税区分売上", "1")
+            Enter(frm, "txt税区分仕入", "2")
+            Enter(frm, "txt税込原単価2_0", "110")
+            Enter(frm, "txt税込原単価3_0", "220")
+            Assert.Equal("110.00", Field(frm, "txt税抜原単価2_0"))
+            Assert.Equal("220.00", Field(frm, "txt税抜原単価3_0"))
         Finally
             frm.Dispose()
         End Try
