@@ -6,7 +6,7 @@ Imports System.IO
 
 Namespace clsLabelTag
 
-    ''' <summary>Only imported (frmMT1210.5.vb); nothing of it is used.</summary>
+    ''' <summary>Only imported (frmMT1210.NameLookups.vb); nothing of it is used.</summary>
     Public Class clsSato
     End Class
 

@@ -156,7 +156,7 @@ Namespace clsSYOHN
 
         ''' <summary>
         ''' mbln有効(index) → the columns subSYOHN_UpDate_SQL writes, as the form raises the flags
-        ''' (FrmMT1210.11.vb). A flag the form shares between two items updates both columns.
+        ''' (frmMT1210.ItemLayout.vb). A flag the form shares between two items updates both columns.
         ''' </summary>
         Private Shared ReadOnly mstrFlagColumns() As String = {
             "4:SCD", "5:NM", "6:KANA", "7:KIKAKU", "8:BUMON", "9:MAKER", "10:CLASS", "11:REPOT",

@@ -48,7 +48,7 @@ Namespace frmMASTER_GET
         Private txt検索 As TextBox
         Private lvw As ListView
 
-        ''' <summary>This picker's own version: 2.0 and later take the display order settings (6.vb:69).</summary>
+        ''' <summary>This picker's own version: 2.0 and later take the display order settings (frmMT1210.CodeEntry.vb, subHome_Key_Down).</summary>
         Public Shadows ReadOnly Property ProductVersion As String
             Get
                 Return "2.0.0.0"
