@@ -41,7 +41,7 @@ Public Class frmLabelPrint
     ''' KeyPreview is on, so this handler sees keys before the focused control. F1 mirrors the exit
     ''' button and F12 mirrors the print button.
     ''' </summary>
-    Private Sub frmMT0310_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmLabelPrint_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.Up
                 ' Up moves focus backwards except from the printer list, which is treated as the
@@ -97,7 +97,6 @@ Public Class frmLabelPrint
     End Sub
 
     Private Sub SetPrinterDrivers(ByVal strFindPrinter As String, ByVal cbo As ComboBox)
-        Dim gyounest As New System.Drawing.Printing.PrinterSettings
         For Each sPrinterName As String In System.Drawing.Printing.PrinterSettings.InstalledPrinters
             ' Any installed printer whose name contains the brand text is listed. The match is
             ' case-sensitive.
@@ -111,7 +110,6 @@ Public Class frmLabelPrint
     End Sub
 
     Private Sub PrintExecute(Optional ByVal blnTestPrint As Boolean = False)
-        Dim intPortNo As Integer
         Dim intRtn As Integer
         Dim strMsg As String = ""
         Dim intJoinA As Integer
