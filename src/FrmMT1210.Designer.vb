@@ -424,7 +424,7 @@ Partial Class frmMT1210
         Me.tabメイン.Controls.Add(Me.lblレポート)
         Me.tabメイン.Controls.Add(Me.lblRecipt)
         Me.tabメイン.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.tabメイン.Location = New System.Drawing.Point(4, C_単位)
+        Me.tabメイン.Location = New System.Drawing.Point(4, 26)
         Me.tabメイン.Name = "tabメイン"
         Me.tabメイン.Padding = New System.Windows.Forms.Padding(3)
         Me.tabメイン.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -470,9 +470,9 @@ Partial Class frmMT1210
         Me.PnlMulti_0.Controls.Add(Me.lbl仕入単品CD_0)
         Me.PnlMulti_0.Controls.Add(Me.lbl仕入先名_0)
         Me.PnlMulti_0.Controls.Add(Me.Label6)
-        Me.PnlMulti_0.Location = New System.Drawing.Point(C_決済日付, 18)
+        Me.PnlMulti_0.Location = New System.Drawing.Point(96, 18)
         Me.PnlMulti_0.Name = "PnlMulti_0"
-        Me.PnlMulti_0.Size = New System.Drawing.Size(985, C_画像ファイル名)
+        Me.PnlMulti_0.Size = New System.Drawing.Size(985, 121)
         Me.PnlMulti_0.TabIndex = 147
         Me.PnlMulti_0.Visible = False
         '
@@ -482,7 +482,7 @@ Partial Class frmMT1210
         Me.txt税抜特原価_0.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt税抜特原価_0.HideSelection = False
         Me.txt税抜特原価_0.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt税抜特原価_0.Location = New System.Drawing.Point(821, C_仕入単品CD3)
+        Me.txt税抜特原価_0.Location = New System.Drawing.Point(821, 49)
         Me.txt税抜特原価_0.MaxLength = 16
         Me.txt税抜特原価_0.Name = "txt税抜特原価_0"
         Me.txt税抜特原価_0.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.CHARA
@@ -501,7 +501,7 @@ Partial Class frmMT1210
         Me.txt税抜特原価_0.NnsSelAll = True
         Me.txt税抜特原価_0.Nnsﾏｲﾅｽ = False
         Me.txt税抜特原価_0.Size = New System.Drawing.Size(126, 22)
-        Me.txt税抜特原価_0.TabIndex = C_部門名セット物
+        Me.txt税抜特原価_0.TabIndex = 63
         Me.txt税抜特原価_0.Tag = "37"
         Me.txt税抜特原価_0.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -511,7 +511,7 @@ Partial Class frmMT1210
         Me.txt税込特原価_0.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt税込特原価_0.HideSelection = False
         Me.txt税込特原価_0.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt税込特原価_0.Location = New System.Drawing.Point(694, C_仕入単品CD3)
+        Me.txt税込特原価_0.Location = New System.Drawing.Point(694, 49)
         Me.txt税込特原価_0.MaxLength = 16
         Me.txt税込特原価_0.Name = "txt税込特原価_0"
         Me.txt税込特原価_0.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.CHARA
@@ -530,7 +530,7 @@ Partial Class frmMT1210
         Me.txt税込特原価_0.NnsSelAll = True
         Me.txt税込特原価_0.Nnsﾏｲﾅｽ = False
         Me.txt税込特原価_0.Size = New System.Drawing.Size(126, 22)
-        Me.txt税込特原価_0.TabIndex = C_商品名セット物
+        Me.txt税込特原価_0.TabIndex = 62
         Me.txt税込特原価_0.Tag = "36"
         Me.txt税込特原価_0.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -540,7 +540,7 @@ Partial Class frmMT1210
         Me.txt税抜特売価_0.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt税抜特売価_0.HideSelection = False
         Me.txt税抜特売価_0.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt税抜特売価_0.Location = New System.Drawing.Point(567, C_仕入単品CD3)
+        Me.txt税抜特売価_0.Location = New System.Drawing.Point(567, 49)
         Me.txt税抜特売価_0.MaxLength = 16
         Me.txt税抜特売価_0.Name = "txt税抜特売価_0"
         Me.txt税抜特売価_0.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.CHARA
@@ -559,7 +559,7 @@ Partial Class frmMT1210
         Me.txt税抜特売価_0.NnsSelAll = True
         Me.txt税抜特売価_0.Nnsﾏｲﾅｽ = False
         Me.txt税抜特売価_0.Size = New System.Drawing.Size(126, 22)
-        Me.txt税抜特売価_0.TabIndex = C_前回発注日
+        Me.txt税抜特売価_0.TabIndex = 61
         Me.txt税抜特売価_0.Tag = "35"
         Me.txt税抜特売価_0.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -569,7 +569,7 @@ Partial Class frmMT1210
         Me.txt税込特売価_0.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt税込特売価_0.HideSelection = False
         Me.txt税込特売価_0.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt税込特売価_0.Location = New System.Drawing.Point(440, C_仕入単品CD3)
+        Me.txt税込特売価_0.Location = New System.Drawing.Point(440, 49)
         Me.txt税込特売価_0.MaxLength = 16
         Me.txt税込特売価_0.Name = "txt税込特売価_0"
         Me.txt税込特売価_0.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.CHARA
@@ -588,7 +588,7 @@ Partial Class frmMT1210
         Me.txt税込特売価_0.NnsSelAll = True
         Me.txt税込特売価_0.Nnsﾏｲﾅｽ = False
         Me.txt税込特売価_0.Size = New System.Drawing.Size(126, 22)
-        Me.txt税込特売価_0.TabIndex = C_発注停止日
+        Me.txt税込特売価_0.TabIndex = 60
         Me.txt税込特売価_0.Tag = "34"
         Me.txt税込特売価_0.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -598,7 +598,7 @@ Partial Class frmMT1210
         Me.txt税抜原単価3_0.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt税抜原単価3_0.HideSelection = False
         Me.txt税抜原単価3_0.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt税抜原単価3_0.Location = New System.Drawing.Point(821, C_緊急登録)
+        Me.txt税抜原単価3_0.Location = New System.Drawing.Point(821, 94)
         Me.txt税抜原単価3_0.MaxLength = 16
         Me.txt税抜原単価3_0.Name = "txt税抜原単価3_0"
         Me.txt税抜原単価3_0.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.CHARA
@@ -617,7 +617,7 @@ Partial Class frmMT1210
         Me.txt税抜原単価3_0.NnsSelAll = True
         Me.txt税抜原単価3_0.Nnsﾏｲﾅｽ = False
         Me.txt税抜原単価3_0.Size = New System.Drawing.Size(126, 22)
-        Me.txt税抜原単価3_0.TabIndex = C_適正在庫
+        Me.txt税抜原単価3_0.TabIndex = 59
         Me.txt税抜原単価3_0.Tag = "37"
         Me.txt税抜原単価3_0.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -627,7 +627,7 @@ Partial Class frmMT1210
         Me.txt税込原単価3_0.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt税込原単価3_0.HideSelection = False
         Me.txt税込原単価3_0.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt税込原単価3_0.Location = New System.Drawing.Point(694, C_緊急登録)
+        Me.txt税込原単価3_0.Location = New System.Drawing.Point(694, 94)
         Me.txt税込原単価3_0.MaxLength = 16
         Me.txt税込原単価3_0.Name = "txt税込原単価3_0"
         Me.txt税込原単価3_0.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.CHARA
@@ -646,7 +646,7 @@ Partial Class frmMT1210
         Me.txt税込原単価3_0.NnsSelAll = True
         Me.txt税込原単価3_0.Nnsﾏｲﾅｽ = False
         Me.txt税込原単価3_0.Size = New System.Drawing.Size(126, 22)
-        Me.txt税込原単価3_0.TabIndex = C_発注単位数
+        Me.txt税込原単価3_0.TabIndex = 58
         Me.txt税込原単価3_0.Tag = "36"
         Me.txt税込原単価3_0.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -656,7 +656,7 @@ Partial Class frmMT1210
         Me.txt税抜売単価3_0.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt税抜売単価3_0.HideSelection = False
         Me.txt税抜売単価3_0.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt税抜売単価3_0.Location = New System.Drawing.Point(567, C_緊急登録)
+        Me.txt税抜売単価3_0.Location = New System.Drawing.Point(567, 94)
         Me.txt税抜売単価3_0.MaxLength = 16
         Me.txt税抜売単価3_0.Name = "txt税抜売単価3_0"
         Me.txt税抜売単価3_0.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.CHARA
@@ -675,7 +675,7 @@ Partial Class frmMT1210
         Me.txt税抜売単価3_0.NnsSelAll = True
         Me.txt税抜売単価3_0.Nnsﾏｲﾅｽ = False
         Me.txt税抜売単価3_0.Size = New System.Drawing.Size(126, 22)
-        Me.txt税抜売単価3_0.TabIndex = C_発注点
+        Me.txt税抜売単価3_0.TabIndex = 57
         Me.txt税抜売単価3_0.Tag = "35"
         Me.txt税抜売単価3_0.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -685,7 +685,7 @@ Partial Class frmMT1210
         Me.txt税込売単価3_0.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt税込売単価3_0.HideSelection = False
         Me.txt税込売単価3_0.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt税込売単価3_0.Location = New System.Drawing.Point(440, C_緊急登録)
+        Me.txt税込売単価3_0.Location = New System.Drawing.Point(440, 94)
         Me.txt税込売単価3_0.MaxLength = 16
         Me.txt税込売単価3_0.Name = "txt税込売単価3_0"
         Me.txt税込売単価3_0.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.CHARA
@@ -704,7 +704,7 @@ Partial Class frmMT1210
         Me.txt税込売単価3_0.NnsSelAll = True
         Me.txt税込売単価3_0.Nnsﾏｲﾅｽ = False
         Me.txt税込売単価3_0.Size = New System.Drawing.Size(126, 22)
-        Me.txt税込売単価3_0.TabIndex = C_発注区分
+        Me.txt税込売単価3_0.TabIndex = 56
         Me.txt税込売単価3_0.Tag = "34"
         Me.txt税込売単価3_0.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -714,7 +714,7 @@ Partial Class frmMT1210
         Me.txt仕入単品CD3_0.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt仕入単品CD3_0.HideSelection = False
         Me.txt仕入単品CD3_0.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt仕入単品CD3_0.Location = New System.Drawing.Point(323, C_緊急登録)
+        Me.txt仕入単品CD3_0.Location = New System.Drawing.Point(323, 94)
         Me.txt仕入単品CD3_0.MaxLength = 14
         Me.txt仕入単品CD3_0.Name = "txt仕入単品CD3_0"
         Me.txt仕入単品CD3_0.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.CHARA
@@ -732,8 +732,8 @@ Partial Class frmMT1210
         Me.txt仕入単品CD3_0.NnsOnlyChar = ""
         Me.txt仕入単品CD3_0.NnsSelAll = True
         Me.txt仕入単品CD3_0.Nnsﾏｲﾅｽ = False
-        Me.txt仕入単品CD3_0.Size = New System.Drawing.Size(C_最小発注, 22)
-        Me.txt仕入単品CD3_0.TabIndex = C_部門名発注
+        Me.txt仕入単品CD3_0.Size = New System.Drawing.Size(116, 22)
+        Me.txt仕入単品CD3_0.TabIndex = 55
         Me.txt仕入単品CD3_0.Tag = "29"
         Me.txt仕入単品CD3_0.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -743,8 +743,8 @@ Partial Class frmMT1210
         Me.txt仕入先名3_0.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt仕入先名3_0.HideSelection = False
         Me.txt仕入先名3_0.ImeMode = System.Windows.Forms.ImeMode.Hiragana
-        Me.txt仕入先名3_0.Location = New System.Drawing.Point(C_税分類コード原単価1, C_緊急登録)
-        Me.txt仕入先名3_0.MaxLength = C_仕入先2
+        Me.txt仕入先名3_0.Location = New System.Drawing.Point(101, 94)
+        Me.txt仕入先名3_0.MaxLength = 40
         Me.txt仕入先名3_0.Name = "txt仕入先名3_0"
         Me.txt仕入先名3_0.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.CHARA
         Me.txt仕入先名3_0.NnsDecimal = 0
@@ -752,7 +752,7 @@ Partial Class frmMT1210
         Me.txt仕入先名3_0.NnsErrValue = False
         Me.txt仕入先名3_0.NnsExitCheck = True
         Me.txt仕入先名3_0.NnsFormat = ""
-        Me.txt仕入先名3_0.NnsMaxByte = C_仕入先2
+        Me.txt仕入先名3_0.NnsMaxByte = 40
         Me.txt仕入先名3_0.NnsMaxValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt仕入先名3_0.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt仕入先名3_0.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.ZENKAKU
@@ -762,7 +762,7 @@ Partial Class frmMT1210
         Me.txt仕入先名3_0.NnsSelAll = True
         Me.txt仕入先名3_0.Nnsﾏｲﾅｽ = False
         Me.txt仕入先名3_0.Size = New System.Drawing.Size(221, 22)
-        Me.txt仕入先名3_0.TabIndex = C_商品名発注
+        Me.txt仕入先名3_0.TabIndex = 54
         Me.txt仕入先名3_0.TabStop = False
         Me.txt仕入先名3_0.Tag = "28"
         '
@@ -772,7 +772,7 @@ Partial Class frmMT1210
         Me.txt仕入先3_0.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt仕入先3_0.HideSelection = False
         Me.txt仕入先3_0.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt仕入先3_0.Location = New System.Drawing.Point(C_税抜特売価, C_緊急登録)
+        Me.txt仕入先3_0.Location = New System.Drawing.Point(37, 94)
         Me.txt仕入先3_0.MaxLength = 6
         Me.txt仕入先3_0.Name = "txt仕入先3_0"
         Me.txt仕入先3_0.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.CHARA
@@ -790,8 +790,8 @@ Partial Class frmMT1210
         Me.txt仕入先3_0.NnsOnlyChar = ""
         Me.txt仕入先3_0.NnsSelAll = True
         Me.txt仕入先3_0.Nnsﾏｲﾅｽ = False
-        Me.txt仕入先3_0.Size = New System.Drawing.Size(C_部門名セット物, 22)
-        Me.txt仕入先3_0.TabIndex = C_税抜原単価3
+        Me.txt仕入先3_0.Size = New System.Drawing.Size(63, 22)
+        Me.txt仕入先3_0.TabIndex = 53
         Me.txt仕入先3_0.Tag = "27"
         Me.txt仕入先3_0.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -801,7 +801,7 @@ Partial Class frmMT1210
         Me.txt税抜原単価2_0.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt税抜原単価2_0.HideSelection = False
         Me.txt税抜原単価2_0.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt税抜原単価2_0.Location = New System.Drawing.Point(821, C_サイズ)
+        Me.txt税抜原単価2_0.Location = New System.Drawing.Point(821, 71)
         Me.txt税抜原単価2_0.MaxLength = 16
         Me.txt税抜原単価2_0.Name = "txt税抜原単価2_0"
         Me.txt税抜原単価2_0.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.CHARA

@@ -11,7 +11,7 @@ Partial Class frmMT1210
         Me.txt顧客販売単価2.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt顧客販売単価2.HideSelection = False
         Me.txt顧客販売単価2.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt顧客販売単価2.Location = New System.Drawing.Point(838, C_税分類名称原単価1)
+        Me.txt顧客販売単価2.Location = New System.Drawing.Point(838, 102)
         Me.txt顧客販売単価2.MaxLength = 16
         Me.txt顧客販売単価2.Name = "txt顧客販売単価2"
         Me.txt顧客販売単価2.NnsCharMode = CType(0, Short)
@@ -30,14 +30,14 @@ Partial Class frmMT1210
         Me.txt顧客販売単価2.NnsSelAll = True
         Me.txt顧客販売単価2.Nnsﾏｲﾅｽ = False
         Me.txt顧客販売単価2.Size = New System.Drawing.Size(126, 22)
-        Me.txt顧客販売単価2.TabIndex = C_前回発注日
+        Me.txt顧客販売単価2.TabIndex = 61
         Me.txt顧客販売単価2.Tag = "74"
         Me.txt顧客販売単価2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.txt顧客販売単価1.AcceptsReturn = True
         Me.txt顧客販売単価1.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt顧客販売単価1.HideSelection = False
         Me.txt顧客販売単価1.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt顧客販売単価1.Location = New System.Drawing.Point(838, C_カラー番号)
+        Me.txt顧客販売単価1.Location = New System.Drawing.Point(838, 72)
         Me.txt顧客販売単価1.MaxLength = 16
         Me.txt顧客販売単価1.Name = "txt顧客販売単価1"
         Me.txt顧客販売単価1.NnsCharMode = CType(0, Short)
@@ -56,7 +56,7 @@ Partial Class frmMT1210
         Me.txt顧客販売単価1.NnsSelAll = True
         Me.txt顧客販売単価1.Nnsﾏｲﾅｽ = False
         Me.txt顧客販売単価1.Size = New System.Drawing.Size(126, 22)
-        Me.txt顧客販売単価1.TabIndex = C_発注停止日
+        Me.txt顧客販売単価1.TabIndex = 60
         Me.txt顧客販売単価1.Tag = "73"
         Me.txt顧客販売単価1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.txtポイント倍数.AcceptsReturn = True
@@ -73,7 +73,7 @@ Partial Class frmMT1210
         Me.txtポイント倍数.NnsExitCheck = True
         Me.txtポイント倍数.NnsFormat = ""
         Me.txtポイント倍数.NnsMaxByte = CType(2, Short)
-        Me.txtポイント倍数.NnsMaxValue = New Decimal(New Integer() {C_税分類名称売単価1, 0, 0, 0})
+        Me.txtポイント倍数.NnsMaxValue = New Decimal(New Integer() {99, 0, 0, 0})
         Me.txtポイント倍数.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txtポイント倍数.NnsMode = CType(1, Short)
         Me.txtポイント倍数.NnsMsg = "入力は 0-99 です。"
@@ -81,8 +81,8 @@ Partial Class frmMT1210
         Me.txtポイント倍数.NnsOnlyChar = ""
         Me.txtポイント倍数.NnsSelAll = True
         Me.txtポイント倍数.Nnsﾏｲﾅｽ = False
-        Me.txtポイント倍数.Size = New System.Drawing.Size(C_税込原単価1, 22)
-        Me.txtポイント倍数.TabIndex = C_適正在庫
+        Me.txtポイント倍数.Size = New System.Drawing.Size(34, 22)
+        Me.txtポイント倍数.TabIndex = 59
         Me.txtポイント倍数.Tag = "72"
         Me.txtポイント倍数.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.txt値引対象２.AcceptsReturn = True
@@ -108,7 +108,7 @@ Partial Class frmMT1210
         Me.txt値引対象２.NnsSelAll = True
         Me.txt値引対象２.Nnsﾏｲﾅｽ = False
         Me.txt値引対象２.Size = New System.Drawing.Size(14, 22)
-        Me.txt値引対象２.TabIndex = C_発注単位数
+        Me.txt値引対象２.TabIndex = 58
         Me.txt値引対象２.Tag = "71"
         Me.txt値引対象２.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.txt値引対象１.AcceptsReturn = True
@@ -134,7 +134,7 @@ Partial Class frmMT1210
         Me.txt値引対象１.NnsSelAll = True
         Me.txt値引対象１.Nnsﾏｲﾅｽ = False
         Me.txt値引対象１.Size = New System.Drawing.Size(14, 22)
-        Me.txt値引対象１.TabIndex = C_発注点
+        Me.txt値引対象１.TabIndex = 57
         Me.txt値引対象１.Tag = "70"
         Me.txt値引対象１.Text = "0"
         Me.txt値引対象１.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -156,7 +156,7 @@ Partial Class frmMT1210
         Me.lbl顧客販売単価２.BackColor = System.Drawing.Color.Transparent
         Me.lbl顧客販売単価２.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl顧客販売単価２.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl顧客販売単価２.Location = New System.Drawing.Point(680, C_税率原単価1)
+        Me.lbl顧客販売単価２.Location = New System.Drawing.Point(680, 103)
         Me.lbl顧客販売単価２.Name = "lbl顧客販売単価２"
         Me.lbl顧客販売単価２.Size = New System.Drawing.Size(152, 22)
         Me.lbl顧客販売単価２.TabIndex = 0
@@ -168,7 +168,7 @@ Partial Class frmMT1210
         Me.lbl顧客販売単価１.BackColor = System.Drawing.Color.Transparent
         Me.lbl顧客販売単価１.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl顧客販売単価１.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl顧客販売単価１.Location = New System.Drawing.Point(680, C_カラー番号)
+        Me.lbl顧客販売単価１.Location = New System.Drawing.Point(680, 72)
         Me.lbl顧客販売単価１.Name = "lbl顧客販売単価１"
         Me.lbl顧客販売単価１.Size = New System.Drawing.Size(152, 22)
         Me.lbl顧客販売単価１.TabIndex = 0
@@ -228,7 +228,7 @@ Partial Class frmMT1210
         Me.lbl商品名その他.BackColor = System.Drawing.Color.Transparent
         Me.lbl商品名その他.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl商品名その他.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl商品名その他.Location = New System.Drawing.Point(C_仕入先名2, 17)
+        Me.lbl商品名その他.Location = New System.Drawing.Point(41, 17)
         Me.lbl商品名その他.Name = "lbl商品名その他"
         Me.lbl商品名その他.Size = New System.Drawing.Size(152, 22)
         Me.lbl商品名その他.TabIndex = 0
@@ -254,9 +254,9 @@ Partial Class frmMT1210
         Me.FrmKey.Controls.Add(Me.txt店舗)
         Me.FrmKey.Controls.Add(Me.lbl店舗)
         Me.FrmKey.Enabled = False
-        Me.FrmKey.Location = New System.Drawing.Point(4, C_顧客販売単価3)
+        Me.FrmKey.Location = New System.Drawing.Point(4, 88)
         Me.FrmKey.Name = "FrmKey"
-        Me.FrmKey.Size = New System.Drawing.Size(1008, C_最初仕入)
+        Me.FrmKey.Size = New System.Drawing.Size(1008, 92)
         Me.FrmKey.TabIndex = 1
         Me.FrmKey.TabStop = False
         '
@@ -268,7 +268,7 @@ Partial Class frmMT1210
         Me.chkUseLabel.Location = New System.Drawing.Point(504, 9)
         Me.chkUseLabel.Name = "chkUseLabel"
         Me.chkUseLabel.Size = New System.Drawing.Size(194, 19)
-        Me.chkUseLabel.TabIndex = C_適正在庫
+        Me.chkUseLabel.TabIndex = 59
         Me.chkUseLabel.TabStop = False
         Me.chkUseLabel.Text = "実行後にラベルを印刷する"
         Me.chkUseLabel.UseVisualStyleBackColor = False
@@ -279,10 +279,10 @@ Partial Class frmMT1210
         Me.lbl在庫数.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.lbl在庫数.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl在庫数.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl在庫数.Location = New System.Drawing.Point(577, C_税込売単価2)
+        Me.lbl在庫数.Location = New System.Drawing.Point(577, 43)
         Me.lbl在庫数.Name = "lbl在庫数"
-        Me.lbl在庫数.Size = New System.Drawing.Size(C_最終仕入, 22)
-        Me.lbl在庫数.TabIndex = C_仕入先名3
+        Me.lbl在庫数.Size = New System.Drawing.Size(93, 22)
+        Me.lbl在庫数.TabIndex = 48
         Me.lbl在庫数.Text = "在庫数"
         Me.lbl在庫数.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl在庫数.Visible = False
@@ -292,7 +292,7 @@ Partial Class frmMT1210
         Me.txt在庫数.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt在庫数.HideSelection = False
         Me.txt在庫数.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt在庫数.Location = New System.Drawing.Point(577, C_売価計)
+        Me.txt在庫数.Location = New System.Drawing.Point(577, 66)
         Me.txt在庫数.Name = "txt在庫数"
         Me.txt在庫数.NnsCharMode = CType(0, Short)
         Me.txt在庫数.NnsDecimal = CType(0, Short)
@@ -310,8 +310,8 @@ Partial Class frmMT1210
         Me.txt在庫数.NnsSelAll = True
         Me.txt在庫数.Nnsﾏｲﾅｽ = False
         Me.txt在庫数.ReadOnly = True
-        Me.txt在庫数.Size = New System.Drawing.Size(C_最終仕入, 22)
-        Me.txt在庫数.TabIndex = C_仕入先3
+        Me.txt在庫数.Size = New System.Drawing.Size(93, 22)
+        Me.txt在庫数.TabIndex = 47
         Me.txt在庫数.TabStop = False
         Me.txt在庫数.Tag = "4"
         Me.txt在庫数.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -326,7 +326,7 @@ Partial Class frmMT1210
         Me.lblCopyTenpo.Location = New System.Drawing.Point(712, 8)
         Me.lblCopyTenpo.Name = "lblCopyTenpo"
         Me.lblCopyTenpo.Size = New System.Drawing.Size(284, 22)
-        Me.lblCopyTenpo.TabIndex = C_発注単位数
+        Me.lblCopyTenpo.TabIndex = 58
         Me.lblCopyTenpo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'lbl削除日
@@ -335,28 +335,28 @@ Partial Class frmMT1210
         Me.lbl削除日.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl削除日.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl削除日.ForeColor = System.Drawing.Color.White
-        Me.lbl削除日.Location = New System.Drawing.Point(909, C_税抜売単価2)
+        Me.lbl削除日.Location = New System.Drawing.Point(909, 44)
         Me.lbl削除日.Name = "lbl削除日"
-        Me.lbl削除日.Size = New System.Drawing.Size(C_最終仕入, 22)
-        Me.lbl削除日.TabIndex = C_発注点
+        Me.lbl削除日.Size = New System.Drawing.Size(93, 22)
+        Me.lbl削除日.TabIndex = 57
         Me.lbl削除日.Text = "削除日"
         Me.lbl削除日.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl最終買上日.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.lbl最終買上日.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl最終買上日.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl最終買上日.Location = New System.Drawing.Point(816, C_税抜売単価2)
+        Me.lbl最終買上日.Location = New System.Drawing.Point(816, 44)
         Me.lbl最終買上日.Name = "lbl最終買上日"
-        Me.lbl最終買上日.Size = New System.Drawing.Size(C_最終仕入, 22)
-        Me.lbl最終買上日.TabIndex = C_発注区分
+        Me.lbl最終買上日.Size = New System.Drawing.Size(93, 22)
+        Me.lbl最終買上日.TabIndex = 56
         Me.lbl最終買上日.Text = "最終買上日"
         Me.lbl最終買上日.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lbl登録日.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.lbl登録日.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl登録日.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl登録日.Location = New System.Drawing.Point(723, C_税抜売単価2)
+        Me.lbl登録日.Location = New System.Drawing.Point(723, 44)
         Me.lbl登録日.Name = "lbl登録日"
-        Me.lbl登録日.Size = New System.Drawing.Size(C_最終仕入, 22)
-        Me.lbl登録日.TabIndex = C_税抜原単価2
+        Me.lbl登録日.Size = New System.Drawing.Size(93, 22)
+        Me.lbl登録日.TabIndex = 46
         Me.lbl登録日.Text = "登録日"
         Me.lbl登録日.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -364,7 +364,7 @@ Partial Class frmMT1210
         '
         Me.txt削除日.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt削除日.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt削除日.Location = New System.Drawing.Point(909, C_商品名その他)
+        Me.txt削除日.Location = New System.Drawing.Point(909, 67)
         Me.txt削除日.Name = "txt削除日"
         Me.txt削除日.NnsCharMode = CType(0, Short)
         Me.txt削除日.NnsDecimal = CType(0, Short)
@@ -381,7 +381,7 @@ Partial Class frmMT1210
         Me.txt削除日.NnsOnlyChar = ""
         Me.txt削除日.NnsSelAll = True
         Me.txt削除日.Nnsﾏｲﾅｽ = False
-        Me.txt削除日.Size = New System.Drawing.Size(C_最終仕入, 22)
+        Me.txt削除日.Size = New System.Drawing.Size(93, 22)
         Me.txt削除日.TabIndex = 0
         Me.txt削除日.Tag = "666"
         Me.txt削除日.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -391,7 +391,7 @@ Partial Class frmMT1210
         Me.txt最終買上日.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt最終買上日.HideSelection = False
         Me.txt最終買上日.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt最終買上日.Location = New System.Drawing.Point(816, C_商品名その他)
+        Me.txt最終買上日.Location = New System.Drawing.Point(816, 67)
         Me.txt最終買上日.Name = "txt最終買上日"
         Me.txt最終買上日.NnsCharMode = CType(0, Short)
         Me.txt最終買上日.NnsDecimal = CType(0, Short)
@@ -409,7 +409,7 @@ Partial Class frmMT1210
         Me.txt最終買上日.NnsSelAll = True
         Me.txt最終買上日.Nnsﾏｲﾅｽ = False
         Me.txt最終買上日.ReadOnly = True
-        Me.txt最終買上日.Size = New System.Drawing.Size(C_最終仕入, 22)
+        Me.txt最終買上日.Size = New System.Drawing.Size(93, 22)
         Me.txt最終買上日.TabIndex = 0
         Me.txt最終買上日.TabStop = False
         Me.txt最終買上日.Tag = "5"
@@ -420,7 +420,7 @@ Partial Class frmMT1210
         Me.txt登録日.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt登録日.HideSelection = False
         Me.txt登録日.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt登録日.Location = New System.Drawing.Point(723, C_商品名その他)
+        Me.txt登録日.Location = New System.Drawing.Point(723, 67)
         Me.txt登録日.Name = "txt登録日"
         Me.txt登録日.NnsCharMode = CType(0, Short)
         Me.txt登録日.NnsDecimal = CType(0, Short)
@@ -438,7 +438,7 @@ Partial Class frmMT1210
         Me.txt登録日.NnsSelAll = True
         Me.txt登録日.Nnsﾏｲﾅｽ = False
         Me.txt登録日.ReadOnly = True
-        Me.txt登録日.Size = New System.Drawing.Size(C_最終仕入, 22)
+        Me.txt登録日.Size = New System.Drawing.Size(93, 22)
         Me.txt登録日.TabIndex = 0
         Me.txt登録日.TabStop = False
         Me.txt登録日.Tag = "4"
@@ -448,17 +448,17 @@ Partial Class frmMT1210
         '
         Me.lbl商品コメント.BackColor = System.Drawing.Color.Transparent
         Me.lbl商品コメント.ForeColor = System.Drawing.Color.Gray
-        Me.lbl商品コメント.Location = New System.Drawing.Point(291, C_発注区分)
+        Me.lbl商品コメント.Location = New System.Drawing.Point(291, 56)
         Me.lbl商品コメント.Name = "lbl商品コメント"
         Me.lbl商品コメント.Size = New System.Drawing.Size(200, 22)
-        Me.lbl商品コメント.TabIndex = C_部門名発注
+        Me.lbl商品コメント.TabIndex = 55
         Me.lbl商品コメント.Text = "※Endキー：チェックディジット自動計算"
         Me.lbl商品コメント.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.txt商品.AcceptsReturn = True
         Me.txt商品.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt商品.HideSelection = False
         Me.txt商品.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt商品.Location = New System.Drawing.Point(169, C_税抜原単価3)
+        Me.txt商品.Location = New System.Drawing.Point(169, 53)
         Me.txt商品.MaxLength = 14
         Me.txt商品.Name = "txt商品"
         Me.txt商品.NnsCharMode = CType(0, Short)
@@ -476,7 +476,7 @@ Partial Class frmMT1210
         Me.txt商品.NnsOnlyChar = ""
         Me.txt商品.NnsSelAll = True
         Me.txt商品.Nnsﾏｲﾅｽ = False
-        Me.txt商品.Size = New System.Drawing.Size(C_最小発注, 22)
+        Me.txt商品.Size = New System.Drawing.Size(116, 22)
         Me.txt商品.TabIndex = 2
         Me.txt商品.Tag = "3"
         Me.txt商品.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -485,10 +485,10 @@ Partial Class frmMT1210
         '
         Me.lbl商品.BackColor = System.Drawing.Color.Transparent
         Me.lbl商品.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl商品.Location = New System.Drawing.Point(12, C_発注区分)
+        Me.lbl商品.Location = New System.Drawing.Point(12, 56)
         Me.lbl商品.Name = "lbl商品"
         Me.lbl商品.Size = New System.Drawing.Size(160, 22)
-        Me.lbl商品.TabIndex = C_仕入先3
+        Me.lbl商品.TabIndex = 47
         Me.lbl商品.Text = "商品コード:"
         Me.lbl商品.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -497,16 +497,16 @@ Partial Class frmMT1210
         Me.lbl店舗名.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.lbl店舗名.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl店舗名.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl店舗名.Location = New System.Drawing.Point(214, C_入り数)
+        Me.lbl店舗名.Location = New System.Drawing.Point(214, 25)
         Me.lbl店舗名.Name = "lbl店舗名"
         Me.lbl店舗名.Size = New System.Drawing.Size(272, 22)
-        Me.lbl店舗名.TabIndex = C_商品名発注
+        Me.lbl店舗名.TabIndex = 54
         Me.lbl店舗名.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.txt店舗.AcceptsReturn = True
         Me.txt店舗.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt店舗.HideSelection = False
         Me.txt店舗.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt店舗.Location = New System.Drawing.Point(169, C_入り数)
+        Me.txt店舗.Location = New System.Drawing.Point(169, 25)
         Me.txt店舗.Name = "txt店舗"
         Me.txt店舗.NnsCharMode = CType(0, Short)
         Me.txt店舗.NnsDecimal = CType(0, Short)
@@ -523,7 +523,7 @@ Partial Class frmMT1210
         Me.txt店舗.NnsOnlyChar = ""
         Me.txt店舗.NnsSelAll = True
         Me.txt店舗.Nnsﾏｲﾅｽ = False
-        Me.txt店舗.Size = New System.Drawing.Size(C_税抜売単価2, 22)
+        Me.txt店舗.Size = New System.Drawing.Size(44, 22)
         Me.txt店舗.TabIndex = 1
         Me.txt店舗.Tag = "2"
         Me.txt店舗.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -532,10 +532,10 @@ Partial Class frmMT1210
         '
         Me.lbl店舗.BackColor = System.Drawing.Color.Transparent
         Me.lbl店舗.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl店舗.Location = New System.Drawing.Point(12, C_入り数)
+        Me.lbl店舗.Location = New System.Drawing.Point(12, 25)
         Me.lbl店舗.Name = "lbl店舗"
         Me.lbl店舗.Size = New System.Drawing.Size(160, 22)
-        Me.lbl店舗.TabIndex = C_税抜売単価3
+        Me.lbl店舗.TabIndex = 51
         Me.lbl店舗.Text = "店舗コード:"
         Me.lbl店舗.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -543,16 +543,16 @@ Partial Class frmMT1210
         '
         Me.lbl処理区分.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.lbl処理区分.Font = New System.Drawing.Font("ＭＳ ゴシック", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl処理区分.Location = New System.Drawing.Point(1, C_発注区分)
+        Me.lbl処理区分.Location = New System.Drawing.Point(1, 56)
         Me.lbl処理区分.Name = "lbl処理区分"
-        Me.lbl処理区分.Size = New System.Drawing.Size(230, C_税込売単価1)
+        Me.lbl処理区分.Size = New System.Drawing.Size(230, 32)
         Me.lbl処理区分.TabIndex = 2
         '
         'CntHP
         '
         Me.CntHP.Location = New System.Drawing.Point(0, -4)
         Me.CntHP.Name = "CntHP"
-        Me.CntHP.Size = New System.Drawing.Size(1012, C_決済日付)
+        Me.CntHP.Size = New System.Drawing.Size(1012, 96)
         Me.CntHP.TabIndex = 6
         Me.CntHP.TabStop = False
         '
@@ -560,7 +560,7 @@ Partial Class frmMT1210
         '
         Me.CntFP.Location = New System.Drawing.Point(0, 628)
         Me.CntFP.Name = "CntFP"
-        Me.CntFP.Size = New System.Drawing.Size(1012, C_顧客販売単価3)
+        Me.CntFP.Size = New System.Drawing.Size(1012, 88)
         Me.CntFP.TabIndex = 7
         Me.CntFP.TabStop = False
         '

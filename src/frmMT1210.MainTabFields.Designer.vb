@@ -9,7 +9,7 @@ Partial Class frmMT1210
         '
         'lbl税区分仕入コメント
         '
-        Me.lbl税区分仕入コメント.Location = New System.Drawing.Point(584, C_品番)
+        Me.lbl税区分仕入コメント.Location = New System.Drawing.Point(584, 69)
         Me.lbl税区分仕入コメント.Name = "lbl税区分仕入コメント"
         Me.lbl税区分仕入コメント.Size = New System.Drawing.Size(159, 22)
         Me.lbl税区分仕入コメント.TabIndex = 0
@@ -36,7 +36,7 @@ Partial Class frmMT1210
         Me.lblミックスマッチ名.Location = New System.Drawing.Point(600, 164)
         Me.lblミックスマッチ名.Name = "lblミックスマッチ名"
         Me.lblミックスマッチ名.Size = New System.Drawing.Size(165, 22)
-        Me.lblミックスマッチ名.TabIndex = C_サイズ
+        Me.lblミックスマッチ名.TabIndex = 71
         Me.lblミックスマッチ名.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'txt棚番号
@@ -64,7 +64,7 @@ Partial Class frmMT1210
         Me.txt棚番号.NnsSelAll = True
         Me.txt棚番号.Nnsﾏｲﾅｽ = False
         Me.txt棚番号.ShortcutsEnabled = False
-        Me.txt棚番号.Size = New System.Drawing.Size(C_カラー, 22)
+        Me.txt棚番号.Size = New System.Drawing.Size(70, 22)
         Me.txt棚番号.TabIndex = 14
         Me.txt棚番号.Tag = "19"
         Me.txt棚番号.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -93,8 +93,8 @@ Partial Class frmMT1210
         Me.txtミックスマッチ.NnsOnlyChar = ""
         Me.txtミックスマッチ.NnsSelAll = True
         Me.txtミックスマッチ.Nnsﾏｲﾅｽ = False
-        Me.txtミックスマッチ.Size = New System.Drawing.Size(C_仕入先名1, 22)
-        Me.txtミックスマッチ.TabIndex = C_移動平均原価
+        Me.txtミックスマッチ.Size = New System.Drawing.Size(30, 22)
+        Me.txtミックスマッチ.TabIndex = 15
         Me.txtミックスマッチ.Tag = "20"
         Me.txtミックスマッチ.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -133,7 +133,7 @@ Partial Class frmMT1210
         Me.txt委託区分.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt委託区分.HideSelection = False
         Me.txt委託区分.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt委託区分.Location = New System.Drawing.Point(564, C_税率売単価1)
+        Me.txt委託区分.Location = New System.Drawing.Point(564, 100)
         Me.txt委託区分.MaxLength = 1
         Me.txt委託区分.Name = "txt委託区分"
         Me.txt委託区分.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.Num
@@ -162,7 +162,7 @@ Partial Class frmMT1210
         Me.txt税区分仕入.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt税区分仕入.HideSelection = False
         Me.txt税区分仕入.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt税区分仕入.Location = New System.Drawing.Point(564, C_品番)
+        Me.txt税区分仕入.Location = New System.Drawing.Point(564, 69)
         Me.txt税区分仕入.MaxLength = 1
         Me.txt税区分仕入.Name = "txt税区分仕入"
         Me.txt税区分仕入.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.Num
@@ -222,7 +222,7 @@ Partial Class frmMT1210
         Me.lbl部門名.Location = New System.Drawing.Point(214, 142)
         Me.lbl部門名.Name = "lbl部門名"
         Me.lbl部門名.Size = New System.Drawing.Size(216, 22)
-        Me.lbl部門名.TabIndex = C_部門名セット物
+        Me.lbl部門名.TabIndex = 63
         Me.lbl部門名.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'lblクラス名
@@ -230,10 +230,10 @@ Partial Class frmMT1210
         Me.lblクラス名.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.lblクラス名.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblクラス名.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lblクラス名.Location = New System.Drawing.Point(214, C_税分類コード売単価3)
+        Me.lblクラス名.Location = New System.Drawing.Point(214, 110)
         Me.lblクラス名.Name = "lblクラス名"
         Me.lblクラス名.Size = New System.Drawing.Size(216, 22)
-        Me.lblクラス名.TabIndex = C_商品名セット物
+        Me.lblクラス名.TabIndex = 62
         Me.lblクラス名.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'txt移動平均原価
@@ -259,7 +259,7 @@ Partial Class frmMT1210
         Me.txt移動平均原価.NnsOnlyChar = ""
         Me.txt移動平均原価.NnsSelAll = True
         Me.txt移動平均原価.Nnsﾏｲﾅｽ = False
-        Me.txt移動平均原価.Size = New System.Drawing.Size(C_最小発注, 22)
+        Me.txt移動平均原価.Size = New System.Drawing.Size(116, 22)
         Me.txt移動平均原価.TabIndex = 0
         Me.txt移動平均原価.TabStop = False
         Me.txt移動平均原価.Tag = "14"
@@ -288,7 +288,7 @@ Partial Class frmMT1210
         Me.txt定価.NnsOnlyChar = ""
         Me.txt定価.NnsSelAll = True
         Me.txt定価.Nnsﾏｲﾅｽ = False
-        Me.txt定価.Size = New System.Drawing.Size(C_最小発注, 22)
+        Me.txt定価.Size = New System.Drawing.Size(116, 22)
         Me.txt定価.TabIndex = 9
         Me.txt定価.Tag = "13"
         Me.txt定価.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -317,7 +317,7 @@ Partial Class frmMT1210
         Me.txtメーカー.NnsOnlyChar = ""
         Me.txtメーカー.NnsSelAll = True
         Me.txtメーカー.Nnsﾏｲﾅｽ = False
-        Me.txtメーカー.Size = New System.Drawing.Size(C_ポイント倍数, 22)
+        Me.txtメーカー.Size = New System.Drawing.Size(79, 22)
         Me.txtメーカー.TabIndex = 8
         Me.txtメーカー.Tag = "12"
         Me.txtメーカー.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -346,7 +346,7 @@ Partial Class frmMT1210
         Me.txt部門.NnsOnlyChar = ""
         Me.txt部門.NnsSelAll = True
         Me.txt部門.Nnsﾏｲﾅｽ = False
-        Me.txt部門.Size = New System.Drawing.Size(C_仕入先2, 22)
+        Me.txt部門.Size = New System.Drawing.Size(40, 22)
         Me.txt部門.TabIndex = 7
         Me.txt部門.Tag = "11"
         Me.txt部門.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -357,7 +357,7 @@ Partial Class frmMT1210
         Me.txtクラス.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtクラス.HideSelection = False
         Me.txtクラス.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txtクラス.Location = New System.Drawing.Point(172, C_税分類コード売単価3)
+        Me.txtクラス.Location = New System.Drawing.Point(172, 110)
         Me.txtクラス.MaxLength = 4
         Me.txtクラス.Name = "txtクラス"
         Me.txtクラス.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.Num
@@ -375,7 +375,7 @@ Partial Class frmMT1210
         Me.txtクラス.NnsOnlyChar = ""
         Me.txtクラス.NnsSelAll = True
         Me.txtクラス.Nnsﾏｲﾅｽ = False
-        Me.txtクラス.Size = New System.Drawing.Size(C_仕入先2, 22)
+        Me.txtクラス.Size = New System.Drawing.Size(40, 22)
         Me.txtクラス.TabIndex = 6
         Me.txtクラス.Tag = "10"
         Me.txtクラス.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -386,8 +386,8 @@ Partial Class frmMT1210
         Me.txtカナ.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtカナ.HideSelection = False
         Me.txtカナ.ImeMode = System.Windows.Forms.ImeMode.KatakanaHalf
-        Me.txtカナ.Location = New System.Drawing.Point(172, C_プレス検品金額)
-        Me.txtカナ.MaxLength = C_税込売単価1
+        Me.txtカナ.Location = New System.Drawing.Point(172, 76)
+        Me.txtカナ.MaxLength = 32
         Me.txtカナ.Name = "txtカナ"
         Me.txtカナ.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.Num
         Me.txtカナ.NnsDecimal = 0
@@ -395,7 +395,7 @@ Partial Class frmMT1210
         Me.txtカナ.NnsErrValue = False
         Me.txtカナ.NnsExitCheck = True
         Me.txtカナ.NnsFormat = ""
-        Me.txtカナ.NnsMaxByte = C_税込売単価1
+        Me.txtカナ.NnsMaxByte = 32
         Me.txtカナ.NnsMaxValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txtカナ.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txtカナ.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.ANK
@@ -414,7 +414,7 @@ Partial Class frmMT1210
         Me.txt商品名.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt商品名.HideSelection = False
         Me.txt商品名.ImeMode = System.Windows.Forms.ImeMode.Hiragana
-        Me.txt商品名.Location = New System.Drawing.Point(172, C_税抜売単価2)
+        Me.txt商品名.Location = New System.Drawing.Point(172, 44)
         Me.txt商品名.MaxLength = 50
         Me.txt商品名.Name = "txt商品名"
         Me.txt商品名.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.Num
@@ -460,7 +460,7 @@ Partial Class frmMT1210
         Me.txtサブ商品.NnsOnlyChar = ""
         Me.txtサブ商品.NnsSelAll = True
         Me.txtサブ商品.Nnsﾏｲﾅｽ = False
-        Me.txtサブ商品.Size = New System.Drawing.Size(C_最小発注, 22)
+        Me.txtサブ商品.Size = New System.Drawing.Size(116, 22)
         Me.txtサブ商品.TabIndex = 3
         Me.txtサブ商品.Tag = "7"
         Me.txtサブ商品.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -518,7 +518,7 @@ Partial Class frmMT1210
         Me.lbl委託区分.BackColor = System.Drawing.Color.Transparent
         Me.lbl委託区分.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl委託区分.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl委託区分.Location = New System.Drawing.Point(390, C_税率売単価1)
+        Me.lbl委託区分.Location = New System.Drawing.Point(390, 100)
         Me.lbl委託区分.Name = "lbl委託区分"
         Me.lbl委託区分.Size = New System.Drawing.Size(130, 22)
         Me.lbl委託区分.TabIndex = 8
@@ -530,7 +530,7 @@ Partial Class frmMT1210
         Me.lbl税区分仕入.BackColor = System.Drawing.Color.Transparent
         Me.lbl税区分仕入.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl税区分仕入.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl税区分仕入.Location = New System.Drawing.Point(390, C_品番)
+        Me.lbl税区分仕入.Location = New System.Drawing.Point(390, 69)
         Me.lbl税区分仕入.Name = "lbl税区分仕入"
         Me.lbl税区分仕入.Size = New System.Drawing.Size(130, 22)
         Me.lbl税区分仕入.TabIndex = 9
@@ -554,7 +554,7 @@ Partial Class frmMT1210
         Me.lbl定価.BackColor = System.Drawing.Color.Transparent
         Me.lbl定価.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl定価.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl定価.Location = New System.Drawing.Point(C_税込特売価, 195)
+        Me.lbl定価.Location = New System.Drawing.Point(36, 195)
         Me.lbl定価.Name = "lbl定価"
         Me.lbl定価.Size = New System.Drawing.Size(130, 22)
         Me.lbl定価.TabIndex = 5
@@ -566,7 +566,7 @@ Partial Class frmMT1210
         Me.lblメーカー.BackColor = System.Drawing.Color.Transparent
         Me.lblメーカー.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblメーカー.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lblメーカー.Location = New System.Drawing.Point(C_税込特売価, 171)
+        Me.lblメーカー.Location = New System.Drawing.Point(36, 171)
         Me.lblメーカー.Name = "lblメーカー"
         Me.lblメーカー.Size = New System.Drawing.Size(130, 22)
         Me.lblメーカー.TabIndex = 6
@@ -578,7 +578,7 @@ Partial Class frmMT1210
         Me.lbl部門.BackColor = System.Drawing.Color.Transparent
         Me.lbl部門.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl部門.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl部門.Location = New System.Drawing.Point(C_税込特売価, 141)
+        Me.lbl部門.Location = New System.Drawing.Point(36, 141)
         Me.lbl部門.Name = "lbl部門"
         Me.lbl部門.Size = New System.Drawing.Size(130, 22)
         Me.lbl部門.TabIndex = 7
@@ -590,7 +590,7 @@ Partial Class frmMT1210
         Me.lblクラス.BackColor = System.Drawing.Color.Transparent
         Me.lblクラス.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblクラス.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lblクラス.Location = New System.Drawing.Point(C_税込特売価, C_税率原単価2)
+        Me.lblクラス.Location = New System.Drawing.Point(36, 109)
         Me.lblクラス.Name = "lblクラス"
         Me.lblクラス.Size = New System.Drawing.Size(130, 22)
         Me.lblクラス.TabIndex = 4
@@ -602,7 +602,7 @@ Partial Class frmMT1210
         Me.lblカナ.BackColor = System.Drawing.Color.Transparent
         Me.lblカナ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblカナ.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lblカナ.Location = New System.Drawing.Point(C_税込特売価, C_プレス検品金額)
+        Me.lblカナ.Location = New System.Drawing.Point(36, 76)
         Me.lblカナ.Name = "lblカナ"
         Me.lblカナ.Size = New System.Drawing.Size(130, 22)
         Me.lblカナ.TabIndex = 0
@@ -614,7 +614,7 @@ Partial Class frmMT1210
         Me.lbl商品名.BackColor = System.Drawing.Color.Transparent
         Me.lbl商品名.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl商品名.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl商品名.Location = New System.Drawing.Point(C_税込特売価, C_税抜売単価2)
+        Me.lbl商品名.Location = New System.Drawing.Point(36, 44)
         Me.lbl商品名.Name = "lbl商品名"
         Me.lbl商品名.Size = New System.Drawing.Size(130, 22)
         Me.lbl商品名.TabIndex = 2
@@ -626,7 +626,7 @@ Partial Class frmMT1210
         Me.lblサブ商品CD.BackColor = System.Drawing.Color.Transparent
         Me.lblサブ商品CD.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblサブ商品CD.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lblサブ商品CD.Location = New System.Drawing.Point(C_税込特売価, 12)
+        Me.lblサブ商品CD.Location = New System.Drawing.Point(36, 12)
         Me.lblサブ商品CD.Name = "lblサブ商品CD"
         Me.lblサブ商品CD.Size = New System.Drawing.Size(130, 22)
         Me.lblサブ商品CD.TabIndex = 3
@@ -640,8 +640,8 @@ Partial Class frmMT1210
         Me.lblレポート.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblレポート.Location = New System.Drawing.Point(582, 222)
         Me.lblレポート.Name = "lblレポート"
-        Me.lblレポート.Size = New System.Drawing.Size(C_税率売単価1, 22)
-        Me.lblレポート.TabIndex = C_企画コード6
+        Me.lblレポート.Size = New System.Drawing.Size(100, 22)
+        Me.lblレポート.TabIndex = 85
         Me.lblレポート.Text = "レポート:"
         Me.lblレポート.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -650,10 +650,10 @@ Partial Class frmMT1210
         Me.lblRecipt.AutoSize = True
         Me.lblRecipt.BackColor = System.Drawing.Color.Transparent
         Me.lblRecipt.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.lblRecipt.Location = New System.Drawing.Point(356, C_税込売単価1)
+        Me.lblRecipt.Location = New System.Drawing.Point(356, 32)
         Me.lblRecipt.Name = "lblRecipt"
-        Me.lblRecipt.Size = New System.Drawing.Size(23, C_移動平均原価)
-        Me.lblRecipt.TabIndex = C_OPEN1
+        Me.lblRecipt.Size = New System.Drawing.Size(23, 15)
+        Me.lblRecipt.TabIndex = 91
         Me.lblRecipt.Text = "▼"
         Me.lblRecipt.Visible = False
         '
@@ -721,7 +721,7 @@ Partial Class frmMT1210
         Me.tab価格設定.Controls.Add(Me.txt仕入先3)
         Me.tab価格設定.Controls.Add(Me.txt仕入先名2)
         Me.tab価格設定.Controls.Add(Me.txt仕入先2)
-        Me.tab価格設定.Location = New System.Drawing.Point(4, C_単位)
+        Me.tab価格設定.Location = New System.Drawing.Point(4, 26)
         Me.tab価格設定.Name = "tab価格設定"
         Me.tab価格設定.Padding = New System.Windows.Forms.Padding(3)
         Me.tab価格設定.Size = New System.Drawing.Size(1012, 412)
@@ -753,7 +753,7 @@ Partial Class frmMT1210
         Me.txt税抜売単価3_2.NnsOnlyChar = ""
         Me.txt税抜売単価3_2.NnsSelAll = True
         Me.txt税抜売単価3_2.Nnsﾏｲﾅｽ = False
-        Me.txt税抜売単価3_2.Size = New System.Drawing.Size(C_顧客販売単価1, 22)
+        Me.txt税抜売単価3_2.Size = New System.Drawing.Size(86, 22)
         Me.txt税抜売単価3_2.TabIndex = 132
         Me.txt税抜売単価3_2.Tag = "42"
         Me.txt税抜売単価3_2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right

@@ -18,7 +18,7 @@ Partial Class frmMT1210
         Me.txt税込売単価2.NnsOnlyChar = ""
         Me.txt税込売単価2.NnsSelAll = True
         Me.txt税込売単価2.Nnsﾏｲﾅｽ = False
-        Me.txt税込売単価2.Size = New System.Drawing.Size(C_顧客販売単価1, 22)
+        Me.txt税込売単価2.Size = New System.Drawing.Size(86, 22)
         Me.txt税込売単価2.TabIndex = 50
         Me.txt税込売単価2.Tag = "41"
         Me.txt税込売単価2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -47,8 +47,8 @@ Partial Class frmMT1210
         Me.txt仕入単品CD3.NnsOnlyChar = ""
         Me.txt仕入単品CD3.NnsSelAll = True
         Me.txt仕入単品CD3.Nnsﾏｲﾅｽ = False
-        Me.txt仕入単品CD3.Size = New System.Drawing.Size(C_最小発注, 22)
-        Me.txt仕入単品CD3.TabIndex = C_発注区分
+        Me.txt仕入単品CD3.Size = New System.Drawing.Size(116, 22)
+        Me.txt仕入単品CD3.TabIndex = 56
         Me.txt仕入単品CD3.Tag = "47"
         Me.txt仕入単品CD3.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -58,7 +58,7 @@ Partial Class frmMT1210
         Me.txt仕入単品CD2.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt仕入単品CD2.HideSelection = False
         Me.txt仕入単品CD2.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt仕入単品CD2.Location = New System.Drawing.Point(328, C_原価計)
+        Me.txt仕入単品CD2.Location = New System.Drawing.Point(328, 65)
         Me.txt仕入単品CD2.MaxLength = 14
         Me.txt仕入単品CD2.Name = "txt仕入単品CD2"
         Me.txt仕入単品CD2.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.MODE_ALL
@@ -76,8 +76,8 @@ Partial Class frmMT1210
         Me.txt仕入単品CD2.NnsOnlyChar = ""
         Me.txt仕入単品CD2.NnsSelAll = True
         Me.txt仕入単品CD2.Nnsﾏｲﾅｽ = False
-        Me.txt仕入単品CD2.Size = New System.Drawing.Size(C_最小発注, 22)
-        Me.txt仕入単品CD2.TabIndex = C_仕入単品CD3
+        Me.txt仕入単品CD2.Size = New System.Drawing.Size(116, 22)
+        Me.txt仕入単品CD2.TabIndex = 49
         Me.txt仕入単品CD2.Tag = "40"
         Me.txt仕入単品CD2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -88,7 +88,7 @@ Partial Class frmMT1210
         Me.txt仕入先名3.HideSelection = False
         Me.txt仕入先名3.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.txt仕入先名3.Location = New System.Drawing.Point(146, 220)
-        Me.txt仕入先名3.MaxLength = C_仕入先2
+        Me.txt仕入先名3.MaxLength = 40
         Me.txt仕入先名3.Name = "txt仕入先名3"
         Me.txt仕入先名3.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.MODE_ALL
         Me.txt仕入先名3.NnsDecimal = 0
@@ -96,7 +96,7 @@ Partial Class frmMT1210
         Me.txt仕入先名3.NnsErrValue = False
         Me.txt仕入先名3.NnsExitCheck = True
         Me.txt仕入先名3.NnsFormat = ""
-        Me.txt仕入先名3.NnsMaxByte = C_仕入先2
+        Me.txt仕入先名3.NnsMaxByte = 40
         Me.txt仕入先名3.NnsMaxValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt仕入先名3.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt仕入先名3.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.MODE_STRING
@@ -106,7 +106,7 @@ Partial Class frmMT1210
         Me.txt仕入先名3.NnsSelAll = True
         Me.txt仕入先名3.Nnsﾏｲﾅｽ = False
         Me.txt仕入先名3.Size = New System.Drawing.Size(221, 22)
-        Me.txt仕入先名3.TabIndex = C_部門名発注
+        Me.txt仕入先名3.TabIndex = 55
         Me.txt仕入先名3.TabStop = False
         Me.txt仕入先名3.Tag = "46"
         '
@@ -116,7 +116,7 @@ Partial Class frmMT1210
         Me.txt仕入先3.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt仕入先3.HideSelection = False
         Me.txt仕入先3.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt仕入先3.Location = New System.Drawing.Point(C_仕入単品CD2, 220)
+        Me.txt仕入先3.Location = New System.Drawing.Point(42, 220)
         Me.txt仕入先3.MaxLength = 6
         Me.txt仕入先3.Name = "txt仕入先3"
         Me.txt仕入先3.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.MODE_ALL
@@ -134,8 +134,8 @@ Partial Class frmMT1210
         Me.txt仕入先3.NnsOnlyChar = ""
         Me.txt仕入先3.NnsSelAll = True
         Me.txt仕入先3.Nnsﾏｲﾅｽ = False
-        Me.txt仕入先3.Size = New System.Drawing.Size(C_税分類名称原単価1, 22)
-        Me.txt仕入先3.TabIndex = C_商品名発注
+        Me.txt仕入先3.Size = New System.Drawing.Size(102, 22)
+        Me.txt仕入先3.TabIndex = 54
         Me.txt仕入先3.Tag = "45"
         Me.txt仕入先3.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -145,8 +145,8 @@ Partial Class frmMT1210
         Me.txt仕入先名2.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt仕入先名2.HideSelection = False
         Me.txt仕入先名2.ImeMode = System.Windows.Forms.ImeMode.Hiragana
-        Me.txt仕入先名2.Location = New System.Drawing.Point(146, C_原価計)
-        Me.txt仕入先名2.MaxLength = C_仕入先2
+        Me.txt仕入先名2.Location = New System.Drawing.Point(146, 65)
+        Me.txt仕入先名2.MaxLength = 40
         Me.txt仕入先名2.Name = "txt仕入先名2"
         Me.txt仕入先名2.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.MODE_ALL
         Me.txt仕入先名2.NnsDecimal = 0
@@ -154,7 +154,7 @@ Partial Class frmMT1210
         Me.txt仕入先名2.NnsErrValue = False
         Me.txt仕入先名2.NnsExitCheck = True
         Me.txt仕入先名2.NnsFormat = ""
-        Me.txt仕入先名2.NnsMaxByte = C_仕入先2
+        Me.txt仕入先名2.NnsMaxByte = 40
         Me.txt仕入先名2.NnsMaxValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt仕入先名2.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt仕入先名2.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.MODE_STRING
@@ -164,7 +164,7 @@ Partial Class frmMT1210
         Me.txt仕入先名2.NnsSelAll = True
         Me.txt仕入先名2.Nnsﾏｲﾅｽ = False
         Me.txt仕入先名2.Size = New System.Drawing.Size(221, 22)
-        Me.txt仕入先名2.TabIndex = C_仕入先名3
+        Me.txt仕入先名2.TabIndex = 48
         Me.txt仕入先名2.TabStop = False
         Me.txt仕入先名2.Tag = "39"
         '
@@ -174,7 +174,7 @@ Partial Class frmMT1210
         Me.txt仕入先2.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt仕入先2.HideSelection = False
         Me.txt仕入先2.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt仕入先2.Location = New System.Drawing.Point(C_仕入単品CD2, C_原価計)
+        Me.txt仕入先2.Location = New System.Drawing.Point(42, 65)
         Me.txt仕入先2.MaxLength = 6
         Me.txt仕入先2.Name = "txt仕入先2"
         Me.txt仕入先2.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.MODE_ALL
@@ -192,8 +192,8 @@ Partial Class frmMT1210
         Me.txt仕入先2.NnsOnlyChar = ""
         Me.txt仕入先2.NnsSelAll = True
         Me.txt仕入先2.Nnsﾏｲﾅｽ = False
-        Me.txt仕入先2.Size = New System.Drawing.Size(C_税分類名称原単価1, 22)
-        Me.txt仕入先2.TabIndex = C_仕入先3
+        Me.txt仕入先2.Size = New System.Drawing.Size(102, 22)
+        Me.txt仕入先2.TabIndex = 47
         Me.txt仕入先2.Tag = "38"
         Me.txt仕入先2.Text = "0"
         Me.txt仕入先2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -220,7 +220,7 @@ Partial Class frmMT1210
         Me.tab発注.Controls.Add(Me.lbl部門名発注)
         Me.tab発注.Controls.Add(Me.lbl商品名発注)
         Me.tab発注.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.tab発注.Location = New System.Drawing.Point(4, C_単位)
+        Me.tab発注.Location = New System.Drawing.Point(4, 26)
         Me.tab発注.Name = "tab発注"
         Me.tab発注.Padding = New System.Windows.Forms.Padding(3)
         Me.tab発注.Size = New System.Drawing.Size(1012, 412)
@@ -236,7 +236,7 @@ Partial Class frmMT1210
         Me.txt部門名発注.HideSelection = False
         Me.txt部門名発注.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.txt部門名発注.Location = New System.Drawing.Point(641, 17)
-        Me.txt部門名発注.MaxLength = C_仕入先2
+        Me.txt部門名発注.MaxLength = 40
         Me.txt部門名発注.Name = "txt部門名発注"
         Me.txt部門名発注.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.MODE_ALL
         Me.txt部門名発注.NnsDecimal = 0
@@ -244,7 +244,7 @@ Partial Class frmMT1210
         Me.txt部門名発注.NnsErrValue = False
         Me.txt部門名発注.NnsExitCheck = True
         Me.txt部門名発注.NnsFormat = ""
-        Me.txt部門名発注.NnsMaxByte = C_仕入先2
+        Me.txt部門名発注.NnsMaxByte = 40
         Me.txt部門名発注.NnsMaxValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt部門名発注.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt部門名発注.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.MODE_STRING
@@ -266,7 +266,7 @@ Partial Class frmMT1210
         Me.txt商品名発注.HideSelection = False
         Me.txt商品名発注.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.txt商品名発注.Location = New System.Drawing.Point(205, 16)
-        Me.txt商品名発注.MaxLength = C_仕入先2
+        Me.txt商品名発注.MaxLength = 40
         Me.txt商品名発注.Name = "txt商品名発注"
         Me.txt商品名発注.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.MODE_ALL
         Me.txt商品名発注.NnsDecimal = 0
@@ -274,7 +274,7 @@ Partial Class frmMT1210
         Me.txt商品名発注.NnsErrValue = False
         Me.txt商品名発注.NnsExitCheck = True
         Me.txt商品名発注.NnsFormat = ""
-        Me.txt商品名発注.NnsMaxByte = C_仕入先2
+        Me.txt商品名発注.NnsMaxByte = 40
         Me.txt商品名発注.NnsMaxValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt商品名発注.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt商品名発注.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.MODE_STRING
@@ -311,8 +311,8 @@ Partial Class frmMT1210
         Me.txt前回発注日.NnsOnlyChar = ""
         Me.txt前回発注日.NnsSelAll = True
         Me.txt前回発注日.Nnsﾏｲﾅｽ = False
-        Me.txt前回発注日.Size = New System.Drawing.Size(C_品番区分2, 22)
-        Me.txt前回発注日.TabIndex = C_税込原単価3
+        Me.txt前回発注日.Size = New System.Drawing.Size(90, 22)
+        Me.txt前回発注日.TabIndex = 52
         Me.txt前回発注日.Tag = "59"
         Me.txt前回発注日.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -321,10 +321,10 @@ Partial Class frmMT1210
         Me.lbl発注区分コメント.BackColor = System.Drawing.Color.Transparent
         Me.lbl発注区分コメント.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl発注区分コメント.ForeColor = System.Drawing.Color.Gray
-        Me.lbl発注区分コメント.Location = New System.Drawing.Point(330, C_サイズ)
+        Me.lbl発注区分コメント.Location = New System.Drawing.Point(330, 71)
         Me.lbl発注区分コメント.Name = "lbl発注区分コメント"
         Me.lbl発注区分コメント.Size = New System.Drawing.Size(159, 22)
-        Me.lbl発注区分コメント.TabIndex = C_企画コード2
+        Me.lbl発注区分コメント.TabIndex = 81
         Me.lbl発注区分コメント.Text = "0-自動発注する　1-しない"
         Me.lbl発注区分コメント.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
@@ -351,8 +351,8 @@ Partial Class frmMT1210
         Me.txt発注停止日.NnsOnlyChar = ""
         Me.txt発注停止日.NnsSelAll = True
         Me.txt発注停止日.Nnsﾏｲﾅｽ = False
-        Me.txt発注停止日.Size = New System.Drawing.Size(C_品番区分2, 22)
-        Me.txt発注停止日.TabIndex = C_税抜売単価3
+        Me.txt発注停止日.Size = New System.Drawing.Size(90, 22)
+        Me.txt発注停止日.TabIndex = 51
         Me.txt発注停止日.Tag = "58"
         Me.txt発注停止日.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -380,7 +380,7 @@ Partial Class frmMT1210
         Me.txt適正在庫.NnsOnlyChar = ""
         Me.txt適正在庫.NnsSelAll = True
         Me.txt適正在庫.Nnsﾏｲﾅｽ = False
-        Me.txt適正在庫.Size = New System.Drawing.Size(C_品番区分2, 22)
+        Me.txt適正在庫.Size = New System.Drawing.Size(90, 22)
         Me.txt適正在庫.TabIndex = 50
         Me.txt適正在庫.Tag = "57"
         Me.txt適正在庫.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -409,8 +409,8 @@ Partial Class frmMT1210
         Me.txt発注単位数.NnsOnlyChar = ""
         Me.txt発注単位数.NnsSelAll = True
         Me.txt発注単位数.Nnsﾏｲﾅｽ = False
-        Me.txt発注単位数.Size = New System.Drawing.Size(C_品番区分2, 22)
-        Me.txt発注単位数.TabIndex = C_仕入単品CD3
+        Me.txt発注単位数.Size = New System.Drawing.Size(90, 22)
+        Me.txt発注単位数.TabIndex = 49
         Me.txt発注単位数.Tag = "56"
         Me.txt発注単位数.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -420,7 +420,7 @@ Partial Class frmMT1210
         Me.txt発注点.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt発注点.HideSelection = False
         Me.txt発注点.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt発注点.Location = New System.Drawing.Point(234, C_税率原単価1)
+        Me.txt発注点.Location = New System.Drawing.Point(234, 103)
         Me.txt発注点.MaxLength = 7
         Me.txt発注点.Name = "txt発注点"
         Me.txt発注点.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.MODE_ALL
@@ -438,8 +438,8 @@ Partial Class frmMT1210
         Me.txt発注点.NnsOnlyChar = ""
         Me.txt発注点.NnsSelAll = True
         Me.txt発注点.Nnsﾏｲﾅｽ = False
-        Me.txt発注点.Size = New System.Drawing.Size(C_品番区分2, 22)
-        Me.txt発注点.TabIndex = C_仕入先名3
+        Me.txt発注点.Size = New System.Drawing.Size(90, 22)
+        Me.txt発注点.TabIndex = 48
         Me.txt発注点.Tag = "55"
         Me.txt発注点.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -449,7 +449,7 @@ Partial Class frmMT1210
         Me.txt発注区分.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt発注区分.HideSelection = False
         Me.txt発注区分.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt発注区分.Location = New System.Drawing.Point(234, C_サイズ)
+        Me.txt発注区分.Location = New System.Drawing.Point(234, 71)
         Me.txt発注区分.MaxLength = 1
         Me.txt発注区分.Name = "txt発注区分"
         Me.txt発注区分.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.MODE_ALL
@@ -467,8 +467,8 @@ Partial Class frmMT1210
         Me.txt発注区分.NnsOnlyChar = ""
         Me.txt発注区分.NnsSelAll = True
         Me.txt発注区分.Nnsﾏｲﾅｽ = False
-        Me.txt発注区分.Size = New System.Drawing.Size(C_品番区分2, 22)
-        Me.txt発注区分.TabIndex = C_仕入先3
+        Me.txt発注区分.Size = New System.Drawing.Size(90, 22)
+        Me.txt発注区分.TabIndex = 47
         Me.txt発注区分.Tag = "54"
         Me.txt発注区分.Text = "0"
         Me.txt発注区分.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -478,10 +478,10 @@ Partial Class frmMT1210
         Me.lbl前回発注日.BackColor = System.Drawing.Color.Transparent
         Me.lbl前回発注日.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl前回発注日.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl前回発注日.Location = New System.Drawing.Point(C_プレス検品金額, 292)
+        Me.lbl前回発注日.Location = New System.Drawing.Point(76, 292)
         Me.lbl前回発注日.Name = "lbl前回発注日"
         Me.lbl前回発注日.Size = New System.Drawing.Size(152, 22)
-        Me.lbl前回発注日.TabIndex = C_部門名セット物
+        Me.lbl前回発注日.TabIndex = 63
         Me.lbl前回発注日.Text = "前回発注日:"
         Me.lbl前回発注日.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -490,10 +490,10 @@ Partial Class frmMT1210
         Me.lbl発注停止日.BackColor = System.Drawing.Color.Transparent
         Me.lbl発注停止日.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl発注停止日.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl発注停止日.Location = New System.Drawing.Point(C_プレス検品金額, 260)
+        Me.lbl発注停止日.Location = New System.Drawing.Point(76, 260)
         Me.lbl発注停止日.Name = "lbl発注停止日"
         Me.lbl発注停止日.Size = New System.Drawing.Size(152, 22)
-        Me.lbl発注停止日.TabIndex = C_商品名セット物
+        Me.lbl発注停止日.TabIndex = 62
         Me.lbl発注停止日.Text = "発注停止日:"
         Me.lbl発注停止日.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -502,10 +502,10 @@ Partial Class frmMT1210
         Me.lbl適正在庫.BackColor = System.Drawing.Color.Transparent
         Me.lbl適正在庫.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl適正在庫.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl適正在庫.Location = New System.Drawing.Point(C_プレス検品金額, 166)
+        Me.lbl適正在庫.Location = New System.Drawing.Point(76, 166)
         Me.lbl適正在庫.Name = "lbl適正在庫"
         Me.lbl適正在庫.Size = New System.Drawing.Size(152, 22)
-        Me.lbl適正在庫.TabIndex = C_前回発注日
+        Me.lbl適正在庫.TabIndex = 61
         Me.lbl適正在庫.Text = "適正在庫:"
         Me.lbl適正在庫.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -514,10 +514,10 @@ Partial Class frmMT1210
         Me.lbl発注単位数.BackColor = System.Drawing.Color.Transparent
         Me.lbl発注単位数.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl発注単位数.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl発注単位数.Location = New System.Drawing.Point(C_プレス検品金額, 135)
+        Me.lbl発注単位数.Location = New System.Drawing.Point(76, 135)
         Me.lbl発注単位数.Name = "lbl発注単位数"
         Me.lbl発注単位数.Size = New System.Drawing.Size(152, 22)
-        Me.lbl発注単位数.TabIndex = C_発注停止日
+        Me.lbl発注単位数.TabIndex = 60
         Me.lbl発注単位数.Text = "発注単位数:"
         Me.lbl発注単位数.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -526,10 +526,10 @@ Partial Class frmMT1210
         Me.lbl発注点.BackColor = System.Drawing.Color.Transparent
         Me.lbl発注点.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl発注点.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl発注点.Location = New System.Drawing.Point(C_プレス検品金額, C_税率原単価1)
+        Me.lbl発注点.Location = New System.Drawing.Point(76, 103)
         Me.lbl発注点.Name = "lbl発注点"
         Me.lbl発注点.Size = New System.Drawing.Size(152, 22)
-        Me.lbl発注点.TabIndex = C_適正在庫
+        Me.lbl発注点.TabIndex = 59
         Me.lbl発注点.Text = "発注点:"
         Me.lbl発注点.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -538,10 +538,10 @@ Partial Class frmMT1210
         Me.lbl発注区分.BackColor = System.Drawing.Color.Transparent
         Me.lbl発注区分.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl発注区分.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl発注区分.Location = New System.Drawing.Point(C_プレス検品金額, C_サイズ)
+        Me.lbl発注区分.Location = New System.Drawing.Point(76, 71)
         Me.lbl発注区分.Name = "lbl発注区分"
         Me.lbl発注区分.Size = New System.Drawing.Size(152, 22)
-        Me.lbl発注区分.TabIndex = C_発注単位数
+        Me.lbl発注区分.TabIndex = 58
         Me.lbl発注区分.Text = "発注区分:"
         Me.lbl発注区分.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -553,7 +553,7 @@ Partial Class frmMT1210
         Me.lbl部門名発注.Location = New System.Drawing.Point(477, 17)
         Me.lbl部門名発注.Name = "lbl部門名発注"
         Me.lbl部門名発注.Size = New System.Drawing.Size(152, 22)
-        Me.lbl部門名発注.TabIndex = C_発注区分
+        Me.lbl部門名発注.TabIndex = 56
         Me.lbl部門名発注.Text = "部門名:"
         Me.lbl部門名発注.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -562,7 +562,7 @@ Partial Class frmMT1210
         Me.lbl商品名発注.BackColor = System.Drawing.Color.Transparent
         Me.lbl商品名発注.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl商品名発注.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl商品名発注.Location = New System.Drawing.Point(C_仕入先名2, 17)
+        Me.lbl商品名発注.Location = New System.Drawing.Point(41, 17)
         Me.lbl商品名発注.Name = "lbl商品名発注"
         Me.lbl商品名発注.Size = New System.Drawing.Size(152, 22)
         Me.lbl商品名発注.TabIndex = 0
@@ -584,7 +584,7 @@ Partial Class frmMT1210
         Me.tabセット物.Controls.Add(Me.lbl商品名セット物)
         Me.tabセット物.Controls.Add(Me.Frm合計)
         Me.tabセット物.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.tabセット物.Location = New System.Drawing.Point(4, C_単位)
+        Me.tabセット物.Location = New System.Drawing.Point(4, 26)
         Me.tabセット物.Name = "tabセット物"
         Me.tabセット物.Padding = New System.Windows.Forms.Padding(3)
         Me.tabセット物.Size = New System.Drawing.Size(1012, 412)
@@ -597,7 +597,7 @@ Partial Class frmMT1210
         Me.mrsセット物一覧.Data = CType(resources.GetObject("mrsセット物一覧.Data"), GrapeCity.Win.ElTabelle.TemplateData)
         Me.mrsセット物一覧.Enabled = False
         Me.mrsセット物一覧.HighlightEditText = True
-        Me.mrsセット物一覧.Location = New System.Drawing.Point(12, C_発注区分)
+        Me.mrsセット物一覧.Location = New System.Drawing.Point(12, 56)
         Me.mrsセット物一覧.MaxMRows = 1
         Me.mrsセット物一覧.Name = "mrsセット物一覧"
         Me.mrsセット物一覧.RowFooters.MaxMFooters = 1
@@ -605,7 +605,7 @@ Partial Class frmMT1210
         Me.mrsセット物一覧.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.mrsセット物一覧.SingleBorderColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(9, Byte), Integer))
         Me.mrsセット物一覧.Size = New System.Drawing.Size(989, 268)
-        Me.mrsセット物一覧.TabIndex = C_税抜原単価3
+        Me.mrsセット物一覧.TabIndex = 53
         '
         'Label3
         '
@@ -614,7 +614,7 @@ Partial Class frmMT1210
         Me.Label3.Location = New System.Drawing.Point(616, 8)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(268, 20)
-        Me.Label3.TabIndex = C_企画コード1
+        Me.Label3.TabIndex = 80
         Me.Label3.Text = "セット後の商品の原価・売価"
         '
         'lbl商品売価
@@ -623,10 +623,10 @@ Partial Class frmMT1210
         Me.lbl商品売価.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl商品売価.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl商品売価.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.lbl商品売価.Location = New System.Drawing.Point(752, C_レポート)
+        Me.lbl商品売価.Location = New System.Drawing.Point(752, 28)
         Me.lbl商品売価.Name = "lbl商品売価"
         Me.lbl商品売価.Size = New System.Drawing.Size(136, 20)
-        Me.lbl商品売価.TabIndex = C_ポイント倍数
+        Me.lbl商品売価.TabIndex = 79
         Me.lbl商品売価.Text = "0"
         Me.lbl商品売価.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -637,7 +637,7 @@ Partial Class frmMT1210
         Me.lblMemo1.ForeColor = System.Drawing.Color.Blue
         Me.lblMemo1.Location = New System.Drawing.Point(8, 384)
         Me.lblMemo1.Name = "lblMemo1"
-        Me.lblMemo1.Size = New System.Drawing.Size(989, C_容量)
+        Me.lblMemo1.Size = New System.Drawing.Size(989, 24)
         Me.lblMemo1.TabIndex = 5
         Me.lblMemo1.Text = "店舗コードを入力してください　１－９９９"
         Me.lblMemo1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -649,10 +649,10 @@ Partial Class frmMT1210
         Me.lbl商品原価.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl商品原価.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl商品原価.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.lbl商品原価.Location = New System.Drawing.Point(616, C_レポート)
+        Me.lbl商品原価.Location = New System.Drawing.Point(616, 28)
         Me.lbl商品原価.Name = "lbl商品原価"
         Me.lbl商品原価.Size = New System.Drawing.Size(136, 20)
-        Me.lbl商品原価.TabIndex = C_値引対象2
+        Me.lbl商品原価.TabIndex = 78
         Me.lbl商品原価.Text = "0"
         Me.lbl商品原価.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -663,8 +663,8 @@ Partial Class frmMT1210
         Me.txt部門名セット物.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt部門名セット物.HideSelection = False
         Me.txt部門名セット物.ImeMode = System.Windows.Forms.ImeMode.Hiragana
-        Me.txt部門名セット物.Location = New System.Drawing.Point(184, C_レポート)
-        Me.txt部門名セット物.MaxLength = C_仕入先2
+        Me.txt部門名セット物.Location = New System.Drawing.Point(184, 28)
+        Me.txt部門名セット物.MaxLength = 40
         Me.txt部門名セット物.Name = "txt部門名セット物"
         Me.txt部門名セット物.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.MODE_ALL
         Me.txt部門名セット物.NnsDecimal = 0
@@ -672,7 +672,7 @@ Partial Class frmMT1210
         Me.txt部門名セット物.NnsErrValue = False
         Me.txt部門名セット物.NnsExitCheck = True
         Me.txt部門名セット物.NnsFormat = ""
-        Me.txt部門名セット物.NnsMaxByte = C_仕入先2
+        Me.txt部門名セット物.NnsMaxByte = 40
         Me.txt部門名セット物.NnsMaxValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt部門名セット物.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt部門名セット物.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.MODE_STRING
@@ -694,7 +694,7 @@ Partial Class frmMT1210
         Me.txt商品名セット物.HideSelection = False
         Me.txt商品名セット物.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.txt商品名セット物.Location = New System.Drawing.Point(184, 4)
-        Me.txt商品名セット物.MaxLength = C_仕入先2
+        Me.txt商品名セット物.MaxLength = 40
         Me.txt商品名セット物.Name = "txt商品名セット物"
         Me.txt商品名セット物.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.MODE_ALL
         Me.txt商品名セット物.NnsDecimal = 0
@@ -702,7 +702,7 @@ Partial Class frmMT1210
         Me.txt商品名セット物.NnsErrValue = False
         Me.txt商品名セット物.NnsExitCheck = True
         Me.txt商品名セット物.NnsFormat = ""
-        Me.txt商品名セット物.NnsMaxByte = C_仕入先2
+        Me.txt商品名セット物.NnsMaxByte = 40
         Me.txt商品名セット物.NnsMaxValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt商品名セット物.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt商品名セット物.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.MODE_STRING
@@ -721,9 +721,9 @@ Partial Class frmMT1210
         Me.lbl部門名セット物.BackColor = System.Drawing.Color.Transparent
         Me.lbl部門名セット物.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl部門名セット物.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl部門名セット物.Location = New System.Drawing.Point(C_部門名その他, C_仕入先1)
+        Me.lbl部門名セット物.Location = New System.Drawing.Point(68, 29)
         Me.lbl部門名セット物.Name = "lbl部門名セット物"
-        Me.lbl部門名セット物.Size = New System.Drawing.Size(C_税率売単価3, 22)
+        Me.lbl部門名セット物.Size = New System.Drawing.Size(112, 22)
         Me.lbl部門名セット物.TabIndex = 0
         Me.lbl部門名セット物.Text = "部門名:"
         Me.lbl部門名セット物.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -733,9 +733,9 @@ Partial Class frmMT1210
         Me.lbl商品名セット物.BackColor = System.Drawing.Color.Transparent
         Me.lbl商品名セット物.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl商品名セット物.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl商品名セット物.Location = New System.Drawing.Point(C_部門名その他, 5)
+        Me.lbl商品名セット物.Location = New System.Drawing.Point(68, 5)
         Me.lbl商品名セット物.Name = "lbl商品名セット物"
-        Me.lbl商品名セット物.Size = New System.Drawing.Size(C_税率売単価3, 22)
+        Me.lbl商品名セット物.Size = New System.Drawing.Size(112, 22)
         Me.lbl商品名セット物.TabIndex = 0
         Me.lbl商品名セット物.Text = "商品名:"
         Me.lbl商品名セット物.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -754,7 +754,7 @@ Partial Class frmMT1210
         Me.Frm合計.Controls.Add(Me.txt数量計)
         Me.Frm合計.Location = New System.Drawing.Point(8, 320)
         Me.Frm合計.Name = "Frm合計"
-        Me.Frm合計.Size = New System.Drawing.Size(989, C_適正在庫)
+        Me.Frm合計.Size = New System.Drawing.Size(989, 59)
         Me.Frm合計.TabIndex = 0
         Me.Frm合計.TabStop = False
         '
@@ -765,10 +765,10 @@ Partial Class frmMT1210
         Me.lbl売価差.Enabled = False
         Me.lbl売価差.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl売価差.ForeColor = System.Drawing.Color.Red
-        Me.lbl売価差.Location = New System.Drawing.Point(744, C_税込売単価1)
+        Me.lbl売価差.Location = New System.Drawing.Point(744, 32)
         Me.lbl売価差.Name = "lbl売価差"
         Me.lbl売価差.Size = New System.Drawing.Size(138, 20)
-        Me.lbl売価差.TabIndex = C_企画コード2
+        Me.lbl売価差.TabIndex = 81
         Me.lbl売価差.Text = "12345"
         Me.lbl売価差.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '

@@ -12,8 +12,8 @@ Partial Class frmMT1210
         Me.txt度数.NnsOnlyChar = ""
         Me.txt度数.NnsSelAll = True
         Me.txt度数.Nnsﾏｲﾅｽ = False
-        Me.txt度数.Size = New System.Drawing.Size(C_税抜原単価2, 22)
-        Me.txt度数.TabIndex = C_発売日
+        Me.txt度数.Size = New System.Drawing.Size(46, 22)
+        Me.txt度数.TabIndex = 122
         Me.txt度数.Tag = "22"
         Me.txt度数.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         'txt酒級
@@ -21,7 +21,7 @@ Partial Class frmMT1210
         Me.txt酒級.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt酒級.HideSelection = False
         Me.txt酒級.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt酒級.Location = New System.Drawing.Point(C_最小発注, 194)
+        Me.txt酒級.Location = New System.Drawing.Point(116, 194)
         Me.txt酒級.MaxLength = 2
         Me.txt酒級.Name = "txt酒級"
         Me.txt酒級.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.HANNUM_ALPHA
@@ -31,7 +31,7 @@ Partial Class frmMT1210
         Me.txt酒級.NnsExitCheck = True
         Me.txt酒級.NnsFormat = ""
         Me.txt酒級.NnsMaxByte = 2
-        Me.txt酒級.NnsMaxValue = New Decimal(New Integer() {C_税分類名称売単価1, 0, 0, 0})
+        Me.txt酒級.NnsMaxValue = New Decimal(New Integer() {99, 0, 0, 0})
         Me.txt酒級.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt酒級.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.HANNUM
         Me.txt酒級.NnsMsg = "入力は 0-99 です。"
@@ -40,7 +40,7 @@ Partial Class frmMT1210
         Me.txt酒級.NnsSelAll = True
         Me.txt酒級.Nnsﾏｲﾅｽ = False
         Me.txt酒級.Size = New System.Drawing.Size(21, 22)
-        Me.txt酒級.TabIndex = C_メモ2
+        Me.txt酒級.TabIndex = 119
         Me.txt酒級.Tag = "21"
         Me.txt酒級.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         'lbl単位
@@ -49,7 +49,7 @@ Partial Class frmMT1210
         Me.lbl単位.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl単位.Location = New System.Drawing.Point(11, 302)
         Me.lbl単位.Name = "lbl単位"
-        Me.lbl単位.Size = New System.Drawing.Size(C_税率売単価1, 22)
+        Me.lbl単位.Size = New System.Drawing.Size(100, 22)
         Me.lbl単位.TabIndex = 126
         Me.lbl単位.Text = "単位:"
         Me.lbl単位.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -59,8 +59,8 @@ Partial Class frmMT1210
         Me.lbl入り数.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl入り数.Location = New System.Drawing.Point(11, 274)
         Me.lbl入り数.Name = "lbl入り数"
-        Me.lbl入り数.Size = New System.Drawing.Size(C_税率売単価1, 22)
-        Me.lbl入り数.TabIndex = C_締切日
+        Me.lbl入り数.Size = New System.Drawing.Size(100, 22)
+        Me.lbl入り数.TabIndex = 123
         Me.lbl入り数.Text = "入り数:"
         Me.lbl入り数.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         'lbl容量
@@ -69,8 +69,8 @@ Partial Class frmMT1210
         Me.lbl容量.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl容量.Location = New System.Drawing.Point(9, 246)
         Me.lbl容量.Name = "lbl容量"
-        Me.lbl容量.Size = New System.Drawing.Size(C_税率売単価1, 22)
-        Me.lbl容量.TabIndex = C_メモ
+        Me.lbl容量.Size = New System.Drawing.Size(100, 22)
+        Me.lbl容量.TabIndex = 118
         Me.lbl容量.Text = "容量:"
         Me.lbl容量.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         'lbl度数
@@ -79,8 +79,8 @@ Partial Class frmMT1210
         Me.lbl度数.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl度数.Location = New System.Drawing.Point(5, 218)
         Me.lbl度数.Name = "lbl度数"
-        Me.lbl度数.Size = New System.Drawing.Size(C_税率売単価1, 22)
-        Me.lbl度数.TabIndex = C_メモ3
+        Me.lbl度数.Size = New System.Drawing.Size(100, 22)
+        Me.lbl度数.TabIndex = 120
         Me.lbl度数.Text = "度数:"
         Me.lbl度数.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         'lbl酒級
@@ -89,8 +89,8 @@ Partial Class frmMT1210
         Me.lbl酒級.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl酒級.Location = New System.Drawing.Point(11, 194)
         Me.lbl酒級.Name = "lbl酒級"
-        Me.lbl酒級.Size = New System.Drawing.Size(C_税率売単価1, 22)
-        Me.lbl酒級.TabIndex = C_画像ファイル名
+        Me.lbl酒級.Size = New System.Drawing.Size(100, 22)
+        Me.lbl酒級.TabIndex = 121
         Me.lbl酒級.Text = "酒級:"
         Me.lbl酒級.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         'txt決済日付
@@ -117,7 +117,7 @@ Partial Class frmMT1210
         Me.txt決済日付.NnsSelAll = True
         Me.txt決済日付.Nnsﾏｲﾅｽ = False
         Me.txt決済日付.Size = New System.Drawing.Size(126, 22)
-        Me.txt決済日付.TabIndex = C_税率売単価1
+        Me.txt決済日付.TabIndex = 100
         Me.txt決済日付.Tag = "73"
         Me.txt決済日付.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         'lbl決済日付
@@ -127,7 +127,7 @@ Partial Class frmMT1210
         Me.lbl決済日付.Location = New System.Drawing.Point(8, 382)
         Me.lbl決済日付.Name = "lbl決済日付"
         Me.lbl決済日付.Size = New System.Drawing.Size(152, 22)
-        Me.lbl決済日付.TabIndex = C_税分類名称売単価1
+        Me.lbl決済日付.TabIndex = 99
         Me.lbl決済日付.Text = "決済日付"
         Me.lbl決済日付.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         'lbl値引対象１コメント
@@ -137,7 +137,7 @@ Partial Class frmMT1210
         Me.lbl値引対象１コメント.Location = New System.Drawing.Point(512, 154)
         Me.lbl値引対象１コメント.Name = "lbl値引対象１コメント"
         Me.lbl値引対象１コメント.Size = New System.Drawing.Size(157, 22)
-        Me.lbl値引対象１コメント.TabIndex = C_税分類コード売単価1
+        Me.lbl値引対象１コメント.TabIndex = 98
         Me.lbl値引対象１コメント.Text = "0-値引対象　1-値引対象外"
         Me.lbl値引対象１コメント.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         'txt最終仕入
@@ -164,7 +164,7 @@ Partial Class frmMT1210
         Me.txt最終仕入.NnsSelAll = True
         Me.txt最終仕入.Nnsﾏｲﾅｽ = False
         Me.txt最終仕入.Size = New System.Drawing.Size(126, 22)
-        Me.txt最終仕入.TabIndex = C_免税区分
+        Me.txt最終仕入.TabIndex = 97
         Me.txt最終仕入.Tag = "73"
         Me.txt最終仕入.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         'lbl最終仕入
@@ -174,7 +174,7 @@ Partial Class frmMT1210
         Me.lbl最終仕入.Location = New System.Drawing.Point(680, 195)
         Me.lbl最終仕入.Name = "lbl最終仕入"
         Me.lbl最終仕入.Size = New System.Drawing.Size(152, 22)
-        Me.lbl最終仕入.TabIndex = C_決済日付
+        Me.lbl最終仕入.TabIndex = 96
         Me.lbl最終仕入.Text = "最終仕入日"
         Me.lbl最終仕入.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         'txt最初仕入
@@ -201,7 +201,7 @@ Partial Class frmMT1210
         Me.txt最初仕入.NnsSelAll = True
         Me.txt最初仕入.Nnsﾏｲﾅｽ = False
         Me.txt最初仕入.Size = New System.Drawing.Size(126, 22)
-        Me.txt最初仕入.TabIndex = C_在庫数
+        Me.txt最初仕入.TabIndex = 95
         Me.txt最初仕入.Tag = "73"
         Me.txt最初仕入.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         'lbl最初仕入
@@ -211,7 +211,7 @@ Partial Class frmMT1210
         Me.lbl最初仕入.Location = New System.Drawing.Point(680, 167)
         Me.lbl最初仕入.Name = "lbl最初仕入"
         Me.lbl最初仕入.Size = New System.Drawing.Size(152, 22)
-        Me.lbl最初仕入.TabIndex = C_緊急登録
+        Me.lbl最初仕入.TabIndex = 94
         Me.lbl最初仕入.Text = "最初仕入日"
         Me.lbl最初仕入.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         'txt原価
@@ -237,7 +237,7 @@ Partial Class frmMT1210
         Me.txt原価.NnsSelAll = True
         Me.txt原価.Nnsﾏｲﾅｽ = False
         Me.txt原価.Size = New System.Drawing.Size(126, 22)
-        Me.txt原価.TabIndex = C_最終仕入
+        Me.txt原価.TabIndex = 93
         Me.txt原価.Tag = "13"
         Me.txt原価.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         'lbl原価
@@ -247,33 +247,33 @@ Partial Class frmMT1210
         Me.lbl原価.Location = New System.Drawing.Point(4, 326)
         Me.lbl原価.Name = "lbl原価"
         Me.lbl原価.Size = New System.Drawing.Size(152, 22)
-        Me.lbl原価.TabIndex = C_最初仕入
+        Me.lbl原価.TabIndex = 92
         Me.lbl原価.Text = "原価:"
         Me.lbl原価.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         'lbl品番区分名２
         Me.lbl品番区分名２.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.lbl品番区分名２.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl品番区分名２.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl品番区分名２.Location = New System.Drawing.Point(676, C_仕入先2)
+        Me.lbl品番区分名２.Location = New System.Drawing.Point(676, 40)
         Me.lbl品番区分名２.Name = "lbl品番区分名２"
-        Me.lbl品番区分名２.Size = New System.Drawing.Size(C_メモ3, 22)
-        Me.lbl品番区分名２.TabIndex = C_OPEN1
+        Me.lbl品番区分名２.Size = New System.Drawing.Size(120, 22)
+        Me.lbl品番区分名２.TabIndex = 91
         Me.lbl品番区分名２.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         'lbl品番区分名1
         Me.lbl品番区分名1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.lbl品番区分名1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl品番区分名1.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl品番区分名1.Location = New System.Drawing.Point(352, C_仕入先2)
+        Me.lbl品番区分名1.Location = New System.Drawing.Point(352, 40)
         Me.lbl品番区分名1.Name = "lbl品番区分名1"
-        Me.lbl品番区分名1.Size = New System.Drawing.Size(C_メモ3, 22)
-        Me.lbl品番区分名1.TabIndex = C_品番区分2
+        Me.lbl品番区分名1.Size = New System.Drawing.Size(120, 22)
+        Me.lbl品番区分名1.TabIndex = 90
         Me.lbl品番区分名1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         'txt品番区分2
         Me.txt品番区分2.AcceptsReturn = True
         Me.txt品番区分2.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt品番区分2.HideSelection = False
         Me.txt品番区分2.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt品番区分2.Location = New System.Drawing.Point(636, C_仕入先2)
+        Me.txt品番区分2.Location = New System.Drawing.Point(636, 40)
         Me.txt品番区分2.MaxLength = 3
         Me.txt品番区分2.Name = "txt品番区分2"
         Me.txt品番区分2.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.HANNUM_ALPHA
@@ -291,8 +291,8 @@ Partial Class frmMT1210
         Me.txt品番区分2.NnsOnlyChar = ""
         Me.txt品番区分2.NnsSelAll = True
         Me.txt品番区分2.Nnsﾏｲﾅｽ = False
-        Me.txt品番区分2.Size = New System.Drawing.Size(C_税込原単価1, 22)
-        Me.txt品番区分2.TabIndex = C_顧客販売単価1
+        Me.txt品番区分2.Size = New System.Drawing.Size(34, 22)
+        Me.txt品番区分2.TabIndex = 86
         Me.txt品番区分2.Tag = "72"
         Me.txt品番区分2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         'txt品番区分1
@@ -300,7 +300,7 @@ Partial Class frmMT1210
         Me.txt品番区分1.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt品番区分1.HideSelection = False
         Me.txt品番区分1.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt品番区分1.Location = New System.Drawing.Point(312, C_仕入先名2)
+        Me.txt品番区分1.Location = New System.Drawing.Point(312, 41)
         Me.txt品番区分1.MaxLength = 3
         Me.txt品番区分1.Name = "txt品番区分1"
         Me.txt品番区分1.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.HANNUM_ALPHA
@@ -318,8 +318,8 @@ Partial Class frmMT1210
         Me.txt品番区分1.NnsOnlyChar = ""
         Me.txt品番区分1.NnsSelAll = True
         Me.txt品番区分1.Nnsﾏｲﾅｽ = False
-        Me.txt品番区分1.Size = New System.Drawing.Size(C_税込原単価1, 22)
-        Me.txt品番区分1.TabIndex = C_企画コード6
+        Me.txt品番区分1.Size = New System.Drawing.Size(34, 22)
+        Me.txt品番区分1.TabIndex = 85
         Me.txt品番区分1.Tag = "72"
         Me.txt品番区分1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         'txt企画コード6
@@ -345,8 +345,8 @@ Partial Class frmMT1210
         Me.txt企画コード6.NnsOnlyChar = ""
         Me.txt企画コード6.NnsSelAll = True
         Me.txt企画コード6.Nnsﾏｲﾅｽ = False
-        Me.txt企画コード6.Size = New System.Drawing.Size(C_税込原単価1, 22)
-        Me.txt企画コード6.TabIndex = C_企画コード5
+        Me.txt企画コード6.Size = New System.Drawing.Size(34, 22)
+        Me.txt企画コード6.TabIndex = 84
         Me.txt企画コード6.Tag = "72"
         Me.txt企画コード6.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         'txt企画コード5
@@ -372,8 +372,8 @@ Partial Class frmMT1210
         Me.txt企画コード5.NnsOnlyChar = ""
         Me.txt企画コード5.NnsSelAll = True
         Me.txt企画コード5.Nnsﾏｲﾅｽ = False
-        Me.txt企画コード5.Size = New System.Drawing.Size(C_税込原単価1, 22)
-        Me.txt企画コード5.TabIndex = C_企画コード4
+        Me.txt企画コード5.Size = New System.Drawing.Size(34, 22)
+        Me.txt企画コード5.TabIndex = 83
         Me.txt企画コード5.Tag = "72"
         Me.txt企画コード5.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         'txt企画コード4
@@ -399,8 +399,8 @@ Partial Class frmMT1210
         Me.txt企画コード4.NnsOnlyChar = ""
         Me.txt企画コード4.NnsSelAll = True
         Me.txt企画コード4.Nnsﾏｲﾅｽ = False
-        Me.txt企画コード4.Size = New System.Drawing.Size(C_税込原単価1, 22)
-        Me.txt企画コード4.TabIndex = C_企画コード3
+        Me.txt企画コード4.Size = New System.Drawing.Size(34, 22)
+        Me.txt企画コード4.TabIndex = 82
         Me.txt企画コード4.Tag = "72"
         Me.txt企画コード4.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         'txt企画コード3
@@ -426,8 +426,8 @@ Partial Class frmMT1210
         Me.txt企画コード3.NnsOnlyChar = ""
         Me.txt企画コード3.NnsSelAll = True
         Me.txt企画コード3.Nnsﾏｲﾅｽ = False
-        Me.txt企画コード3.Size = New System.Drawing.Size(C_税込原単価1, 22)
-        Me.txt企画コード3.TabIndex = C_企画コード2
+        Me.txt企画コード3.Size = New System.Drawing.Size(34, 22)
+        Me.txt企画コード3.TabIndex = 81
         Me.txt企画コード3.Tag = "72"
         Me.txt企画コード3.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         'txt企画コード2
@@ -453,8 +453,8 @@ Partial Class frmMT1210
         Me.txt企画コード2.NnsOnlyChar = ""
         Me.txt企画コード2.NnsSelAll = True
         Me.txt企画コード2.Nnsﾏｲﾅｽ = False
-        Me.txt企画コード2.Size = New System.Drawing.Size(C_税込原単価1, 22)
-        Me.txt企画コード2.TabIndex = C_企画コード1
+        Me.txt企画コード2.Size = New System.Drawing.Size(34, 22)
+        Me.txt企画コード2.TabIndex = 80
         Me.txt企画コード2.Tag = "72"
         Me.txt企画コード2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         'txt企画コード1
@@ -480,28 +480,28 @@ Partial Class frmMT1210
         Me.txt企画コード1.NnsOnlyChar = ""
         Me.txt企画コード1.NnsSelAll = True
         Me.txt企画コード1.Nnsﾏｲﾅｽ = False
-        Me.txt企画コード1.Size = New System.Drawing.Size(C_税込原単価1, 22)
-        Me.txt企画コード1.TabIndex = C_ポイント倍数
+        Me.txt企画コード1.Size = New System.Drawing.Size(34, 22)
+        Me.txt企画コード1.TabIndex = 79
         Me.txt企画コード1.Tag = "72"
         Me.txt企画コード1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         'lbl品番区分2
         Me.lbl品番区分2.BackColor = System.Drawing.Color.Transparent
         Me.lbl品番区分2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl品番区分2.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl品番区分2.Location = New System.Drawing.Point(478, C_仕入先名2)
+        Me.lbl品番区分2.Location = New System.Drawing.Point(478, 41)
         Me.lbl品番区分2.Name = "lbl品番区分2"
         Me.lbl品番区分2.Size = New System.Drawing.Size(152, 22)
-        Me.lbl品番区分2.TabIndex = C_値引対象2
+        Me.lbl品番区分2.TabIndex = 78
         Me.lbl品番区分2.Text = "品番区分２:"
         Me.lbl品番区分2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         'lbl品番区分1
         Me.lbl品番区分1.BackColor = System.Drawing.Color.Transparent
         Me.lbl品番区分1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl品番区分1.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl品番区分1.Location = New System.Drawing.Point(154, C_仕入先名2)
+        Me.lbl品番区分1.Location = New System.Drawing.Point(154, 41)
         Me.lbl品番区分1.Name = "lbl品番区分1"
         Me.lbl品番区分1.Size = New System.Drawing.Size(152, 22)
-        Me.lbl品番区分1.TabIndex = C_値引対象1
+        Me.lbl品番区分1.TabIndex = 77
         Me.lbl品番区分1.Text = "品番区分１:"
         Me.lbl品番区分1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         'lbl企画コード6
@@ -511,7 +511,7 @@ Partial Class frmMT1210
         Me.lbl企画コード6.Location = New System.Drawing.Point(339, 363)
         Me.lbl企画コード6.Name = "lbl企画コード6"
         Me.lbl企画コード6.Size = New System.Drawing.Size(152, 22)
-        Me.lbl企画コード6.TabIndex = C_プレス検品金額
+        Me.lbl企画コード6.TabIndex = 76
         Me.lbl企画コード6.Text = "企画コード６:"
         Me.lbl企画コード6.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         'lbl企画コード5
@@ -521,7 +521,7 @@ Partial Class frmMT1210
         Me.lbl企画コード5.Location = New System.Drawing.Point(339, 336)
         Me.lbl企画コード5.Name = "lbl企画コード5"
         Me.lbl企画コード5.Size = New System.Drawing.Size(152, 22)
-        Me.lbl企画コード5.TabIndex = C_原価
+        Me.lbl企画コード5.TabIndex = 75
         Me.lbl企画コード5.Text = "企画コード５:"
         Me.lbl企画コード5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         'lbl企画コード4
@@ -531,7 +531,7 @@ Partial Class frmMT1210
         Me.lbl企画コード4.Location = New System.Drawing.Point(339, 314)
         Me.lbl企画コード4.Name = "lbl企画コード4"
         Me.lbl企画コード4.Size = New System.Drawing.Size(152, 22)
-        Me.lbl企画コード4.TabIndex = C_季節番号
+        Me.lbl企画コード4.TabIndex = 74
         Me.lbl企画コード4.Text = "企画コード４:"
         Me.lbl企画コード4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         'lbl企画コード3
@@ -541,7 +541,7 @@ Partial Class frmMT1210
         Me.lbl企画コード3.Location = New System.Drawing.Point(339, 290)
         Me.lbl企画コード3.Name = "lbl企画コード3"
         Me.lbl企画コード3.Size = New System.Drawing.Size(152, 22)
-        Me.lbl企画コード3.TabIndex = C_サイズ番号
+        Me.lbl企画コード3.TabIndex = 73
         Me.lbl企画コード3.Text = "企画コード３:"
         Me.lbl企画コード3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         'lbl企画コード2
@@ -551,7 +551,7 @@ Partial Class frmMT1210
         Me.lbl企画コード2.Location = New System.Drawing.Point(339, 261)
         Me.lbl企画コード2.Name = "lbl企画コード2"
         Me.lbl企画コード2.Size = New System.Drawing.Size(152, 22)
-        Me.lbl企画コード2.TabIndex = C_カラー番号
+        Me.lbl企画コード2.TabIndex = 72
         Me.lbl企画コード2.Text = "企画コード２:"
         Me.lbl企画コード2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         'lbl企画コード1
@@ -561,7 +561,7 @@ Partial Class frmMT1210
         Me.lbl企画コード1.Location = New System.Drawing.Point(337, 239)
         Me.lbl企画コード1.Name = "lbl企画コード1"
         Me.lbl企画コード1.Size = New System.Drawing.Size(152, 22)
-        Me.lbl企画コード1.TabIndex = C_サイズ
+        Me.lbl企画コード1.TabIndex = 71
         Me.lbl企画コード1.Text = "企画コード１:"
         Me.lbl企画コード1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         'txtプレス検品金額
@@ -588,7 +588,7 @@ Partial Class frmMT1210
         Me.txtプレス検品金額.NnsSelAll = True
         Me.txtプレス検品金額.Nnsﾏｲﾅｽ = False
         Me.txtプレス検品金額.Size = New System.Drawing.Size(126, 22)
-        Me.txtプレス検品金額.TabIndex = C_カラー
+        Me.txtプレス検品金額.TabIndex = 70
         Me.txtプレス検品金額.Tag = "75"
         Me.txtプレス検品金額.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         'lblプレス検品金額
@@ -598,7 +598,7 @@ Partial Class frmMT1210
         Me.lblプレス検品金額.Location = New System.Drawing.Point(4, 353)
         Me.lblプレス検品金額.Name = "lblプレス検品金額"
         Me.lblプレス検品金額.Size = New System.Drawing.Size(152, 22)
-        Me.lblプレス検品金額.TabIndex = C_品番
+        Me.lblプレス検品金額.TabIndex = 69
         Me.lblプレス検品金額.Text = "プレス検品金額:"
         Me.lblプレス検品金額.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         'txt部門名その他
@@ -608,7 +608,7 @@ Partial Class frmMT1210
         Me.txt部門名その他.HideSelection = False
         Me.txt部門名その他.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.txt部門名その他.Location = New System.Drawing.Point(649, 17)
-        Me.txt部門名その他.MaxLength = C_仕入先2
+        Me.txt部門名その他.MaxLength = 40
         Me.txt部門名その他.Name = "txt部門名その他"
         Me.txt部門名その他.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.HANNUM_ALPHA
         Me.txt部門名その他.NnsDecimal = 0
@@ -616,7 +616,7 @@ Partial Class frmMT1210
         Me.txt部門名その他.NnsErrValue = False
         Me.txt部門名その他.NnsExitCheck = True
         Me.txt部門名その他.NnsFormat = ""
-        Me.txt部門名その他.NnsMaxByte = C_仕入先2
+        Me.txt部門名その他.NnsMaxByte = 40
         Me.txt部門名その他.NnsMaxValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt部門名その他.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt部門名その他.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.ZENKAKU
@@ -636,7 +636,7 @@ Partial Class frmMT1210
         Me.txt商品名その他.HideSelection = False
         Me.txt商品名その他.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.txt商品名その他.Location = New System.Drawing.Point(213, 16)
-        Me.txt商品名その他.MaxLength = C_仕入先2
+        Me.txt商品名その他.MaxLength = 40
         Me.txt商品名その他.Name = "txt商品名その他"
         Me.txt商品名その他.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.HANNUM_ALPHA
         Me.txt商品名その他.NnsDecimal = 0
@@ -644,7 +644,7 @@ Partial Class frmMT1210
         Me.txt商品名その他.NnsErrValue = False
         Me.txt商品名その他.NnsExitCheck = True
         Me.txt商品名その他.NnsFormat = ""
-        Me.txt商品名その他.NnsMaxByte = C_仕入先2
+        Me.txt商品名その他.NnsMaxByte = 40
         Me.txt商品名その他.NnsMaxValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt商品名その他.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt商品名その他.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.ZENKAKU
@@ -691,7 +691,7 @@ Partial Class frmMT1210
         Me.txt顧客販売単価3.NnsSelAll = True
         Me.txt顧客販売単価3.Nnsﾏｲﾅｽ = False
         Me.txt顧客販売単価3.Size = New System.Drawing.Size(126, 22)
-        Me.txt顧客販売単価3.TabIndex = C_商品名セット物
+        Me.txt顧客販売単価3.TabIndex = 62
         Me.txt顧客販売単価3.Tag = "75"
     End Sub
 

@@ -15,7 +15,7 @@ Partial Public Class frmMT1210
         Me.txt税込売単価3_2.NnsOnlyChar = ""
         Me.txt税込売単価3_2.NnsSelAll = True
         Me.txt税込売単価3_2.Nnsﾏｲﾅｽ = False
-        Me.txt税込売単価3_2.Size = New System.Drawing.Size(C_顧客販売単価1, 22)
+        Me.txt税込売単価3_2.Size = New System.Drawing.Size(86, 22)
         Me.txt税込売単価3_2.TabIndex = 131
         Me.txt税込売単価3_2.Tag = "41"
         Me.txt税込売単価3_2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -44,8 +44,8 @@ Partial Public Class frmMT1210
         Me.txt税抜売単価2_2.NnsOnlyChar = ""
         Me.txt税抜売単価2_2.NnsSelAll = True
         Me.txt税抜売単価2_2.Nnsﾏｲﾅｽ = False
-        Me.txt税抜売単価2_2.Size = New System.Drawing.Size(C_顧客販売単価1, 22)
-        Me.txt税抜売単価2_2.TabIndex = C_税抜原単価3
+        Me.txt税抜売単価2_2.Size = New System.Drawing.Size(86, 22)
+        Me.txt税抜売単価2_2.TabIndex = 53
         Me.txt税抜売単価2_2.Tag = "53"
         Me.txt税抜売単価2_2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -73,8 +73,8 @@ Partial Public Class frmMT1210
         Me.txt税込売単価2_2.NnsOnlyChar = ""
         Me.txt税込売単価2_2.NnsSelAll = True
         Me.txt税込売単価2_2.Nnsﾏｲﾅｽ = False
-        Me.txt税込売単価2_2.Size = New System.Drawing.Size(C_顧客販売単価1, 22)
-        Me.txt税込売単価2_2.TabIndex = C_税込原単価3
+        Me.txt税込売単価2_2.Size = New System.Drawing.Size(86, 22)
+        Me.txt税込売単価2_2.TabIndex = 52
         Me.txt税込売単価2_2.Tag = "52"
         Me.txt税込売単価2_2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -84,7 +84,7 @@ Partial Public Class frmMT1210
         Me.lbl税率3_1_原価.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl税率3_1_原価.Location = New System.Drawing.Point(720, 300)
         Me.lbl税率3_1_原価.Name = "lbl税率3_1_原価"
-        Me.lbl税率3_1_原価.Size = New System.Drawing.Size(C_適正在庫, 22)
+        Me.lbl税率3_1_原価.Size = New System.Drawing.Size(59, 22)
         Me.lbl税率3_1_原価.TabIndex = 128
         Me.lbl税率3_1_原価.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -94,7 +94,7 @@ Partial Public Class frmMT1210
         Me.lbl税分類名称3_1_原価.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl税分類名称3_1_原価.Location = New System.Drawing.Point(608, 300)
         Me.lbl税分類名称3_1_原価.Name = "lbl税分類名称3_1_原価"
-        Me.lbl税分類名称3_1_原価.Size = New System.Drawing.Size(C_税率売単価3, 22)
+        Me.lbl税分類名称3_1_原価.Size = New System.Drawing.Size(112, 22)
         Me.lbl税分類名称3_1_原価.TabIndex = 127
         '
         'lbl税率3_2_売価
@@ -103,7 +103,7 @@ Partial Public Class frmMT1210
         Me.lbl税率3_2_売価.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl税率3_2_売価.Location = New System.Drawing.Point(270, 320)
         Me.lbl税率3_2_売価.Name = "lbl税率3_2_売価"
-        Me.lbl税率3_2_売価.Size = New System.Drawing.Size(C_適正在庫, 22)
+        Me.lbl税率3_2_売価.Size = New System.Drawing.Size(59, 22)
         Me.lbl税率3_2_売価.TabIndex = 126
         Me.lbl税率3_2_売価.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -113,7 +113,7 @@ Partial Public Class frmMT1210
         Me.lbl税分類名称3_2_売価.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl税分類名称3_2_売価.Location = New System.Drawing.Point(158, 320)
         Me.lbl税分類名称3_2_売価.Name = "lbl税分類名称3_2_売価"
-        Me.lbl税分類名称3_2_売価.Size = New System.Drawing.Size(C_税率売単価3, 22)
+        Me.lbl税分類名称3_2_売価.Size = New System.Drawing.Size(112, 22)
         Me.lbl税分類名称3_2_売価.TabIndex = 125
         '
         'lbl税率3_1_売価
@@ -122,8 +122,8 @@ Partial Public Class frmMT1210
         Me.lbl税率3_1_売価.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl税率3_1_売価.Location = New System.Drawing.Point(270, 300)
         Me.lbl税率3_1_売価.Name = "lbl税率3_1_売価"
-        Me.lbl税率3_1_売価.Size = New System.Drawing.Size(C_適正在庫, 22)
-        Me.lbl税率3_1_売価.TabIndex = C_付与ポイント
+        Me.lbl税率3_1_売価.Size = New System.Drawing.Size(59, 22)
+        Me.lbl税率3_1_売価.TabIndex = 124
         Me.lbl税率3_1_売価.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'lbl税分類名称3_1_売価
@@ -132,8 +132,8 @@ Partial Public Class frmMT1210
         Me.lbl税分類名称3_1_売価.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl税分類名称3_1_売価.Location = New System.Drawing.Point(158, 300)
         Me.lbl税分類名称3_1_売価.Name = "lbl税分類名称3_1_売価"
-        Me.lbl税分類名称3_1_売価.Size = New System.Drawing.Size(C_税率売単価3, 22)
-        Me.lbl税分類名称3_1_売価.TabIndex = C_締切日
+        Me.lbl税分類名称3_1_売価.Size = New System.Drawing.Size(112, 22)
+        Me.lbl税分類名称3_1_売価.TabIndex = 123
         '
         'txt税分類3_1_原価
         '
@@ -141,30 +141,30 @@ Partial Public Class frmMT1210
         Me.txt税分類3_1_原価.Location = New System.Drawing.Point(540, 300)
         Me.txt税分類3_1_原価.Name = "txt税分類3_1_原価"
         Me.txt税分類3_1_原価.ReadOnly = True
-        Me.txt税分類3_1_原価.Size = New System.Drawing.Size(C_部門名その他, 22)
-        Me.txt税分類3_1_原価.TabIndex = C_発売日
+        Me.txt税分類3_1_原価.Size = New System.Drawing.Size(68, 22)
+        Me.txt税分類3_1_原価.TabIndex = 122
         Me.txt税分類3_1_原価.TabStop = False
         Me.txt税分類3_1_原価.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'txt税分類3_2_売価
         '
         Me.txt税分類3_2_売価.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.txt税分類3_2_売価.Location = New System.Drawing.Point(C_品番区分2, 320)
+        Me.txt税分類3_2_売価.Location = New System.Drawing.Point(90, 320)
         Me.txt税分類3_2_売価.Name = "txt税分類3_2_売価"
         Me.txt税分類3_2_売価.ReadOnly = True
-        Me.txt税分類3_2_売価.Size = New System.Drawing.Size(C_部門名その他, 22)
-        Me.txt税分類3_2_売価.TabIndex = C_メモ3
+        Me.txt税分類3_2_売価.Size = New System.Drawing.Size(68, 22)
+        Me.txt税分類3_2_売価.TabIndex = 120
         Me.txt税分類3_2_売価.TabStop = False
         Me.txt税分類3_2_売価.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'txt税分類3_1_売価
         '
         Me.txt税分類3_1_売価.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.txt税分類3_1_売価.Location = New System.Drawing.Point(C_品番区分2, 300)
+        Me.txt税分類3_1_売価.Location = New System.Drawing.Point(90, 300)
         Me.txt税分類3_1_売価.Name = "txt税分類3_1_売価"
         Me.txt税分類3_1_売価.ReadOnly = True
-        Me.txt税分類3_1_売価.Size = New System.Drawing.Size(C_部門名その他, 22)
-        Me.txt税分類3_1_売価.TabIndex = C_画像ファイル名
+        Me.txt税分類3_1_売価.Size = New System.Drawing.Size(68, 22)
+        Me.txt税分類3_1_売価.TabIndex = 121
         Me.txt税分類3_1_売価.TabStop = False
         Me.txt税分類3_1_売価.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -174,8 +174,8 @@ Partial Public Class frmMT1210
         Me.lbl税率2_1_原価.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl税率2_1_原価.Location = New System.Drawing.Point(720, 145)
         Me.lbl税率2_1_原価.Name = "lbl税率2_1_原価"
-        Me.lbl税率2_1_原価.Size = New System.Drawing.Size(C_適正在庫, 22)
-        Me.lbl税率2_1_原価.TabIndex = C_メモ2
+        Me.lbl税率2_1_原価.Size = New System.Drawing.Size(59, 22)
+        Me.lbl税率2_1_原価.TabIndex = 119
         Me.lbl税率2_1_原価.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'lbl税分類名称2_1_原価
@@ -184,8 +184,8 @@ Partial Public Class frmMT1210
         Me.lbl税分類名称2_1_原価.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl税分類名称2_1_原価.Location = New System.Drawing.Point(608, 145)
         Me.lbl税分類名称2_1_原価.Name = "lbl税分類名称2_1_原価"
-        Me.lbl税分類名称2_1_原価.Size = New System.Drawing.Size(C_税率売単価3, 22)
-        Me.lbl税分類名称2_1_原価.TabIndex = C_メモ
+        Me.lbl税分類名称2_1_原価.Size = New System.Drawing.Size(112, 22)
+        Me.lbl税分類名称2_1_原価.TabIndex = 118
         '
         'lbl税率2_2_売価
         '
@@ -193,8 +193,8 @@ Partial Public Class frmMT1210
         Me.lbl税率2_2_売価.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl税率2_2_売価.Location = New System.Drawing.Point(270, 165)
         Me.lbl税率2_2_売価.Name = "lbl税率2_2_売価"
-        Me.lbl税率2_2_売価.Size = New System.Drawing.Size(C_適正在庫, 22)
-        Me.lbl税率2_2_売価.TabIndex = C_最大発注
+        Me.lbl税率2_2_売価.Size = New System.Drawing.Size(59, 22)
+        Me.lbl税率2_2_売価.TabIndex = 117
         Me.lbl税率2_2_売価.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'lbl税分類名称2_2_売価
@@ -203,8 +203,8 @@ Partial Public Class frmMT1210
         Me.lbl税分類名称2_2_売価.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl税分類名称2_2_売価.Location = New System.Drawing.Point(158, 165)
         Me.lbl税分類名称2_2_売価.Name = "lbl税分類名称2_2_売価"
-        Me.lbl税分類名称2_2_売価.Size = New System.Drawing.Size(C_税率売単価3, 22)
-        Me.lbl税分類名称2_2_売価.TabIndex = C_最小発注
+        Me.lbl税分類名称2_2_売価.Size = New System.Drawing.Size(112, 22)
+        Me.lbl税分類名称2_2_売価.TabIndex = 116
         '
         'lbl税率2_1_売価
         '
@@ -212,8 +212,8 @@ Partial Public Class frmMT1210
         Me.lbl税率2_1_売価.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl税率2_1_売価.Location = New System.Drawing.Point(270, 145)
         Me.lbl税率2_1_売価.Name = "lbl税率2_1_売価"
-        Me.lbl税率2_1_売価.Size = New System.Drawing.Size(C_適正在庫, 22)
-        Me.lbl税率2_1_売価.TabIndex = C_税率原単価3
+        Me.lbl税率2_1_売価.Size = New System.Drawing.Size(59, 22)
+        Me.lbl税率2_1_売価.TabIndex = 115
         Me.lbl税率2_1_売価.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'lbl税分類名称2_1_売価
@@ -222,8 +222,8 @@ Partial Public Class frmMT1210
         Me.lbl税分類名称2_1_売価.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl税分類名称2_1_売価.Location = New System.Drawing.Point(158, 145)
         Me.lbl税分類名称2_1_売価.Name = "lbl税分類名称2_1_売価"
-        Me.lbl税分類名称2_1_売価.Size = New System.Drawing.Size(C_税率売単価3, 22)
-        Me.lbl税分類名称2_1_売価.TabIndex = C_税分類名称原単価3
+        Me.lbl税分類名称2_1_売価.Size = New System.Drawing.Size(112, 22)
+        Me.lbl税分類名称2_1_売価.TabIndex = 114
         '
         'txt税分類2_1_原価
         '
@@ -231,30 +231,30 @@ Partial Public Class frmMT1210
         Me.txt税分類2_1_原価.Location = New System.Drawing.Point(540, 145)
         Me.txt税分類2_1_原価.Name = "txt税分類2_1_原価"
         Me.txt税分類2_1_原価.ReadOnly = True
-        Me.txt税分類2_1_原価.Size = New System.Drawing.Size(C_部門名その他, 22)
-        Me.txt税分類2_1_原価.TabIndex = C_税分類コード原単価3
+        Me.txt税分類2_1_原価.Size = New System.Drawing.Size(68, 22)
+        Me.txt税分類2_1_原価.TabIndex = 113
         Me.txt税分類2_1_原価.TabStop = False
         Me.txt税分類2_1_原価.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'txt税分類2_2_売価
         '
         Me.txt税分類2_2_売価.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.txt税分類2_2_売価.Location = New System.Drawing.Point(C_品番区分2, 165)
+        Me.txt税分類2_2_売価.Location = New System.Drawing.Point(90, 165)
         Me.txt税分類2_2_売価.Name = "txt税分類2_2_売価"
         Me.txt税分類2_2_売価.ReadOnly = True
-        Me.txt税分類2_2_売価.Size = New System.Drawing.Size(C_部門名その他, 22)
-        Me.txt税分類2_2_売価.TabIndex = C_税分類名称売単価3
+        Me.txt税分類2_2_売価.Size = New System.Drawing.Size(68, 22)
+        Me.txt税分類2_2_売価.TabIndex = 111
         Me.txt税分類2_2_売価.TabStop = False
         Me.txt税分類2_2_売価.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'txt税分類2_1_売価
         '
         Me.txt税分類2_1_売価.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.txt税分類2_1_売価.Location = New System.Drawing.Point(C_品番区分2, 145)
+        Me.txt税分類2_1_売価.Location = New System.Drawing.Point(90, 145)
         Me.txt税分類2_1_売価.Name = "txt税分類2_1_売価"
         Me.txt税分類2_1_売価.ReadOnly = True
-        Me.txt税分類2_1_売価.Size = New System.Drawing.Size(C_部門名その他, 22)
-        Me.txt税分類2_1_売価.TabIndex = C_税率売単価3
+        Me.txt税分類2_1_売価.Size = New System.Drawing.Size(68, 22)
+        Me.txt税分類2_1_売価.TabIndex = 112
         Me.txt税分類2_1_売価.TabStop = False
         Me.txt税分類2_1_売価.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -265,8 +265,8 @@ Partial Public Class frmMT1210
         Me.lbl税抜原単価3.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl税抜原単価3.Location = New System.Drawing.Point(865, 249)
         Me.lbl税抜原単価3.Name = "lbl税抜原単価3"
-        Me.lbl税抜原単価3.Size = New System.Drawing.Size(C_品番区分1, 50)
-        Me.lbl税抜原単価3.TabIndex = C_プレス検品金額
+        Me.lbl税抜原単価3.Size = New System.Drawing.Size(89, 50)
+        Me.lbl税抜原単価3.TabIndex = 76
         Me.lbl税抜原単価3.Text = "  原単価　（税抜）"
         Me.lbl税抜原単価3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -277,8 +277,8 @@ Partial Public Class frmMT1210
         Me.lbl税抜売単価3.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl税抜売単価3.Location = New System.Drawing.Point(415, 249)
         Me.lbl税抜売単価3.Name = "lbl税抜売単価3"
-        Me.lbl税抜売単価3.Size = New System.Drawing.Size(C_品番区分1, 50)
-        Me.lbl税抜売単価3.TabIndex = C_原価
+        Me.lbl税抜売単価3.Size = New System.Drawing.Size(89, 50)
+        Me.lbl税抜売単価3.TabIndex = 75
         Me.lbl税抜売単価3.Text = "  売単価　（税抜）"
         Me.lbl税抜売単価3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -289,8 +289,8 @@ Partial Public Class frmMT1210
         Me.lbl税込原単価3.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl税込原単価3.Location = New System.Drawing.Point(779, 249)
         Me.lbl税込原単価3.Name = "lbl税込原単価3"
-        Me.lbl税込原単価3.Size = New System.Drawing.Size(C_品番区分1, 50)
-        Me.lbl税込原単価3.TabIndex = C_値引対象2
+        Me.lbl税込原単価3.Size = New System.Drawing.Size(89, 50)
+        Me.lbl税込原単価3.TabIndex = 78
         Me.lbl税込原単価3.Text = "  原単価　（税込）"
         Me.lbl税込原単価3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -301,8 +301,8 @@ Partial Public Class frmMT1210
         Me.lbl税込売単価3.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl税込売単価3.Location = New System.Drawing.Point(328, 249)
         Me.lbl税込売単価3.Name = "lbl税込売単価3"
-        Me.lbl税込売単価3.Size = New System.Drawing.Size(C_品番区分1, 50)
-        Me.lbl税込売単価3.TabIndex = C_値引対象1
+        Me.lbl税込売単価3.Size = New System.Drawing.Size(89, 50)
+        Me.lbl税込売単価3.TabIndex = 77
         Me.lbl税込売単価3.Text = "  売単価　（税込）"
         Me.lbl税込売単価3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -313,8 +313,8 @@ Partial Public Class frmMT1210
         Me.lbl税率3_原価.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl税率3_原価.Location = New System.Drawing.Point(720, 249)
         Me.lbl税率3_原価.Name = "lbl税率3_原価"
-        Me.lbl税率3_原価.Size = New System.Drawing.Size(C_適正在庫, 50)
-        Me.lbl税率3_原価.TabIndex = C_季節番号
+        Me.lbl税率3_原価.Size = New System.Drawing.Size(59, 50)
+        Me.lbl税率3_原価.TabIndex = 74
         Me.lbl税率3_原価.Text = "税率"
         Me.lbl税率3_原価.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -325,8 +325,8 @@ Partial Public Class frmMT1210
         Me.lbl税率3_売価.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl税率3_売価.Location = New System.Drawing.Point(270, 249)
         Me.lbl税率3_売価.Name = "lbl税率3_売価"
-        Me.lbl税率3_売価.Size = New System.Drawing.Size(C_適正在庫, 50)
-        Me.lbl税率3_売価.TabIndex = C_サイズ番号
+        Me.lbl税率3_売価.Size = New System.Drawing.Size(59, 50)
+        Me.lbl税率3_売価.TabIndex = 73
         Me.lbl税率3_売価.Text = "税率"
         Me.lbl税率3_売価.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -337,8 +337,8 @@ Partial Public Class frmMT1210
         Me.lbl税分類名称3_原価.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl税分類名称3_原価.Location = New System.Drawing.Point(608, 249)
         Me.lbl税分類名称3_原価.Name = "lbl税分類名称3_原価"
-        Me.lbl税分類名称3_原価.Size = New System.Drawing.Size(C_税率売単価3, 50)
-        Me.lbl税分類名称3_原価.TabIndex = C_カラー
+        Me.lbl税分類名称3_原価.Size = New System.Drawing.Size(112, 50)
+        Me.lbl税分類名称3_原価.TabIndex = 70
         Me.lbl税分類名称3_原価.Text = "税分類名称"
         Me.lbl税分類名称3_原価.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -349,8 +349,8 @@ Partial Public Class frmMT1210
         Me.lbl税分類名称3_売価.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl税分類名称3_売価.Location = New System.Drawing.Point(158, 249)
         Me.lbl税分類名称3_売価.Name = "lbl税分類名称3_売価"
-        Me.lbl税分類名称3_売価.Size = New System.Drawing.Size(C_税率売単価3, 50)
-        Me.lbl税分類名称3_売価.TabIndex = C_品番
+        Me.lbl税分類名称3_売価.Size = New System.Drawing.Size(112, 50)
+        Me.lbl税分類名称3_売価.TabIndex = 69
         Me.lbl税分類名称3_売価.Text = "税分類名称"
         Me.lbl税分類名称3_売価.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -361,8 +361,8 @@ Partial Public Class frmMT1210
         Me.lbl税分類3_原価.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl税分類3_原価.Location = New System.Drawing.Point(540, 249)
         Me.lbl税分類3_原価.Name = "lbl税分類3_原価"
-        Me.lbl税分類3_原価.Size = New System.Drawing.Size(C_部門名その他, 50)
-        Me.lbl税分類3_原価.TabIndex = C_カラー番号
+        Me.lbl税分類3_原価.Size = New System.Drawing.Size(68, 50)
+        Me.lbl税分類3_原価.TabIndex = 72
         Me.lbl税分類3_原価.Text = "  税分類     コ ード "
         Me.lbl税分類3_原価.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -371,10 +371,10 @@ Partial Public Class frmMT1210
         Me.lbl税分類3_売価.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.lbl税分類3_売価.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl税分類3_売価.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl税分類3_売価.Location = New System.Drawing.Point(C_品番区分2, 249)
+        Me.lbl税分類3_売価.Location = New System.Drawing.Point(90, 249)
         Me.lbl税分類3_売価.Name = "lbl税分類3_売価"
-        Me.lbl税分類3_売価.Size = New System.Drawing.Size(C_部門名その他, 50)
-        Me.lbl税分類3_売価.TabIndex = C_サイズ
+        Me.lbl税分類3_売価.Size = New System.Drawing.Size(68, 50)
+        Me.lbl税分類3_売価.TabIndex = 71
         Me.lbl税分類3_売価.Text = "  税分類     コ ード "
         Me.lbl税分類3_売価.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -385,8 +385,8 @@ Partial Public Class frmMT1210
         Me.lbl仕入単品CD3.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl仕入単品CD3.Location = New System.Drawing.Point(328, 200)
         Me.lbl仕入単品CD3.Name = "lbl仕入単品CD3"
-        Me.lbl仕入単品CD3.Size = New System.Drawing.Size(C_最小発注, 22)
-        Me.lbl仕入単品CD3.TabIndex = C_部門名その他
+        Me.lbl仕入単品CD3.Size = New System.Drawing.Size(116, 22)
+        Me.lbl仕入単品CD3.TabIndex = 68
         Me.lbl仕入単品CD3.Text = "仕入単品ｺｰﾄﾞ"
         Me.lbl仕入単品CD3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -398,7 +398,7 @@ Partial Public Class frmMT1210
         Me.lbl仕入先名3.Location = New System.Drawing.Point(146, 200)
         Me.lbl仕入先名3.Name = "lbl仕入先名3"
         Me.lbl仕入先名3.Size = New System.Drawing.Size(221, 22)
-        Me.lbl仕入先名3.TabIndex = C_商品名その他
+        Me.lbl仕入先名3.TabIndex = 67
         Me.lbl仕入先名3.Text = "仕入先名称"
         Me.lbl仕入先名3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -407,10 +407,10 @@ Partial Public Class frmMT1210
         Me.lbl仕入先3.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.lbl仕入先3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl仕入先3.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl仕入先3.Location = New System.Drawing.Point(C_仕入単品CD2, 200)
+        Me.lbl仕入先3.Location = New System.Drawing.Point(42, 200)
         Me.lbl仕入先3.Name = "lbl仕入先3"
-        Me.lbl仕入先3.Size = New System.Drawing.Size(C_税分類名称原単価1, 22)
-        Me.lbl仕入先3.TabIndex = C_売価計
+        Me.lbl仕入先3.Size = New System.Drawing.Size(102, 22)
+        Me.lbl仕入先3.TabIndex = 66
         Me.lbl仕入先3.Text = "仕入先3*"
         Me.lbl仕入先3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -419,10 +419,10 @@ Partial Public Class frmMT1210
         Me.lbl税抜原単価2.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.lbl税抜原単価2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl税抜原単価2.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl税抜原単価2.Location = New System.Drawing.Point(865, C_緊急登録)
+        Me.lbl税抜原単価2.Location = New System.Drawing.Point(865, 94)
         Me.lbl税抜原単価2.Name = "lbl税抜原単価2"
-        Me.lbl税抜原単価2.Size = New System.Drawing.Size(C_品番区分1, 50)
-        Me.lbl税抜原単価2.TabIndex = C_原価計
+        Me.lbl税抜原単価2.Size = New System.Drawing.Size(89, 50)
+        Me.lbl税抜原単価2.TabIndex = 65
         Me.lbl税抜原単価2.Text = "  原単価　（税抜）"
         Me.lbl税抜原単価2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -431,10 +431,10 @@ Partial Public Class frmMT1210
         Me.lbl税抜売単価2.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.lbl税抜売単価2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl税抜売単価2.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl税抜売単価2.Location = New System.Drawing.Point(415, C_緊急登録)
+        Me.lbl税抜売単価2.Location = New System.Drawing.Point(415, 94)
         Me.lbl税抜売単価2.Name = "lbl税抜売単価2"
-        Me.lbl税抜売単価2.Size = New System.Drawing.Size(C_品番区分1, 50)
-        Me.lbl税抜売単価2.TabIndex = C_原価計
+        Me.lbl税抜売単価2.Size = New System.Drawing.Size(89, 50)
+        Me.lbl税抜売単価2.TabIndex = 65
         Me.lbl税抜売単価2.Text = "  売単価　（税抜）"
         Me.lbl税抜売単価2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -443,10 +443,10 @@ Partial Public Class frmMT1210
         Me.lbl税込原単価2.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.lbl税込原単価2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl税込原単価2.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl税込原単価2.Location = New System.Drawing.Point(779, C_緊急登録)
+        Me.lbl税込原単価2.Location = New System.Drawing.Point(779, 94)
         Me.lbl税込原単価2.Name = "lbl税込原単価2"
-        Me.lbl税込原単価2.Size = New System.Drawing.Size(C_品番区分1, 50)
-        Me.lbl税込原単価2.TabIndex = C_原価計
+        Me.lbl税込原単価2.Size = New System.Drawing.Size(89, 50)
+        Me.lbl税込原単価2.TabIndex = 65
         Me.lbl税込原単価2.Text = "  原単価　（税込）"
         Me.lbl税込原単価2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -455,10 +455,10 @@ Partial Public Class frmMT1210
         Me.lbl税込売単価2.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.lbl税込売単価2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl税込売単価2.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl税込売単価2.Location = New System.Drawing.Point(328, C_緊急登録)
+        Me.lbl税込売単価2.Location = New System.Drawing.Point(328, 94)
         Me.lbl税込売単価2.Name = "lbl税込売単価2"
-        Me.lbl税込売単価2.Size = New System.Drawing.Size(C_品番区分1, 50)
-        Me.lbl税込売単価2.TabIndex = C_原価計
+        Me.lbl税込売単価2.Size = New System.Drawing.Size(89, 50)
+        Me.lbl税込売単価2.TabIndex = 65
         Me.lbl税込売単価2.Text = "  売単価　（税込）"
         Me.lbl税込売単価2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -467,10 +467,10 @@ Partial Public Class frmMT1210
         Me.lbl税率2_原価.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.lbl税率2_原価.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl税率2_原価.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl税率2_原価.Location = New System.Drawing.Point(720, C_緊急登録)
+        Me.lbl税率2_原価.Location = New System.Drawing.Point(720, 94)
         Me.lbl税率2_原価.Name = "lbl税率2_原価"
-        Me.lbl税率2_原価.Size = New System.Drawing.Size(C_適正在庫, 50)
-        Me.lbl税率2_原価.TabIndex = C_数量計
+        Me.lbl税率2_原価.Size = New System.Drawing.Size(59, 50)
+        Me.lbl税率2_原価.TabIndex = 64
         Me.lbl税率2_原価.Text = "税率"
         Me.lbl税率2_原価.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -479,10 +479,10 @@ Partial Public Class frmMT1210
         Me.lbl税率2_売価.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.lbl税率2_売価.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl税率2_売価.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl税率2_売価.Location = New System.Drawing.Point(270, C_緊急登録)
+        Me.lbl税率2_売価.Location = New System.Drawing.Point(270, 94)
         Me.lbl税率2_売価.Name = "lbl税率2_売価"
-        Me.lbl税率2_売価.Size = New System.Drawing.Size(C_適正在庫, 50)
-        Me.lbl税率2_売価.TabIndex = C_数量計
+        Me.lbl税率2_売価.Size = New System.Drawing.Size(59, 50)
+        Me.lbl税率2_売価.TabIndex = 64
         Me.lbl税率2_売価.Text = "税率"
         Me.lbl税率2_売価.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -491,10 +491,10 @@ Partial Public Class frmMT1210
         Me.lbl仕入単品CD2.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.lbl仕入単品CD2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl仕入単品CD2.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl仕入単品CD2.Location = New System.Drawing.Point(328, C_税込原単価2)
+        Me.lbl仕入単品CD2.Location = New System.Drawing.Point(328, 45)
         Me.lbl仕入単品CD2.Name = "lbl仕入単品CD2"
-        Me.lbl仕入単品CD2.Size = New System.Drawing.Size(C_最小発注, 22)
-        Me.lbl仕入単品CD2.TabIndex = C_部門名セット物
+        Me.lbl仕入単品CD2.Size = New System.Drawing.Size(116, 22)
+        Me.lbl仕入単品CD2.TabIndex = 63
         Me.lbl仕入単品CD2.Text = "仕入単品ｺｰﾄﾞ"
         Me.lbl仕入単品CD2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -503,10 +503,10 @@ Partial Public Class frmMT1210
         Me.lbl仕入先名2.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.lbl仕入先名2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl仕入先名2.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl仕入先名2.Location = New System.Drawing.Point(146, C_税込原単価2)
+        Me.lbl仕入先名2.Location = New System.Drawing.Point(146, 45)
         Me.lbl仕入先名2.Name = "lbl仕入先名2"
         Me.lbl仕入先名2.Size = New System.Drawing.Size(221, 22)
-        Me.lbl仕入先名2.TabIndex = C_商品名セット物
+        Me.lbl仕入先名2.TabIndex = 62
         Me.lbl仕入先名2.Text = "仕入先名称"
         Me.lbl仕入先名2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -515,10 +515,10 @@ Partial Public Class frmMT1210
         Me.lbl税分類名称2_原価.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.lbl税分類名称2_原価.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl税分類名称2_原価.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl税分類名称2_原価.Location = New System.Drawing.Point(608, C_緊急登録)
+        Me.lbl税分類名称2_原価.Location = New System.Drawing.Point(608, 94)
         Me.lbl税分類名称2_原価.Name = "lbl税分類名称2_原価"
-        Me.lbl税分類名称2_原価.Size = New System.Drawing.Size(C_税率売単価3, 50)
-        Me.lbl税分類名称2_原価.TabIndex = C_前回発注日
+        Me.lbl税分類名称2_原価.Size = New System.Drawing.Size(112, 50)
+        Me.lbl税分類名称2_原価.TabIndex = 61
         Me.lbl税分類名称2_原価.Text = "税分類名称"
         Me.lbl税分類名称2_原価.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -527,10 +527,10 @@ Partial Public Class frmMT1210
         Me.lbl税分類名称2_売価.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.lbl税分類名称2_売価.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl税分類名称2_売価.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl税分類名称2_売価.Location = New System.Drawing.Point(158, C_緊急登録)
+        Me.lbl税分類名称2_売価.Location = New System.Drawing.Point(158, 94)
         Me.lbl税分類名称2_売価.Name = "lbl税分類名称2_売価"
-        Me.lbl税分類名称2_売価.Size = New System.Drawing.Size(C_税率売単価3, 50)
-        Me.lbl税分類名称2_売価.TabIndex = C_前回発注日
+        Me.lbl税分類名称2_売価.Size = New System.Drawing.Size(112, 50)
+        Me.lbl税分類名称2_売価.TabIndex = 61
         Me.lbl税分類名称2_売価.Text = "税分類名称"
         Me.lbl税分類名称2_売価.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -539,10 +539,10 @@ Partial Public Class frmMT1210
         Me.lbl税分類2_原価.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.lbl税分類2_原価.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl税分類2_原価.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl税分類2_原価.Location = New System.Drawing.Point(540, C_緊急登録)
+        Me.lbl税分類2_原価.Location = New System.Drawing.Point(540, 94)
         Me.lbl税分類2_原価.Name = "lbl税分類2_原価"
-        Me.lbl税分類2_原価.Size = New System.Drawing.Size(C_部門名その他, 50)
-        Me.lbl税分類2_原価.TabIndex = C_前回発注日
+        Me.lbl税分類2_原価.Size = New System.Drawing.Size(68, 50)
+        Me.lbl税分類2_原価.TabIndex = 61
         Me.lbl税分類2_原価.Text = "  税分類     コ ード "
         Me.lbl税分類2_原価.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -551,10 +551,10 @@ Partial Public Class frmMT1210
         Me.lbl税分類2_売価.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.lbl税分類2_売価.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl税分類2_売価.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl税分類2_売価.Location = New System.Drawing.Point(C_品番区分2, C_緊急登録)
+        Me.lbl税分類2_売価.Location = New System.Drawing.Point(90, 94)
         Me.lbl税分類2_売価.Name = "lbl税分類2_売価"
-        Me.lbl税分類2_売価.Size = New System.Drawing.Size(C_部門名その他, 50)
-        Me.lbl税分類2_売価.TabIndex = C_前回発注日
+        Me.lbl税分類2_売価.Size = New System.Drawing.Size(68, 50)
+        Me.lbl税分類2_売価.TabIndex = 61
         Me.lbl税分類2_売価.Text = "  税分類     コ ード "
         Me.lbl税分類2_売価.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -563,10 +563,10 @@ Partial Public Class frmMT1210
         Me.lbl仕入先2.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.lbl仕入先2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl仕入先2.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl仕入先2.Location = New System.Drawing.Point(C_仕入単品CD2, C_税込原単価2)
+        Me.lbl仕入先2.Location = New System.Drawing.Point(42, 45)
         Me.lbl仕入先2.Name = "lbl仕入先2"
-        Me.lbl仕入先2.Size = New System.Drawing.Size(C_税分類名称原単価1, 22)
-        Me.lbl仕入先2.TabIndex = C_前回発注日
+        Me.lbl仕入先2.Size = New System.Drawing.Size(102, 22)
+        Me.lbl仕入先2.TabIndex = 61
         Me.lbl仕入先2.Text = "仕入先2*"
         Me.lbl仕入先2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -594,8 +594,8 @@ Partial Public Class frmMT1210
         Me.txt税抜原単価3.NnsOnlyChar = ""
         Me.txt税抜原単価3.NnsSelAll = True
         Me.txt税抜原単価3.Nnsﾏｲﾅｽ = False
-        Me.txt税抜原単価3.Size = New System.Drawing.Size(C_顧客販売単価1, 22)
-        Me.txt税抜原単価3.TabIndex = C_発注停止日
+        Me.txt税抜原単価3.Size = New System.Drawing.Size(86, 22)
+        Me.txt税抜原単価3.TabIndex = 60
         Me.txt税抜原単価3.Tag = "51"
         Me.txt税抜原単価3.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -623,8 +623,8 @@ Partial Public Class frmMT1210
         Me.txt税抜原単価2.NnsOnlyChar = ""
         Me.txt税抜原単価2.NnsSelAll = True
         Me.txt税抜原単価2.Nnsﾏｲﾅｽ = False
-        Me.txt税抜原単価2.Size = New System.Drawing.Size(C_顧客販売単価1, 22)
-        Me.txt税抜原単価2.TabIndex = C_税抜原単価3
+        Me.txt税抜原単価2.Size = New System.Drawing.Size(86, 22)
+        Me.txt税抜原単価2.TabIndex = 53
         Me.txt税抜原単価2.Tag = "44"
         Me.txt税抜原単価2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -652,8 +652,8 @@ Partial Public Class frmMT1210
         Me.txt税込原単価3.NnsOnlyChar = ""
         Me.txt税込原単価3.NnsSelAll = True
         Me.txt税込原単価3.Nnsﾏｲﾅｽ = False
-        Me.txt税込原単価3.Size = New System.Drawing.Size(C_顧客販売単価1, 22)
-        Me.txt税込原単価3.TabIndex = C_適正在庫
+        Me.txt税込原単価3.Size = New System.Drawing.Size(86, 22)
+        Me.txt税込原単価3.TabIndex = 59
         Me.txt税込原単価3.Tag = "50"
         Me.txt税込原単価3.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -681,8 +681,8 @@ Partial Public Class frmMT1210
         Me.txt税込原単価2.NnsOnlyChar = ""
         Me.txt税込原単価2.NnsSelAll = True
         Me.txt税込原単価2.Nnsﾏｲﾅｽ = False
-        Me.txt税込原単価2.Size = New System.Drawing.Size(C_顧客販売単価1, 22)
-        Me.txt税込原単価2.TabIndex = C_税込原単価3
+        Me.txt税込原単価2.Size = New System.Drawing.Size(86, 22)
+        Me.txt税込原単価2.TabIndex = 52
         Me.txt税込原単価2.Tag = "43"
         Me.txt税込原単価2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -710,8 +710,8 @@ Partial Public Class frmMT1210
         Me.txt税抜売単価3.NnsOnlyChar = ""
         Me.txt税抜売単価3.NnsSelAll = True
         Me.txt税抜売単価3.Nnsﾏｲﾅｽ = False
-        Me.txt税抜売単価3.Size = New System.Drawing.Size(C_顧客販売単価1, 22)
-        Me.txt税抜売単価3.TabIndex = C_発注単位数
+        Me.txt税抜売単価3.Size = New System.Drawing.Size(86, 22)
+        Me.txt税抜売単価3.TabIndex = 58
         Me.txt税抜売単価3.Tag = "49"
         Me.txt税抜売単価3.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -739,8 +739,8 @@ Partial Public Class frmMT1210
         Me.txt税抜売単価2.NnsOnlyChar = ""
         Me.txt税抜売単価2.NnsSelAll = True
         Me.txt税抜売単価2.Nnsﾏｲﾅｽ = False
-        Me.txt税抜売単価2.Size = New System.Drawing.Size(C_顧客販売単価1, 22)
-        Me.txt税抜売単価2.TabIndex = C_税抜売単価3
+        Me.txt税抜売単価2.Size = New System.Drawing.Size(86, 22)
+        Me.txt税抜売単価2.TabIndex = 51
         Me.txt税抜売単価2.Tag = "42"
         Me.txt税抜売単価2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -768,8 +768,8 @@ Partial Public Class frmMT1210
         Me.txt税込売単価3.NnsOnlyChar = ""
         Me.txt税込売単価3.NnsSelAll = True
         Me.txt税込売単価3.Nnsﾏｲﾅｽ = False
-        Me.txt税込売単価3.Size = New System.Drawing.Size(C_顧客販売単価1, 22)
-        Me.txt税込売単価3.TabIndex = C_発注点
+        Me.txt税込売単価3.Size = New System.Drawing.Size(86, 22)
+        Me.txt税込売単価3.TabIndex = 57
         Me.txt税込売単価3.Tag = "48"
         Me.txt税込売単価3.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '

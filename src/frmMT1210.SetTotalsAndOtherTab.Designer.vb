@@ -14,10 +14,10 @@ Partial Class frmMT1210
         Me.lbl原価差.Enabled = False
         Me.lbl原価差.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl原価差.ForeColor = System.Drawing.Color.Red
-        Me.lbl原価差.Location = New System.Drawing.Point(608, C_税込売単価1)
+        Me.lbl原価差.Location = New System.Drawing.Point(608, 32)
         Me.lbl原価差.Name = "lbl原価差"
         Me.lbl原価差.Size = New System.Drawing.Size(138, 20)
-        Me.lbl原価差.TabIndex = C_企画コード1
+        Me.lbl原価差.TabIndex = 80
         Me.lbl原価差.Text = "12345"
         Me.lbl原価差.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -25,10 +25,10 @@ Partial Class frmMT1210
         '
         Me.Label2.BackColor = System.Drawing.Color.Transparent
         Me.Label2.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Label2.Location = New System.Drawing.Point(512, C_税込特売価)
+        Me.Label2.Location = New System.Drawing.Point(512, 36)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(C_緊急登録, 16)
-        Me.Label2.TabIndex = C_値引対象1
+        Me.Label2.Size = New System.Drawing.Size(94, 16)
+        Me.Label2.TabIndex = 77
         Me.Label2.Text = "セット差:"
         Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -38,8 +38,8 @@ Partial Class frmMT1210
         Me.Label1.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label1.Location = New System.Drawing.Point(384, 8)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(C_発売日, 22)
-        Me.Label1.TabIndex = C_カラー番号
+        Me.Label1.Size = New System.Drawing.Size(122, 22)
+        Me.Label1.TabIndex = 72
         Me.Label1.Text = "合計:"
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -113,10 +113,10 @@ Partial Class frmMT1210
         '
         Me.lbl売価計.BackColor = System.Drawing.Color.Transparent
         Me.lbl売価計.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl売価計.Location = New System.Drawing.Point(212, C_税込売単価1)
+        Me.lbl売価計.Location = New System.Drawing.Point(212, 32)
         Me.lbl売価計.Name = "lbl売価計"
         Me.lbl売価計.Size = New System.Drawing.Size(152, 22)
-        Me.lbl売価計.TabIndex = C_サイズ
+        Me.lbl売価計.TabIndex = 71
         Me.lbl売価計.Text = "売価計:"
         Me.lbl売価計.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -127,7 +127,7 @@ Partial Class frmMT1210
         Me.lbl原価計.Location = New System.Drawing.Point(156, 10)
         Me.lbl原価計.Name = "lbl原価計"
         Me.lbl原価計.Size = New System.Drawing.Size(152, 22)
-        Me.lbl原価計.TabIndex = C_カラー
+        Me.lbl原価計.TabIndex = 70
         Me.lbl原価計.Text = "原価計:"
         Me.lbl原価計.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -135,10 +135,10 @@ Partial Class frmMT1210
         '
         Me.lbl数量計.BackColor = System.Drawing.Color.Transparent
         Me.lbl数量計.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl数量計.Location = New System.Drawing.Point(C_発注停止日, 9)
+        Me.lbl数量計.Location = New System.Drawing.Point(60, 9)
         Me.lbl数量計.Name = "lbl数量計"
         Me.lbl数量計.Size = New System.Drawing.Size(152, 22)
-        Me.lbl数量計.TabIndex = C_品番
+        Me.lbl数量計.TabIndex = 69
         Me.lbl数量計.Text = "数量計:"
         Me.lbl数量計.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -168,7 +168,7 @@ Partial Class frmMT1210
         Me.txt数量計.NnsSelAll = True
         Me.txt数量計.Nnsﾏｲﾅｽ = False
         Me.txt数量計.ReadOnly = True
-        Me.txt数量計.Size = New System.Drawing.Size(C_税率売単価1, 22)
+        Me.txt数量計.Size = New System.Drawing.Size(100, 22)
         Me.txt数量計.TabIndex = 0
         Me.txt数量計.TabStop = False
         Me.txt数量計.Tag = "0"
@@ -260,7 +260,7 @@ Partial Class frmMT1210
         Me.tabその他.Controls.Add(Me.lbl部門名その他)
         Me.tabその他.Controls.Add(Me.lbl商品名その他)
         Me.tabその他.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.tabその他.Location = New System.Drawing.Point(4, C_単位)
+        Me.tabその他.Location = New System.Drawing.Point(4, 26)
         Me.tabその他.Name = "tabその他"
         Me.tabその他.Padding = New System.Windows.Forms.Padding(3)
         Me.tabその他.Size = New System.Drawing.Size(1012, 412)
@@ -325,7 +325,7 @@ Partial Class frmMT1210
         Me.txt季節番号.NnsOnlyChar = ""
         Me.txt季節番号.NnsSelAll = True
         Me.txt季節番号.Nnsﾏｲﾅｽ = False
-        Me.txt季節番号.Size = New System.Drawing.Size(C_税抜売単価2, 22)
+        Me.txt季節番号.Size = New System.Drawing.Size(44, 22)
         Me.txt季節番号.TabIndex = 158
         Me.txt季節番号.Tag = "2"
         Me.txt季節番号.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -354,7 +354,7 @@ Partial Class frmMT1210
         Me.txtサイズ番号.NnsOnlyChar = ""
         Me.txtサイズ番号.NnsSelAll = True
         Me.txtサイズ番号.Nnsﾏｲﾅｽ = False
-        Me.txtサイズ番号.Size = New System.Drawing.Size(C_税抜売単価2, 22)
+        Me.txtサイズ番号.Size = New System.Drawing.Size(44, 22)
         Me.txtサイズ番号.TabIndex = 157
         Me.txtサイズ番号.Tag = "2"
         Me.txtサイズ番号.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -383,7 +383,7 @@ Partial Class frmMT1210
         Me.txtカラー番号.NnsOnlyChar = ""
         Me.txtカラー番号.NnsSelAll = True
         Me.txtカラー番号.Nnsﾏｲﾅｽ = False
-        Me.txtカラー番号.Size = New System.Drawing.Size(C_税抜売単価2, 22)
+        Me.txtカラー番号.Size = New System.Drawing.Size(44, 22)
         Me.txtカラー番号.TabIndex = 156
         Me.txtカラー番号.Tag = "2"
         Me.txtカラー番号.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -430,7 +430,7 @@ Partial Class frmMT1210
         Me.txtサイズ.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtサイズ.HideSelection = False
         Me.txtサイズ.ImeMode = System.Windows.Forms.ImeMode.Hiragana
-        Me.txtサイズ.Location = New System.Drawing.Point(795, C_税率売単価1)
+        Me.txtサイズ.Location = New System.Drawing.Point(795, 100)
         Me.txtサイズ.MaxLength = 10
         Me.txtサイズ.Name = "txtサイズ"
         Me.txtサイズ.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NONE
@@ -448,7 +448,7 @@ Partial Class frmMT1210
         Me.txtサイズ.NnsOnlyChar = ""
         Me.txtサイズ.NnsSelAll = True
         Me.txtサイズ.Nnsﾏｲﾅｽ = False
-        Me.txtサイズ.Size = New System.Drawing.Size(C_顧客販売単価2, 22)
+        Me.txtサイズ.Size = New System.Drawing.Size(87, 22)
         Me.txtサイズ.TabIndex = 152
         Me.txtサイズ.Tag = "69"
         '
@@ -458,7 +458,7 @@ Partial Class frmMT1210
         Me.txtカラー.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtカラー.HideSelection = False
         Me.txtカラー.ImeMode = System.Windows.Forms.ImeMode.Hiragana
-        Me.txtカラー.Location = New System.Drawing.Point(795, C_サイズ)
+        Me.txtカラー.Location = New System.Drawing.Point(795, 71)
         Me.txtカラー.MaxLength = 10
         Me.txtカラー.Name = "txtカラー"
         Me.txtカラー.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NONE
@@ -476,7 +476,7 @@ Partial Class frmMT1210
         Me.txtカラー.NnsOnlyChar = ""
         Me.txtカラー.NnsSelAll = True
         Me.txtカラー.Nnsﾏｲﾅｽ = False
-        Me.txtカラー.Size = New System.Drawing.Size(C_顧客販売単価2, 22)
+        Me.txtカラー.Size = New System.Drawing.Size(87, 22)
         Me.txtカラー.TabIndex = 151
         Me.txtカラー.Tag = "68"
         '
@@ -486,8 +486,8 @@ Partial Class frmMT1210
         Me.txt品番.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt品番.HideSelection = False
         Me.txt品番.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt品番.Location = New System.Drawing.Point(795, C_税込特原価)
-        Me.txt品番.MaxLength = C_移動平均原価
+        Me.txt品番.Location = New System.Drawing.Point(795, 38)
+        Me.txt品番.MaxLength = 15
         Me.txt品番.Name = "txt品番"
         Me.txt品番.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NONE
         Me.txt品番.NnsDecimal = 0
@@ -495,7 +495,7 @@ Partial Class frmMT1210
         Me.txt品番.NnsErrValue = False
         Me.txt品番.NnsExitCheck = True
         Me.txt品番.NnsFormat = ""
-        Me.txt品番.NnsMaxByte = C_移動平均原価
+        Me.txt品番.NnsMaxByte = 15
         Me.txt品番.NnsMaxValue = New Decimal(New Integer() {276447231, 23283, 0, 0})
         Me.txt品番.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt品番.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.NONE
@@ -513,7 +513,7 @@ Partial Class frmMT1210
         Me.lblサイズ.BackColor = System.Drawing.Color.Transparent
         Me.lblサイズ.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblサイズ.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lblサイズ.Location = New System.Drawing.Point(690, C_税分類コード原単価1)
+        Me.lblサイズ.Location = New System.Drawing.Point(690, 101)
         Me.lblサイズ.Name = "lblサイズ"
         Me.lblサイズ.Size = New System.Drawing.Size(170, 22)
         Me.lblサイズ.TabIndex = 147
@@ -525,7 +525,7 @@ Partial Class frmMT1210
         Me.lblカラー.BackColor = System.Drawing.Color.Transparent
         Me.lblカラー.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblカラー.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lblカラー.Location = New System.Drawing.Point(690, C_カラー)
+        Me.lblカラー.Location = New System.Drawing.Point(690, 70)
         Me.lblカラー.Name = "lblカラー"
         Me.lblカラー.Size = New System.Drawing.Size(150, 22)
         Me.lblカラー.TabIndex = 148
@@ -537,7 +537,7 @@ Partial Class frmMT1210
         Me.lbl品番.BackColor = System.Drawing.Color.Transparent
         Me.lbl品番.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl品番.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl品番.Location = New System.Drawing.Point(690, C_税抜特原価)
+        Me.lbl品番.Location = New System.Drawing.Point(690, 39)
         Me.lbl品番.Name = "lbl品番"
         Me.lbl品番.Size = New System.Drawing.Size(150, 22)
         Me.lbl品番.TabIndex = 149
@@ -568,8 +568,8 @@ Partial Class frmMT1210
         Me.txt付与ポイント.NnsOnlyChar = ""
         Me.txt付与ポイント.NnsSelAll = True
         Me.txt付与ポイント.Nnsﾏｲﾅｽ = False
-        Me.txt付与ポイント.Size = New System.Drawing.Size(C_税込原単価1, 22)
-        Me.txt付与ポイント.TabIndex = C_メモ3
+        Me.txt付与ポイント.Size = New System.Drawing.Size(34, 22)
+        Me.txt付与ポイント.TabIndex = 120
         Me.txt付与ポイント.Tag = "73"
         Me.txt付与ポイント.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.txt付与ポイント.Visible = False
@@ -594,7 +594,7 @@ Partial Class frmMT1210
         Me.lbl企画コード名6.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl企画コード名6.Location = New System.Drawing.Point(537, 362)
         Me.lbl企画コード名6.Name = "lbl企画コード名6"
-        Me.lbl企画コード名6.Size = New System.Drawing.Size(C_メモ3, 22)
+        Me.lbl企画コード名6.Size = New System.Drawing.Size(120, 22)
         Me.lbl企画コード名6.TabIndex = 134
         Me.lbl企画コード名6.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lbl企画コード名6.Visible = False
@@ -606,7 +606,7 @@ Partial Class frmMT1210
         Me.lbl企画コード名5.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl企画コード名5.Location = New System.Drawing.Point(537, 335)
         Me.lbl企画コード名5.Name = "lbl企画コード名5"
-        Me.lbl企画コード名5.Size = New System.Drawing.Size(C_メモ3, 22)
+        Me.lbl企画コード名5.Size = New System.Drawing.Size(120, 22)
         Me.lbl企画コード名5.TabIndex = 133
         Me.lbl企画コード名5.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lbl企画コード名5.Visible = False
@@ -618,7 +618,7 @@ Partial Class frmMT1210
         Me.lbl企画コード名4.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl企画コード名4.Location = New System.Drawing.Point(537, 313)
         Me.lbl企画コード名4.Name = "lbl企画コード名4"
-        Me.lbl企画コード名4.Size = New System.Drawing.Size(C_メモ3, 22)
+        Me.lbl企画コード名4.Size = New System.Drawing.Size(120, 22)
         Me.lbl企画コード名4.TabIndex = 132
         Me.lbl企画コード名4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lbl企画コード名4.Visible = False
@@ -630,7 +630,7 @@ Partial Class frmMT1210
         Me.lbl企画コード名3.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl企画コード名3.Location = New System.Drawing.Point(537, 289)
         Me.lbl企画コード名3.Name = "lbl企画コード名3"
-        Me.lbl企画コード名3.Size = New System.Drawing.Size(C_メモ3, 22)
+        Me.lbl企画コード名3.Size = New System.Drawing.Size(120, 22)
         Me.lbl企画コード名3.TabIndex = 131
         Me.lbl企画コード名3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lbl企画コード名3.Visible = False
@@ -642,7 +642,7 @@ Partial Class frmMT1210
         Me.lbl企画コード名2.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl企画コード名2.Location = New System.Drawing.Point(537, 260)
         Me.lbl企画コード名2.Name = "lbl企画コード名2"
-        Me.lbl企画コード名2.Size = New System.Drawing.Size(C_メモ3, 22)
+        Me.lbl企画コード名2.Size = New System.Drawing.Size(120, 22)
         Me.lbl企画コード名2.TabIndex = 130
         Me.lbl企画コード名2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lbl企画コード名2.Visible = False
@@ -654,7 +654,7 @@ Partial Class frmMT1210
         Me.lbl企画コード名1.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl企画コード名1.Location = New System.Drawing.Point(535, 238)
         Me.lbl企画コード名1.Name = "lbl企画コード名1"
-        Me.lbl企画コード名1.Size = New System.Drawing.Size(C_メモ3, 22)
+        Me.lbl企画コード名1.Size = New System.Drawing.Size(120, 22)
         Me.lbl企画コード名1.TabIndex = 129
         Me.lbl企画コード名1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lbl企画コード名1.Visible = False
@@ -666,8 +666,8 @@ Partial Class frmMT1210
         Me.lbl単位名.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl単位名.Location = New System.Drawing.Point(142, 301)
         Me.lbl単位名.Name = "lbl単位名"
-        Me.lbl単位名.Size = New System.Drawing.Size(C_最大発注, 22)
-        Me.lbl単位名.TabIndex = C_最大発注
+        Me.lbl単位名.Size = New System.Drawing.Size(117, 22)
+        Me.lbl単位名.TabIndex = 117
         Me.lbl単位名.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'lbl酒級名
@@ -677,7 +677,7 @@ Partial Class frmMT1210
         Me.lbl酒級名.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl酒級名.Location = New System.Drawing.Point(142, 193)
         Me.lbl酒級名.Name = "lbl酒級名"
-        Me.lbl酒級名.Size = New System.Drawing.Size(C_最大発注, 22)
+        Me.lbl酒級名.Size = New System.Drawing.Size(117, 22)
         Me.lbl酒級名.TabIndex = 128
         Me.lbl酒級名.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
@@ -687,7 +687,7 @@ Partial Class frmMT1210
         Me.txt単位.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt単位.HideSelection = False
         Me.txt単位.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt単位.Location = New System.Drawing.Point(C_最小発注, 302)
+        Me.txt単位.Location = New System.Drawing.Point(116, 302)
         Me.txt単位.MaxLength = 2
         Me.txt単位.Name = "txt単位"
         Me.txt単位.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NONE
@@ -697,7 +697,7 @@ Partial Class frmMT1210
         Me.txt単位.NnsExitCheck = True
         Me.txt単位.NnsFormat = ""
         Me.txt単位.NnsMaxByte = 2
-        Me.txt単位.NnsMaxValue = New Decimal(New Integer() {C_税分類名称売単価1, 0, 0, 0})
+        Me.txt単位.NnsMaxValue = New Decimal(New Integer() {99, 0, 0, 0})
         Me.txt単位.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt単位.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.NNS
         Me.txt単位.NnsMsg = "入力は 0-99 です。"
@@ -716,7 +716,7 @@ Partial Class frmMT1210
         Me.txt入り数.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt入り数.HideSelection = False
         Me.txt入り数.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt入り数.Location = New System.Drawing.Point(C_最小発注, 274)
+        Me.txt入り数.Location = New System.Drawing.Point(116, 274)
         Me.txt入り数.MaxLength = 14
         Me.txt入り数.Name = "txt入り数"
         Me.txt入り数.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NONE
@@ -734,7 +734,7 @@ Partial Class frmMT1210
         Me.txt入り数.NnsOnlyChar = ""
         Me.txt入り数.NnsSelAll = True
         Me.txt入り数.Nnsﾏｲﾅｽ = False
-        Me.txt入り数.Size = New System.Drawing.Size(C_税率原単価1, 22)
+        Me.txt入り数.Size = New System.Drawing.Size(103, 22)
         Me.txt入り数.TabIndex = 125
         Me.txt入り数.Tag = "24"
         Me.txt入り数.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -745,7 +745,7 @@ Partial Class frmMT1210
         Me.txt容量.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt容量.HideSelection = False
         Me.txt容量.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt容量.Location = New System.Drawing.Point(C_税分類名称原単価3, 246)
+        Me.txt容量.Location = New System.Drawing.Point(114, 246)
         Me.txt容量.MaxLength = 8
         Me.txt容量.Name = "txt容量"
         Me.txt容量.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NONE
@@ -763,8 +763,8 @@ Partial Class frmMT1210
         Me.txt容量.NnsOnlyChar = ""
         Me.txt容量.NnsSelAll = True
         Me.txt容量.Nnsﾏｲﾅｽ = False
-        Me.txt容量.Size = New System.Drawing.Size(C_ポイント倍数, 22)
-        Me.txt容量.TabIndex = C_付与ポイント
+        Me.txt容量.Size = New System.Drawing.Size(79, 22)
+        Me.txt容量.TabIndex = 124
         Me.txt容量.Tag = "23"
         Me.txt容量.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -774,7 +774,7 @@ Partial Class frmMT1210
         Me.txt度数.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt度数.HideSelection = False
         Me.txt度数.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt度数.Location = New System.Drawing.Point(C_税分類コード売単価3, 218)
+        Me.txt度数.Location = New System.Drawing.Point(110, 218)
         Me.txt度数.MaxLength = 5
         Me.txt度数.Name = "txt度数"
         Me.txt度数.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NONE

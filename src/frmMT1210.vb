@@ -8,8 +8,8 @@ Partial Public Class frmMT1210
         '
         'txt税抜売単価1
         '
-        txt税抜売単価1.Size = New System.Drawing.Size(C_顧客販売単価1, 22)
-        txt税抜売単価1.TabIndex = C_単位
+        txt税抜売単価1.Size = New System.Drawing.Size(86, 22)
+        txt税抜売単価1.TabIndex = 26
         txt税抜売単価1.Tag = "31"
         txt税抜売単価1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -19,7 +19,7 @@ Partial Public Class frmMT1210
         Me.txt税込売単価1.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt税込売単価1.HideSelection = False
         Me.txt税込売単価1.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt税込売単価1.Location = New System.Drawing.Point(329, C_税分類名称売単価2)
+        Me.txt税込売単価1.Location = New System.Drawing.Point(329, 105)
         Me.txt税込売単価1.MaxLength = 16
         Me.txt税込売単価1.Name = "txt税込売単価1"
         Me.txt税込売単価1.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.数字
@@ -37,8 +37,8 @@ Partial Public Class frmMT1210
         Me.txt税込売単価1.NnsOnlyChar = ""
         Me.txt税込売単価1.NnsSelAll = True
         Me.txt税込売単価1.Nnsﾏｲﾅｽ = False
-        Me.txt税込売単価1.Size = New System.Drawing.Size(C_顧客販売単価1, 22)
-        Me.txt税込売単価1.TabIndex = C_入り数
+        Me.txt税込売単価1.Size = New System.Drawing.Size(86, 22)
+        Me.txt税込売単価1.TabIndex = 25
         Me.txt税込売単価1.Tag = "30"
         Me.txt税込売単価1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -48,7 +48,7 @@ Partial Public Class frmMT1210
         Me.txt仕入単品CD1.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt仕入単品CD1.HideSelection = False
         Me.txt仕入単品CD1.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt仕入単品CD1.Location = New System.Drawing.Point(367, C_入り数)
+        Me.txt仕入単品CD1.Location = New System.Drawing.Point(367, 25)
         Me.txt仕入単品CD1.MaxLength = 14
         Me.txt仕入単品CD1.Name = "txt仕入単品CD1"
         Me.txt仕入単品CD1.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.数字
@@ -66,8 +66,8 @@ Partial Public Class frmMT1210
         Me.txt仕入単品CD1.NnsOnlyChar = ""
         Me.txt仕入単品CD1.NnsSelAll = True
         Me.txt仕入単品CD1.Nnsﾏｲﾅｽ = False
-        Me.txt仕入単品CD1.Size = New System.Drawing.Size(C_最小発注, 22)
-        Me.txt仕入単品CD1.TabIndex = C_容量
+        Me.txt仕入単品CD1.Size = New System.Drawing.Size(116, 22)
+        Me.txt仕入単品CD1.TabIndex = 24
         Me.txt仕入単品CD1.Tag = "29"
         Me.txt仕入単品CD1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -77,8 +77,8 @@ Partial Public Class frmMT1210
         Me.txt仕入先名1.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt仕入先名1.HideSelection = False
         Me.txt仕入先名1.ImeMode = System.Windows.Forms.ImeMode.Hiragana
-        Me.txt仕入先名1.Location = New System.Drawing.Point(146, C_入り数)
-        Me.txt仕入先名1.MaxLength = C_仕入先2
+        Me.txt仕入先名1.Location = New System.Drawing.Point(146, 25)
+        Me.txt仕入先名1.MaxLength = 40
         Me.txt仕入先名1.Name = "txt仕入先名1"
         Me.txt仕入先名1.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.数字
         Me.txt仕入先名1.NnsDecimal = 0
@@ -86,7 +86,7 @@ Partial Public Class frmMT1210
         Me.txt仕入先名1.NnsErrValue = False
         Me.txt仕入先名1.NnsExitCheck = True
         Me.txt仕入先名1.NnsFormat = ""
-        Me.txt仕入先名1.NnsMaxByte = C_仕入先2
+        Me.txt仕入先名1.NnsMaxByte = 40
         Me.txt仕入先名1.NnsMaxValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt仕入先名1.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt仕入先名1.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.制限無し
@@ -106,7 +106,7 @@ Partial Public Class frmMT1210
         Me.txt仕入先1.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt仕入先1.HideSelection = False
         Me.txt仕入先1.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt仕入先1.Location = New System.Drawing.Point(C_仕入単品CD2, C_入り数)
+        Me.txt仕入先1.Location = New System.Drawing.Point(42, 25)
         Me.txt仕入先1.MaxLength = 6
         Me.txt仕入先1.Name = "txt仕入先1"
         Me.txt仕入先1.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.数字
@@ -124,7 +124,7 @@ Partial Public Class frmMT1210
         Me.txt仕入先1.NnsOnlyChar = ""
         Me.txt仕入先1.NnsSelAll = True
         Me.txt仕入先1.Nnsﾏｲﾅｽ = False
-        Me.txt仕入先1.Size = New System.Drawing.Size(C_税分類名称原単価1, 22)
+        Me.txt仕入先1.Size = New System.Drawing.Size(102, 22)
         Me.txt仕入先1.TabIndex = 22
         Me.txt仕入先1.Tag = "27"
         Me.txt仕入先1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -153,8 +153,8 @@ Partial Public Class frmMT1210
         Me.txt税抜売単価1_2.NnsOnlyChar = ""
         Me.txt税抜売単価1_2.NnsSelAll = True
         Me.txt税抜売単価1_2.Nnsﾏｲﾅｽ = False
-        Me.txt税抜売単価1_2.Size = New System.Drawing.Size(C_顧客販売単価1, 22)
-        Me.txt税抜売単価1_2.TabIndex = C_税率売単価3
+        Me.txt税抜売単価1_2.Size = New System.Drawing.Size(86, 22)
+        Me.txt税抜売単価1_2.TabIndex = 112
         Me.txt税抜売単価1_2.Tag = "31"
         Me.txt税抜売単価1_2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -183,7 +183,7 @@ Partial Public Class frmMT1210
         Me.txt税抜特原価.NnsSelAll = True
         Me.txt税抜特原価.Nnsﾏｲﾅｽ = False
         Me.txt税抜特原価.Size = New System.Drawing.Size(126, 22)
-        Me.txt税抜特原価.TabIndex = C_税込売単価1
+        Me.txt税抜特原価.TabIndex = 32
         Me.txt税抜特原価.Tag = "37"
         Me.txt税抜特原価.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.txt税抜特原価.Visible = False
@@ -212,8 +212,8 @@ Partial Public Class frmMT1210
         Me.txt税込売単価1_2.NnsOnlyChar = ""
         Me.txt税込売単価1_2.NnsSelAll = True
         Me.txt税込売単価1_2.Nnsﾏｲﾅｽ = False
-        Me.txt税込売単価1_2.Size = New System.Drawing.Size(C_顧客販売単価1, 22)
-        Me.txt税込売単価1_2.TabIndex = C_税分類名称売単価3
+        Me.txt税込売単価1_2.Size = New System.Drawing.Size(86, 22)
+        Me.txt税込売単価1_2.TabIndex = 111
         Me.txt税込売単価1_2.Tag = "30"
         Me.txt税込売単価1_2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -223,7 +223,7 @@ Partial Public Class frmMT1210
         Me.txt税込原単価1.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt税込原単価1.HideSelection = False
         Me.txt税込原単価1.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt税込原単価1.Location = New System.Drawing.Point(779, C_税分類名称売単価2)
+        Me.txt税込原単価1.Location = New System.Drawing.Point(779, 105)
         Me.txt税込原単価1.MaxLength = 16
         Me.txt税込原単価1.Name = "txt税込原単価1"
         Me.txt税込原単価1.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.数字
@@ -241,8 +241,8 @@ Partial Public Class frmMT1210
         Me.txt税込原単価1.NnsOnlyChar = ""
         Me.txt税込原単価1.NnsSelAll = True
         Me.txt税込原単価1.Nnsﾏｲﾅｽ = False
-        Me.txt税込原単価1.Size = New System.Drawing.Size(C_顧客販売単価1, 22)
-        Me.txt税込原単価1.TabIndex = C_担当者
+        Me.txt税込原単価1.Size = New System.Drawing.Size(86, 22)
+        Me.txt税込原単価1.TabIndex = 27
         Me.txt税込原単価1.Tag = "32"
         Me.txt税込原単価1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -252,8 +252,8 @@ Partial Public Class frmMT1210
         Me.lbl税率1_2_売価.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl税率1_2_売価.Location = New System.Drawing.Point(270, 127)
         Me.lbl税率1_2_売価.Name = "lbl税率1_2_売価"
-        Me.lbl税率1_2_売価.Size = New System.Drawing.Size(C_適正在庫, 22)
-        Me.lbl税率1_2_売価.TabIndex = C_税分類名称原単価2
+        Me.lbl税率1_2_売価.Size = New System.Drawing.Size(59, 22)
+        Me.lbl税率1_2_売価.TabIndex = 108
         Me.lbl税率1_2_売価.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'lbl税分類名称1_2_売価
@@ -262,28 +262,28 @@ Partial Public Class frmMT1210
         Me.lbl税分類名称1_2_売価.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl税分類名称1_2_売価.Location = New System.Drawing.Point(158, 127)
         Me.lbl税分類名称1_2_売価.Name = "lbl税分類名称1_2_売価"
-        Me.lbl税分類名称1_2_売価.Size = New System.Drawing.Size(C_税率売単価3, 22)
-        Me.lbl税分類名称1_2_売価.TabIndex = C_税分類コード原単価2
+        Me.lbl税分類名称1_2_売価.Size = New System.Drawing.Size(112, 22)
+        Me.lbl税分類名称1_2_売価.TabIndex = 107
         Me.lbl税分類名称1_2_売価.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'lbl税率1_1_原価
         '
         Me.lbl税率1_1_原価.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.lbl税率1_1_原価.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl税率1_1_原価.Location = New System.Drawing.Point(720, C_税分類名称売単価2)
+        Me.lbl税率1_1_原価.Location = New System.Drawing.Point(720, 105)
         Me.lbl税率1_1_原価.Name = "lbl税率1_1_原価"
-        Me.lbl税率1_1_原価.Size = New System.Drawing.Size(C_適正在庫, 22)
-        Me.lbl税率1_1_原価.TabIndex = C_税分類コード売単価3
+        Me.lbl税率1_1_原価.Size = New System.Drawing.Size(59, 22)
+        Me.lbl税率1_1_原価.TabIndex = 110
         Me.lbl税率1_1_原価.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'txt税分類1_2_売価
         '
         Me.txt税分類1_2_売価.AcceptsReturn = True
         Me.txt税分類1_2_売価.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.txt税分類1_2_売価.Location = New System.Drawing.Point(C_品番区分2, 127)
+        Me.txt税分類1_2_売価.Location = New System.Drawing.Point(90, 127)
         Me.txt税分類1_2_売価.Name = "txt税分類1_2_売価"
-        Me.txt税分類1_2_売価.Size = New System.Drawing.Size(C_部門名その他, 22)
-        Me.txt税分類1_2_売価.TabIndex = C_税分類名称売単価2
+        Me.txt税分類1_2_売価.Size = New System.Drawing.Size(68, 22)
+        Me.txt税分類1_2_売価.TabIndex = 105
         Me.txt税分類1_2_売価.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'txt税抜原単価1
@@ -292,7 +292,7 @@ Partial Public Class frmMT1210
         Me.txt税抜原単価1.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt税抜原単価1.HideSelection = False
         Me.txt税抜原単価1.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt税抜原単価1.Location = New System.Drawing.Point(865, C_税分類名称売単価2)
+        Me.txt税抜原単価1.Location = New System.Drawing.Point(865, 105)
         Me.txt税抜原単価1.MaxLength = 16
         Me.txt税抜原単価1.Name = "txt税抜原単価1"
         Me.txt税抜原単価1.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.数字
@@ -310,8 +310,8 @@ Partial Public Class frmMT1210
         Me.txt税抜原単価1.NnsOnlyChar = ""
         Me.txt税抜原単価1.NnsSelAll = True
         Me.txt税抜原単価1.Nnsﾏｲﾅｽ = False
-        Me.txt税抜原単価1.Size = New System.Drawing.Size(C_顧客販売単価1, 22)
-        Me.txt税抜原単価1.TabIndex = C_レポート
+        Me.txt税抜原単価1.Size = New System.Drawing.Size(86, 22)
+        Me.txt税抜原単価1.TabIndex = 28
         Me.txt税抜原単価1.Tag = "33"
         Me.txt税抜原単価1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -319,10 +319,10 @@ Partial Public Class frmMT1210
         '
         Me.lbl税分類名称1_1_原価.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.lbl税分類名称1_1_原価.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl税分類名称1_1_原価.Location = New System.Drawing.Point(608, C_税分類名称売単価2)
+        Me.lbl税分類名称1_1_原価.Location = New System.Drawing.Point(608, 105)
         Me.lbl税分類名称1_1_原価.Name = "lbl税分類名称1_1_原価"
-        Me.lbl税分類名称1_1_原価.Size = New System.Drawing.Size(C_税率売単価3, 22)
-        Me.lbl税分類名称1_1_原価.TabIndex = C_税率原単価2
+        Me.lbl税分類名称1_1_原価.Size = New System.Drawing.Size(112, 22)
+        Me.lbl税分類名称1_1_原価.TabIndex = 109
         Me.lbl税分類名称1_1_原価.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'txt税込特原価
@@ -350,7 +350,7 @@ Partial Public Class frmMT1210
         Me.txt税込特原価.NnsSelAll = True
         Me.txt税込特原価.Nnsﾏｲﾅｽ = False
         Me.txt税込特原価.Size = New System.Drawing.Size(126, 22)
-        Me.txt税込特原価.TabIndex = C_仕入単品CD1
+        Me.txt税込特原価.TabIndex = 31
         Me.txt税込特原価.Tag = "36"
         Me.txt税込特原価.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.txt税込特原価.Visible = False
@@ -360,10 +360,10 @@ Partial Public Class frmMT1210
         Me.lbl税込原単価.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.lbl税込原単価.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl税込原単価.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl税込原単価.Location = New System.Drawing.Point(779, C_商品名発注)
+        Me.lbl税込原単価.Location = New System.Drawing.Point(779, 54)
         Me.lbl税込原単価.Name = "lbl税込原単価"
-        Me.lbl税込原単価.Size = New System.Drawing.Size(C_顧客販売単価1, 50)
-        Me.lbl税込原単価.TabIndex = C_在庫数
+        Me.lbl税込原単価.Size = New System.Drawing.Size(86, 50)
+        Me.lbl税込原単価.TabIndex = 95
         Me.lbl税込原単価.Text = "  原単価　（税込）"
         Me.lbl税込原単価.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -372,10 +372,10 @@ Partial Public Class frmMT1210
         Me.lbl税抜原単価.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.lbl税抜原単価.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl税抜原単価.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl税抜原単価.Location = New System.Drawing.Point(865, C_商品名発注)
+        Me.lbl税抜原単価.Location = New System.Drawing.Point(865, 54)
         Me.lbl税抜原単価.Name = "lbl税抜原単価"
-        Me.lbl税抜原単価.Size = New System.Drawing.Size(C_顧客販売単価1, 50)
-        Me.lbl税抜原単価.TabIndex = C_免税区分
+        Me.lbl税抜原単価.Size = New System.Drawing.Size(86, 50)
+        Me.lbl税抜原単価.TabIndex = 97
         Me.lbl税抜原単価.Text = "  原単価　（税抜）"
         Me.lbl税抜原単価.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -384,10 +384,10 @@ Partial Public Class frmMT1210
         Me.lbl税分類名称1_原価.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.lbl税分類名称1_原価.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl税分類名称1_原価.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl税分類名称1_原価.Location = New System.Drawing.Point(608, C_商品名発注)
+        Me.lbl税分類名称1_原価.Location = New System.Drawing.Point(608, 54)
         Me.lbl税分類名称1_原価.Name = "lbl税分類名称1_原価"
-        Me.lbl税分類名称1_原価.Size = New System.Drawing.Size(C_税率売単価3, 50)
-        Me.lbl税分類名称1_原価.TabIndex = C_税分類名称原単価1
+        Me.lbl税分類名称1_原価.Size = New System.Drawing.Size(112, 50)
+        Me.lbl税分類名称1_原価.TabIndex = 102
         Me.lbl税分類名称1_原価.Text = "税分類名称"
         Me.lbl税分類名称1_原価.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -396,10 +396,10 @@ Partial Public Class frmMT1210
         Me.lbl税率1_原価.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.lbl税率1_原価.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl税率1_原価.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl税率1_原価.Location = New System.Drawing.Point(720, C_商品名発注)
+        Me.lbl税率1_原価.Location = New System.Drawing.Point(720, 54)
         Me.lbl税率1_原価.Name = "lbl税率1_原価"
-        Me.lbl税率1_原価.Size = New System.Drawing.Size(C_適正在庫, 50)
-        Me.lbl税率1_原価.TabIndex = C_税分類コード売単価2
+        Me.lbl税率1_原価.Size = New System.Drawing.Size(59, 50)
+        Me.lbl税率1_原価.TabIndex = 104
         Me.lbl税率1_原価.Text = "税率"
         Me.lbl税率1_原価.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -410,7 +410,7 @@ Partial Public Class frmMT1210
         Me.lbl仕入単品CD.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl仕入単品CD.Location = New System.Drawing.Point(367, 5)
         Me.lbl仕入単品CD.Name = "lbl仕入単品CD"
-        Me.lbl仕入単品CD.Size = New System.Drawing.Size(C_最小発注, 22)
+        Me.lbl仕入単品CD.Size = New System.Drawing.Size(116, 22)
         Me.lbl仕入単品CD.TabIndex = 22
         Me.lbl仕入単品CD.Text = "仕入単品ｺｰﾄﾞ"
         Me.lbl仕入単品CD.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -420,9 +420,9 @@ Partial Public Class frmMT1210
         Me.lbl仕入先.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.lbl仕入先.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl仕入先.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl仕入先.Location = New System.Drawing.Point(C_仕入単品CD2, 5)
+        Me.lbl仕入先.Location = New System.Drawing.Point(42, 5)
         Me.lbl仕入先.Name = "lbl仕入先"
-        Me.lbl仕入先.Size = New System.Drawing.Size(C_税分類名称原単価1, 22)
+        Me.lbl仕入先.Size = New System.Drawing.Size(102, 22)
         Me.lbl仕入先.TabIndex = 20
         Me.lbl仕入先.Text = "仕入先*"
         Me.lbl仕入先.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -447,7 +447,7 @@ Partial Public Class frmMT1210
         Me.lbl免税区分名.Location = New System.Drawing.Point(613, 178)
         Me.lbl免税区分名.Name = "lbl免税区分名"
         Me.lbl免税区分名.Size = New System.Drawing.Size(125, 22)
-        Me.lbl免税区分名.TabIndex = C_緊急登録
+        Me.lbl免税区分名.TabIndex = 94
         Me.lbl免税区分名.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'txt免税区分
@@ -474,8 +474,8 @@ Partial Public Class frmMT1210
         Me.txt免税区分.NnsOnlyChar = ""
         Me.txt免税区分.NnsSelAll = True
         Me.txt免税区分.Nnsﾏｲﾅｽ = False
-        Me.txt免税区分.Size = New System.Drawing.Size(C_税抜売単価2, 22)
-        Me.txt免税区分.TabIndex = C_最初仕入
+        Me.txt免税区分.Size = New System.Drawing.Size(44, 22)
+        Me.txt免税区分.TabIndex = 92
         Me.txt免税区分.Tag = "21"
         Me.txt免税区分.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -486,8 +486,8 @@ Partial Public Class frmMT1210
         Me.lbl免税区分.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl免税区分.Location = New System.Drawing.Point(482, 179)
         Me.lbl免税区分.Name = "lbl免税区分"
-        Me.lbl免税区分.Size = New System.Drawing.Size(C_税率売単価1, 22)
-        Me.lbl免税区分.TabIndex = C_最終仕入
+        Me.lbl免税区分.Size = New System.Drawing.Size(100, 22)
+        Me.lbl免税区分.TabIndex = 93
         Me.lbl免税区分.Text = "免税区分:"
         Me.lbl免税区分.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -498,7 +498,7 @@ Partial Public Class frmMT1210
         Me.txtメーカー名.HideSelection = False
         Me.txtメーカー名.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.txtメーカー名.Location = New System.Drawing.Point(252, 172)
-        Me.txtメーカー名.MaxLength = C_仕入先名1
+        Me.txtメーカー名.MaxLength = 30
         Me.txtメーカー名.Name = "txtメーカー名"
         Me.txtメーカー名.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.数字
         Me.txtメーカー名.NnsDecimal = 0
@@ -506,7 +506,7 @@ Partial Public Class frmMT1210
         Me.txtメーカー名.NnsErrValue = False
         Me.txtメーカー名.NnsExitCheck = True
         Me.txtメーカー名.NnsFormat = ""
-        Me.txtメーカー名.NnsMaxByte = C_仕入先名1
+        Me.txtメーカー名.NnsMaxByte = 30
         Me.txtメーカー名.NnsMaxValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txtメーカー名.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txtメーカー名.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.制限無し
@@ -527,7 +527,7 @@ Partial Public Class frmMT1210
         Me.lbl緊急登録ｺﾒﾝﾄ.Location = New System.Drawing.Point(227, 174)
         Me.lbl緊急登録ｺﾒﾝﾄ.Name = "lbl緊急登録ｺﾒﾝﾄ"
         Me.lbl緊急登録ｺﾒﾝﾄ.Size = New System.Drawing.Size(218, 22)
-        Me.lbl緊急登録ｺﾒﾝﾄ.TabIndex = C_品番区分1
+        Me.lbl緊急登録ｺﾒﾝﾄ.TabIndex = 89
         Me.lbl緊急登録ｺﾒﾝﾄ.Text = "0=通常 1=発注 2=仕入 3=移動 4=売上"
         Me.lbl緊急登録ｺﾒﾝﾄ.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lbl緊急登録ｺﾒﾝﾄ.Visible = False
@@ -567,10 +567,10 @@ Partial Public Class frmMT1210
         Me.lbl緊急登録.BackColor = System.Drawing.Color.Transparent
         Me.lbl緊急登録.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl緊急登録.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl緊急登録.Location = New System.Drawing.Point(C_税込原単価1, 170)
+        Me.lbl緊急登録.Location = New System.Drawing.Point(34, 170)
         Me.lbl緊急登録.Name = "lbl緊急登録"
         Me.lbl緊急登録.Size = New System.Drawing.Size(130, 22)
-        Me.lbl緊急登録.TabIndex = C_品番区分2
+        Me.lbl緊急登録.TabIndex = 90
         Me.lbl緊急登録.Text = "緊急登録:"
         Me.lbl緊急登録.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.lbl緊急登録.Visible = False
@@ -598,8 +598,8 @@ Partial Public Class frmMT1210
         Me.txtOpen1.NnsOnlyChar = ""
         Me.txtOpen1.NnsSelAll = True
         Me.txtOpen1.Nnsﾏｲﾅｽ = False
-        Me.txtOpen1.Size = New System.Drawing.Size(C_最小発注, 22)
-        Me.txtOpen1.TabIndex = C_顧客販売単価3
+        Me.txtOpen1.Size = New System.Drawing.Size(116, 22)
+        Me.txtOpen1.TabIndex = 88
         Me.txtOpen1.Tag = "13"
         '
         'lblOpen1
@@ -607,10 +607,10 @@ Partial Public Class frmMT1210
         Me.lblOpen1.BackColor = System.Drawing.Color.Transparent
         Me.lblOpen1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblOpen1.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lblOpen1.Location = New System.Drawing.Point(C_仕入先2, 220)
+        Me.lblOpen1.Location = New System.Drawing.Point(40, 220)
         Me.lblOpen1.Name = "lblOpen1"
         Me.lblOpen1.Size = New System.Drawing.Size(130, 22)
-        Me.lblOpen1.TabIndex = C_顧客販売単価2
+        Me.lblOpen1.TabIndex = 87
         Me.lblOpen1.Text = "オープン:"
         Me.lblOpen1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -638,8 +638,8 @@ Partial Public Class frmMT1210
         Me.txtレポート.NnsOnlyChar = ""
         Me.txtレポート.NnsSelAll = True
         Me.txtレポート.Nnsﾏｲﾅｽ = False
-        Me.txtレポート.Size = New System.Drawing.Size(C_仕入先2, 22)
-        Me.txtレポート.TabIndex = C_顧客販売単価1
+        Me.txtレポート.Size = New System.Drawing.Size(40, 22)
+        Me.txtレポート.TabIndex = 86
         Me.txtレポート.Tag = "11"
         Me.txtレポート.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -650,7 +650,7 @@ Partial Public Class frmMT1210
         Me.txt規格.HideSelection = False
         Me.txt規格.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.txt規格.Location = New System.Drawing.Point(744, 197)
-        Me.txt規格.MaxLength = C_仕入先2
+        Me.txt規格.MaxLength = 40
         Me.txt規格.Name = "txt規格"
         Me.txt規格.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.数字
         Me.txt規格.NnsDecimal = 0
@@ -668,7 +668,7 @@ Partial Public Class frmMT1210
         Me.txt規格.NnsSelAll = True
         Me.txt規格.Nnsﾏｲﾅｽ = False
         Me.txt規格.Size = New System.Drawing.Size(260, 22)
-        Me.txt規格.TabIndex = C_企画コード5
+        Me.txt規格.TabIndex = 84
         Me.txt規格.Tag = "8"
         '
         'lbl規格
@@ -679,7 +679,7 @@ Partial Public Class frmMT1210
         Me.lbl規格.Location = New System.Drawing.Point(582, 197)
         Me.lbl規格.Name = "lbl規格"
         Me.lbl規格.Size = New System.Drawing.Size(130, 22)
-        Me.lbl規格.TabIndex = C_企画コード4
+        Me.lbl規格.TabIndex = 83
         Me.lbl規格.Text = "規格:"
         Me.lbl規格.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -690,7 +690,7 @@ Partial Public Class frmMT1210
         Me.lbl担当者名.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl担当者名.Location = New System.Drawing.Point(905, 169)
         Me.lbl担当者名.Name = "lbl担当者名"
-        Me.lbl担当者名.Size = New System.Drawing.Size(C_最大発注, 22)
+        Me.lbl担当者名.Size = New System.Drawing.Size(117, 22)
         Me.lbl担当者名.TabIndex = 0
         Me.lbl担当者名.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
@@ -718,7 +718,7 @@ Partial Public Class frmMT1210
         Me.txt担当者.NnsOnlyChar = ""
         Me.txt担当者.NnsSelAll = True
         Me.txt担当者.Nnsﾏｲﾅｽ = False
-        Me.txt担当者.Size = New System.Drawing.Size(C_税抜原単価2, 22)
+        Me.txt担当者.Size = New System.Drawing.Size(46, 22)
         Me.txt担当者.TabIndex = 16
         Me.txt担当者.Tag = "26"
         Me.txt担当者.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -731,7 +731,7 @@ Partial Public Class frmMT1210
         Me.lbl担当者.Location = New System.Drawing.Point(720, 168)
         Me.lbl担当者.Name = "lbl担当者"
         Me.lbl担当者.Size = New System.Drawing.Size(130, 22)
-        Me.lbl担当者.TabIndex = C_企画コード3
+        Me.lbl担当者.TabIndex = 82
         Me.lbl担当者.Text = "担当者:"
         Me.lbl担当者.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -742,7 +742,7 @@ Partial Public Class frmMT1210
         Me.lblセット物区分コメント.ForeColor = System.Drawing.Color.Gray
         Me.lblセット物区分コメント.Location = New System.Drawing.Point(584, 134)
         Me.lblセット物区分コメント.Name = "lblセット物区分コメント"
-        Me.lblセット物区分コメント.Size = New System.Drawing.Size(C_最大発注, 22)
+        Me.lblセット物区分コメント.Size = New System.Drawing.Size(117, 22)
         Me.lblセット物区分コメント.TabIndex = 0
         Me.lblセット物区分コメント.Text = "0-通常　1-ｾｯﾄ物"
         Me.lblセット物区分コメント.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -752,7 +752,7 @@ Partial Public Class frmMT1210
         Me.lbl委託区分コメント.BackColor = System.Drawing.Color.Transparent
         Me.lbl委託区分コメント.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl委託区分コメント.ForeColor = System.Drawing.Color.Gray
-        Me.lbl委託区分コメント.Location = New System.Drawing.Point(584, C_税率売単価1)
+        Me.lbl委託区分コメント.Location = New System.Drawing.Point(584, 100)
         Me.lbl委託区分コメント.Name = "lbl委託区分コメント"
         Me.lbl委託区分コメント.Size = New System.Drawing.Size(159, 22)
         Me.lbl委託区分コメント.TabIndex = 0
