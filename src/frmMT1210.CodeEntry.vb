@@ -145,7 +145,7 @@ Partial Public Class frmMT1210
                         .mlngInCond1_From = 0
                         .mlngInCond1_To = 99
                     Case "txt品番区分1"
-                        .mintInMasterSub = C_税分類名称売単価1
+                        .mintInMasterSub = 99
                         .mstrInCond1_Name = "品番区分１:"
                         .mlngInCond1_From = 0
                         .mlngInCond1_To = 999
@@ -163,7 +163,7 @@ Partial Public Class frmMT1210
                             .mlngInCond1_To = 9999
                         Else
                             '部門コード入力エラー
-                            Call gobjCommDB.FncGET_MSG(C_税分類名称売単価2, C_前回発注日)
+                            Call gobjCommDB.FncGET_MSG(105, 61)
                             MsgBox(gobjCommDB.mstrMsg_1 & gobjCommDB.mstrMsg_2, MsgBoxStyle.OkOnly, "エラー")
                             Exit Sub
                         End If
@@ -492,7 +492,7 @@ Partial Public Class frmMT1210
                     gobjJAN管理.mlngInJAN = lngCD
                     blnRtn = gobjJAN管理.fncＪＡＮ_Chk()
                     If blnRtn = False Then
-                        Call gobjCommDB.FncGET_MSG(C_税込原単価1, 0)
+                        Call gobjCommDB.FncGET_MSG(34, 0)
                         mblnChk_Cancel = True
                         MsgBox(gobjCommDB.mstrMsg_1, MsgBoxStyle.OkOnly, "エラー")
                         txt商品.Text = ""
@@ -549,7 +549,7 @@ Partial Public Class frmMT1210
                     gobjJAN管理.mlngInJAN = lngCD
                     blnRtn = gobjJAN管理.fncＪＡＮ_Chk()
                     If blnRtn = False Then
-                        Call gobjCommDB.FncGET_MSG(C_税込原単価1, 0)
+                        Call gobjCommDB.FncGET_MSG(34, 0)
                         mblnChk_Cancel = True
                         MsgBox(gobjCommDB.mstrMsg_1, MsgBoxStyle.OkOnly, "エラー")
                         mblnChk_Cancel = True
@@ -580,7 +580,7 @@ Partial Public Class frmMT1210
             Case 0
                 mint処理区分 = 2
             Case 1
-                Call gobjCommDB.FncGET_MSG(C_税分類コード売単価3, C_企画コード6)
+                Call gobjCommDB.FncGET_MSG(110, 85)
                 mblnChk_Cancel = True
                 MsgBox(gobjCommDB.mstrMsg_1 & Format(gobjSyohn.mudtSYOHN(0).mlngCD, " #############0 ") & gobjCommDB.mstrMsg_2, MsgBoxStyle.OkOnly, "注意")
                 txt商品.Text = Nothing  '削除

@@ -618,11 +618,11 @@ Partial Public Class frmMT1210
             txt顧客販売単価2.Text = Format(.mudtSYOHN(i1).mdecKUKIN2, "###,###,##0.00")
             txt顧客販売単価3.Text = Format(.mudtSYOHN(i1).mdecKUKIN3, "###,###,##0.00")
             txt品番区分1.Text = Format(.mudtSYOHN(i1).mintHINKUBN1, "#0")
-            ' Both item-category names are looked up under the C_税分類名称売単価1 main code.
-            lbl品番区分名1.Text = fncGetSName(C_税分類名称売単価1, .mudtSYOHN(i1).mintHINKUBN1).Trim()
+            ' Both item-category names are looked up under main code 99.
+            lbl品番区分名1.Text = fncGetSName(99, .mudtSYOHN(i1).mintHINKUBN1).Trim()
             '品区分
             txt品番区分2.Text = Format(.mudtSYOHN(i1).mintHINKUBN2, "#0")
-            lbl品番区分名２.Text = fncGetSName(C_税分類名称売単価1, .mudtSYOHN(i1).mintHINKUBN2).Trim()
+            lbl品番区分名２.Text = fncGetSName(99, .mudtSYOHN(i1).mintHINKUBN2).Trim()
             ' Both purchase dates always show 0 formatted as "0000/00/00", whatever the record
             ' holds.
             txt最初仕入.Text = Format(0, "0000/00/00")

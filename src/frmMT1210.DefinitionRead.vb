@@ -51,7 +51,7 @@ Partial Public Class frmMT1210
             textReader.Close()
             ' The message shows only if its lookup succeeds; otherwise the failure passes
             ' silently.
-            If gobjCommDB.FncGET_MSG(C_品番区分2, C_品番区分2) Then
+            If gobjCommDB.FncGET_MSG(90, 90) Then
                 MsgBox(gobjCommDB.mstrMsg_1)
             End If
             Exit Sub

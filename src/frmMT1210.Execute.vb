@@ -174,7 +174,7 @@ Partial Public Class frmMT1210
             If Val(txtセット物区分.Text) <> 0 Then
 
                 If iCount1 = 0 And iCount2 <> 0 Then
-                    gobjCommDB.FncGET_MSG(C_最終仕入, C_仕入先名3)
+                    gobjCommDB.FncGET_MSG(93, 48)
                     intReturn = MsgBox(gobjCommDB.mstrMsg_1 & ControlChars.CrLf & _
                                 "セット物区分を0" & _
                                 gobjCommDB.mstrMsg_2, MsgBoxStyle.YesNo, "確認")
@@ -185,7 +185,7 @@ Partial Public Class frmMT1210
                         Exit Function        '処理を抜けます
                     End If
                 Else
-                    gobjCommDB.FncGET_MSG(C_最終仕入, 0)
+                    gobjCommDB.FncGET_MSG(93, 0)
                     MsgBox(gobjCommDB.mstrMsg_1, MsgBoxStyle.OkOnly, "エラー")
                     Tab商品.SelectedIndex = 0
                     txtセット物区分.Focus()
@@ -516,9 +516,9 @@ Partial Public Class frmMT1210
                 ' In new mode an existing product is an error, and in change or delete mode a
                 ' missing one is. blnfncStatus was read before the transaction began.
                 If blnfncStatus = True Then
-                    Call gobjCommDB.FncGET_MSG(C_税分類コード売単価3, C_企画コード6)
+                    Call gobjCommDB.FncGET_MSG(110, 85)
                     strMsgDisp = gobjCommDB.mstrMsg_1 & Format(gobjSyohn.mudtSYOHN(0).mlngCD, "#############0") & gobjCommDB.mstrMsg_2
-                    Call gobjCommDB.FncGET_MSG(C_仕入先名2, 0)
+                    Call gobjCommDB.FncGET_MSG(41, 0)
                     MsgBox(strMsgDisp & ControlChars.CrLf & ControlChars.CrLf & gobjCommDB.mstrMsg_1, MsgBoxStyle.OkOnly, "警告")
                     fnc実行処理 = False        '追加 2004.10.27
                 Else
@@ -551,9 +551,9 @@ Partial Public Class frmMT1210
             Case 2, 3  '変更、削除
                 If blnfncStatus = False Then        '2009.10.30
 
-                    Call gobjCommDB.FncGET_MSG(C_税分類コード売単価3, C_顧客販売単価1)
+                    Call gobjCommDB.FncGET_MSG(110, 86)
                     strMsgDisp = gobjCommDB.mstrMsg_1 & Format(gobjSyohn.mudtSYOHN(0).mlngCD, "#############0") & gobjCommDB.mstrMsg_2
-                    Call gobjCommDB.FncGET_MSG(C_仕入単品CD2, 0)
+                    Call gobjCommDB.FncGET_MSG(42, 0)
                     MsgBox(strMsgDisp & ControlChars.CrLf & ControlChars.CrLf & gobjCommDB.mstrMsg_1, MsgBoxStyle.OkOnly, "警告")
                     fnc実行処理 = False
 
@@ -592,28 +592,28 @@ Partial Public Class frmMT1210
             gtrnOracle.Commit()
             Select Case mint処理区分    '1997.12.13
                 Case 1  '新規
-                    Call gobjCommDB.FncGET_MSG(C_税率原単価1, C_税分類コード売単価3)
+                    Call gobjCommDB.FncGET_MSG(103, 110)
                     CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1 & " : " & Format(gintTENPO, "###0") & gobjCommDB.mstrMsg_2 & " : " & Format(glngJAN, "#############0")
-                    Call gobjCommDB.FncGET_MSG(C_企画コード2, 0)
+                    Call gobjCommDB.FncGET_MSG(81, 0)
                     CntFP.mcntFPstrMsg = CntFP.mcntFPstrMsg & gobjCommDB.mstrMsg_1
                 Case 2  '変更
-                    Call gobjCommDB.FncGET_MSG(C_税率原単価1, C_税分類コード売単価3)
+                    Call gobjCommDB.FncGET_MSG(103, 110)
                     CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1 & " : " & Format(gintTENPO, "###0") & gobjCommDB.mstrMsg_2 & " : " & Format(glngJAN, "#############0")
-                    Call gobjCommDB.FncGET_MSG(C_企画コード3, 0)
+                    Call gobjCommDB.FncGET_MSG(82, 0)
                     CntFP.mcntFPstrMsg = CntFP.mcntFPstrMsg & gobjCommDB.mstrMsg_1
                 Case 3  '削除
-                    Call gobjCommDB.FncGET_MSG(C_税率原単価1, C_税分類コード売単価3)
+                    Call gobjCommDB.FncGET_MSG(103, 110)
                     CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1 & " : " & Format(gintTENPO, "###0") & gobjCommDB.mstrMsg_2 & " : " & Format(glngJAN, "#############0")
-                    Call gobjCommDB.FncGET_MSG(C_企画コード4, 0)
+                    Call gobjCommDB.FncGET_MSG(83, 0)
                     CntFP.mcntFPstrMsg = CntFP.mcntFPstrMsg & gobjCommDB.mstrMsg_1
             End Select
             Call SubLOG_WRITE()
             CntFP.cntsubFP_Disp(5)
         Else
             gtrnOracle.Rollback()
-            Call gobjCommDB.FncGET_MSG(C_税率原単価1, C_税分類コード売単価3)
+            Call gobjCommDB.FncGET_MSG(103, 110)
             CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1 & " : " & Format(gobjSyohn.mudtSYOHN(0).mintTENPO, "###0") & gobjCommDB.mstrMsg_2 & " : " & Format(gobjSyohn.mudtSYOHN(0).mlngCD, "#############0")
-            Call gobjCommDB.FncGET_MSG(C_品番区分1, 0)
+            Call gobjCommDB.FncGET_MSG(89, 0)
             CntFP.mcntFPstrMsg = CntFP.mcntFPstrMsg & gobjCommDB.mstrMsg_1
         End If
 

@@ -21,7 +21,7 @@ Partial Public Class frmMT1210
             Case Else
                 ' Loads the two message halves that the MsgBox puts around the code. The format
                 ' pads the code with one space on each side, so 123 shows as " 123 ".
-                gobjCommDB.FncGET_MSG(C_税分類コード売単価3, C_顧客販売単価1)
+                gobjCommDB.FncGET_MSG(110, 86)
                 mblnChk_Cancel = True
                 MsgBox(gobjCommDB.mstrMsg_1 & Format(lngCd, " #############0 ") & gobjCommDB.mstrMsg_2, MsgBoxStyle.OkOnly, "注意")
                 txt商品.Text = Nothing
@@ -651,7 +651,7 @@ Partial Public Class frmMT1210
                         lbl品番区分名２.Text = strHinkubun.Trim
                     End If
                 Else
-                    gobjCommDB.FncGET_MSG(C_税分類名称売単価2, C_前回発注日)
+                    gobjCommDB.FncGET_MSG(105, 61)
 
 
                     mblnChk_Cancel = True

@@ -202,7 +202,7 @@ Partial Public Class frmMT1210
 				Case 5 '最終買上日
 					lbl最終買上日.Visible = False
 					txt最終買上日.Visible = False
-					gobjSyohn.mbln有効(C_商品名発注) = False
+					gobjSyohn.mbln有効(54) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -219,7 +219,7 @@ Partial Public Class frmMT1210
 							txt最終買上日.TabIndex = mudt項目Data(lngWork).mintIndex
 							txt最終買上日.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt最終買上日.Tag = mudt項目Data(lngWork).mintTag
-							gobjSyohn.mbln有効(C_商品名発注) = True
+							gobjSyohn.mbln有効(54) = True
 							mbln有効(lngWork) = True
 						End If
 					End If
@@ -453,7 +453,7 @@ Partial Public Class frmMT1210
 				Case 14 '定価
 					lbl定価.Visible = False
 					txt定価.Visible = False
-					gobjSyohn.mbln有効(C_仕入先名1) = False
+					gobjSyohn.mbln有効(30) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -467,7 +467,7 @@ Partial Public Class frmMT1210
 							txt定価.TabIndex = mudt項目Data(lngWork).mintIndex
 							txt定価.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt定価.Tag = mudt項目Data(lngWork).mintTag
-							gobjSyohn.mbln有効(C_仕入先名1) = True
+							gobjSyohn.mbln有効(30) = True
 							mbln有効(lngWork) = True
 
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfMain) Then
@@ -504,7 +504,7 @@ Partial Public Class frmMT1210
 					lbl税区分売上.Visible = False
 					txt税区分売上.Visible = False
 					lbl税区分売上コメント.Visible = False
-					gobjSyohn.mbln有効(C_移動平均原価) = False
+					gobjSyohn.mbln有効(15) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -521,7 +521,7 @@ Partial Public Class frmMT1210
 							txt税区分売上.TabIndex = mudt項目Data(lngWork).mintIndex
 							txt税区分売上.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt税区分売上.Tag = mudt項目Data(lngWork).mintTag
-							gobjSyohn.mbln有効(C_移動平均原価) = True
+							gobjSyohn.mbln有効(15) = True
 							mbln有効(lngWork) = True
 
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfMain) Then
@@ -675,7 +675,7 @@ Partial Public Class frmMT1210
 					lbl酒級.Visible = False
 					txt酒級.Visible = False
 					lbl酒級名.Visible = False
-					gobjSyohn.mbln有効(C_入り数) = False
+					gobjSyohn.mbln有効(25) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -692,7 +692,7 @@ Partial Public Class frmMT1210
 							txt酒級.TabIndex = mudt項目Data(lngWork).mintIndex
 							txt酒級.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt酒級.Tag = mudt項目Data(lngWork).mintTag
-							gobjSyohn.mbln有効(C_入り数) = True
+							gobjSyohn.mbln有効(25) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfMain) Then
 								mintLastFieldOfMain = mudt項目Data(lngWork).mintIndex
@@ -703,7 +703,7 @@ Partial Public Class frmMT1210
 				Case 23 '度数
 					lbl度数.Visible = False
 					txt度数.Visible = False
-					gobjSyohn.mbln有効(C_単位) = False
+					gobjSyohn.mbln有効(26) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -717,7 +717,7 @@ Partial Public Class frmMT1210
 							txt度数.TabIndex = mudt項目Data(lngWork).mintIndex
 							txt度数.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt度数.Tag = mudt項目Data(lngWork).mintTag
-							gobjSyohn.mbln有効(C_単位) = True
+							gobjSyohn.mbln有効(26) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfMain) Then
 								mintLastFieldOfMain = mudt項目Data(lngWork).mintIndex
@@ -728,7 +728,7 @@ Partial Public Class frmMT1210
 				Case 24 '容量
 					lbl容量.Visible = False
 					txt容量.Visible = False
-					gobjSyohn.mbln有効(C_担当者) = False
+					gobjSyohn.mbln有効(27) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -742,7 +742,7 @@ Partial Public Class frmMT1210
 							txt容量.TabIndex = mudt項目Data(lngWork).mintIndex
 							txt容量.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt容量.Tag = mudt項目Data(lngWork).mintTag
-							gobjSyohn.mbln有効(C_担当者) = True
+							gobjSyohn.mbln有効(27) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfMain) Then
 								mintLastFieldOfMain = mudt項目Data(lngWork).mintIndex
@@ -753,7 +753,7 @@ Partial Public Class frmMT1210
 				Case 25 '入り数
 					lbl入り数.Visible = False
 					txt入り数.Visible = False
-					gobjSyohn.mbln有効(C_レポート) = False
+					gobjSyohn.mbln有効(28) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -767,7 +767,7 @@ Partial Public Class frmMT1210
 							txt入り数.TabIndex = mudt項目Data(lngWork).mintIndex
 							txt入り数.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt入り数.Tag = mudt項目Data(lngWork).mintTag
-							gobjSyohn.mbln有効(C_レポート) = True
+							gobjSyohn.mbln有効(28) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfMain) Then
 								mintLastFieldOfMain = mudt項目Data(lngWork).mintIndex
@@ -779,7 +779,7 @@ Partial Public Class frmMT1210
 					lbl単位.Visible = False
 					txt単位.Visible = False
 					lbl単位名.Visible = False
-					gobjSyohn.mbln有効(C_仕入先1) = False
+					gobjSyohn.mbln有効(29) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -796,7 +796,7 @@ Partial Public Class frmMT1210
 							txt単位.TabIndex = mudt項目Data(lngWork).mintIndex
 							txt単位.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt単位.Tag = mudt項目Data(lngWork).mintTag
-							gobjSyohn.mbln有効(C_仕入先1) = True
+							gobjSyohn.mbln有効(29) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfMain) Then
 								mintLastFieldOfMain = mudt項目Data(lngWork).mintIndex
@@ -807,7 +807,7 @@ Partial Public Class frmMT1210
 					lbl担当者.Visible = False
 					txt担当者.Visible = False
 					lbl担当者名.Visible = False
-					gobjSyohn.mbln有効(C_容量) = False
+					gobjSyohn.mbln有効(24) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -824,7 +824,7 @@ Partial Public Class frmMT1210
 							txt担当者.TabIndex = mudt項目Data(lngWork).mintIndex
 							txt担当者.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt担当者.Tag = mudt項目Data(lngWork).mintTag
-							gobjSyohn.mbln有効(C_容量) = True
+							gobjSyohn.mbln有効(24) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfMain) Then
 								mintLastFieldOfMain = mudt項目Data(lngWork).mintIndex
@@ -1094,7 +1094,7 @@ Partial Public Class frmMT1210
 				Case 36 '税込特売価
 					lbl特売価格.Visible = False
 					txt税込特売価.Visible = False
-					gobjSyohn.mbln有効(C_税抜特売価) = False
+					gobjSyohn.mbln有効(37) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -1111,7 +1111,7 @@ Partial Public Class frmMT1210
 							txt税込特売価_0.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt税込特売価_0.Tag = mudt項目Data(lngWork).mintTag
 
-							gobjSyohn.mbln有効(C_税抜特売価) = True
+							gobjSyohn.mbln有効(37) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfMain) Then
 								mintLastFieldOfMain = mudt項目Data(lngWork).mintIndex
@@ -1120,7 +1120,7 @@ Partial Public Class frmMT1210
 					End If
 				Case 37 '税抜特売価
 					txt税抜特売価.Visible = False
-					gobjSyohn.mbln有効(C_税込特原価) = False
+					gobjSyohn.mbln有効(38) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -1134,7 +1134,7 @@ Partial Public Class frmMT1210
 							txt税抜特売価_0.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt税抜特売価_0.Tag = mudt項目Data(lngWork).mintTag
 
-							gobjSyohn.mbln有効(C_税込特原価) = True
+							gobjSyohn.mbln有効(38) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfMain) Then
 								mintLastFieldOfMain = mudt項目Data(lngWork).mintIndex
@@ -1143,7 +1143,7 @@ Partial Public Class frmMT1210
 					End If
 				Case 38 '税込特原価
 					txt税込特原価.Visible = False
-					gobjSyohn.mbln有効(C_税抜特原価) = False
+					gobjSyohn.mbln有効(39) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -1157,7 +1157,7 @@ Partial Public Class frmMT1210
 							txt税込特原価_0.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt税込特原価_0.Tag = mudt項目Data(lngWork).mintTag
 
-							gobjSyohn.mbln有効(C_税抜特原価) = True
+							gobjSyohn.mbln有効(39) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfMain) Then
 								mintLastFieldOfMain = mudt項目Data(lngWork).mintIndex
@@ -1166,7 +1166,7 @@ Partial Public Class frmMT1210
 					End If
 				Case 39 '税抜特原価
 					txt税抜特原価.Visible = False
-					gobjSyohn.mbln有効(C_仕入先2) = False
+					gobjSyohn.mbln有効(40) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -1180,7 +1180,7 @@ Partial Public Class frmMT1210
 							txt税抜特原価_0.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt税抜特原価_0.Tag = mudt項目Data(lngWork).mintTag
 
-							gobjSyohn.mbln有効(C_仕入先2) = True
+							gobjSyohn.mbln有効(40) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfMain) Then
 								mintLastFieldOfMain = mudt項目Data(lngWork).mintIndex
@@ -1192,7 +1192,7 @@ Partial Public Class frmMT1210
 				' caption is touched.
 				Case 40 '仕入先2
 					txt仕入先2.Visible = False
-					gobjSyohn.mbln有効(C_仕入先名2) = False
+					gobjSyohn.mbln有効(41) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -1205,7 +1205,7 @@ Partial Public Class frmMT1210
 							txt仕入先2_0.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt仕入先2_0.Tag = mudt項目Data(lngWork).mintTag
 
-							gobjSyohn.mbln有効(C_仕入先名2) = True
+							gobjSyohn.mbln有効(41) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfMain) Then
 								mintLastFieldOfMain = mudt項目Data(lngWork).mintIndex
@@ -1334,7 +1334,7 @@ Partial Public Class frmMT1210
 					End If
 				Case 47 '仕入先3
 					txt仕入先3.Visible = False
-					gobjSyohn.mbln有効(C_税抜原単価2) = False
+					gobjSyohn.mbln有効(46) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -1345,7 +1345,7 @@ Partial Public Class frmMT1210
 							txt仕入先3_0.TabIndex = mudt項目Data(lngWork).mintIndex
 							txt仕入先3_0.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt仕入先3_0.Tag = mudt項目Data(lngWork).mintTag
-							gobjSyohn.mbln有効(C_税抜原単価2) = True
+							gobjSyohn.mbln有効(46) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfMain) Then
 								mintLastFieldOfMain = mudt項目Data(lngWork).mintIndex
@@ -1881,7 +1881,7 @@ Partial Public Class frmMT1210
 					lblカラー番号.Visible = False
 					txtカラー番号.Visible = False
 					lblカラー名.Visible = False
-					gobjSyohn.mbln有効(C_発注点) = False
+					gobjSyohn.mbln有効(57) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -1898,7 +1898,7 @@ Partial Public Class frmMT1210
 							txtカラー番号.TabIndex = mudt項目Data(lngWork).mintIndex
 							txtカラー番号.TabStop = mudt項目Data(lngWork).mintTabStop
 							txtカラー番号.Tag = mudt項目Data(lngWork).mintTag
-							gobjSyohn.mbln有効(C_発注点) = True
+							gobjSyohn.mbln有効(57) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfEtc) Then
 								mintLastFieldOfEtc = mudt項目Data(lngWork).mintIndex
@@ -1909,7 +1909,7 @@ Partial Public Class frmMT1210
 					lblサイズ番号.Visible = False
 					txtサイズ番号.Visible = False
 					lblサイズ名.Visible = False
-					gobjSyohn.mbln有効(C_発注単位数) = False
+					gobjSyohn.mbln有効(58) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -1926,7 +1926,7 @@ Partial Public Class frmMT1210
 							txtサイズ番号.TabIndex = mudt項目Data(lngWork).mintIndex
 							txtサイズ番号.TabStop = mudt項目Data(lngWork).mintTabStop
 							txtサイズ番号.Tag = mudt項目Data(lngWork).mintTag
-							gobjSyohn.mbln有効(C_発注単位数) = True
+							gobjSyohn.mbln有効(58) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfEtc) Then
 								mintLastFieldOfEtc = mudt項目Data(lngWork).mintIndex
@@ -1937,7 +1937,7 @@ Partial Public Class frmMT1210
 					lbl季節番号.Visible = False
 					txt季節番号.Visible = False
 					lbl季節名.Visible = False
-					gobjSyohn.mbln有効(C_適正在庫) = False
+					gobjSyohn.mbln有効(59) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -1954,7 +1954,7 @@ Partial Public Class frmMT1210
 							txt季節番号.TabIndex = mudt項目Data(lngWork).mintIndex
 							txt季節番号.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt季節番号.Tag = mudt項目Data(lngWork).mintTag
-							gobjSyohn.mbln有効(C_適正在庫) = True
+							gobjSyohn.mbln有効(59) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfEtc) Then
 								mintLastFieldOfEtc = mudt項目Data(lngWork).mintIndex
@@ -1964,7 +1964,7 @@ Partial Public Class frmMT1210
 				Case 75 '原価
 					lbl原価.Visible = False
 					txt原価.Visible = False
-					gobjSyohn.mbln有効(C_発注停止日) = False
+					gobjSyohn.mbln有効(60) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						' Items 75 and 76 have an extra gate: gblnIsDispGenkaPres must also be
@@ -1980,7 +1980,7 @@ Partial Public Class frmMT1210
 							txt原価.TabIndex = mudt項目Data(lngWork).mintIndex
 							txt原価.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt原価.Tag = mudt項目Data(lngWork).mintTag
-							gobjSyohn.mbln有効(C_発注停止日) = True
+							gobjSyohn.mbln有効(60) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfEtc) Then
 								mintLastFieldOfEtc = mudt項目Data(lngWork).mintIndex
@@ -1990,7 +1990,7 @@ Partial Public Class frmMT1210
 				Case 76 'プレス検品金額
 					lblプレス検品金額.Visible = False
 					txtプレス検品金額.Visible = False
-					gobjSyohn.mbln有効(C_前回発注日) = False
+					gobjSyohn.mbln有効(61) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (gblnIsDispGenkaPres AndAlso (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level)) Then
@@ -2004,7 +2004,7 @@ Partial Public Class frmMT1210
 							txtプレス検品金額.TabIndex = mudt項目Data(lngWork).mintIndex
 							txtプレス検品金額.TabStop = mudt項目Data(lngWork).mintTabStop
 							txtプレス検品金額.Tag = mudt項目Data(lngWork).mintTag
-							gobjSyohn.mbln有効(C_前回発注日) = True
+							gobjSyohn.mbln有効(61) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfEtc) Then
 								mintLastFieldOfEtc = mudt項目Data(lngWork).mintIndex
@@ -2118,7 +2118,7 @@ Partial Public Class frmMT1210
 				Case 80 '企画コード1
 					lbl企画コード1.Visible = False
 					txt企画コード1.Visible = False
-					gobjSyohn.mbln有効(C_商品名セット物) = False
+					gobjSyohn.mbln有効(62) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -2132,7 +2132,7 @@ Partial Public Class frmMT1210
 							txt企画コード1.TabIndex = mudt項目Data(lngWork).mintIndex
 							txt企画コード1.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt企画コード1.Tag = mudt項目Data(lngWork).mintTag
-							gobjSyohn.mbln有効(C_商品名セット物) = True
+							gobjSyohn.mbln有効(62) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfEtc) Then
 								mintLastFieldOfEtc = mudt項目Data(lngWork).mintIndex
@@ -2148,7 +2148,7 @@ Partial Public Class frmMT1210
 				Case 81 '企画コード2
 					lbl企画コード2.Visible = False
 					txt企画コード2.Visible = False
-					gobjSyohn.mbln有効(C_部門名セット物) = False
+					gobjSyohn.mbln有効(63) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -2162,7 +2162,7 @@ Partial Public Class frmMT1210
 							txt企画コード2.TabIndex = mudt項目Data(lngWork).mintIndex
 							txt企画コード2.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt企画コード2.Tag = mudt項目Data(lngWork).mintTag
-							gobjSyohn.mbln有効(C_部門名セット物) = True
+							gobjSyohn.mbln有効(63) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfEtc) Then
 								mintLastFieldOfEtc = mudt項目Data(lngWork).mintIndex
@@ -2175,7 +2175,7 @@ Partial Public Class frmMT1210
 				Case 82 '企画コード3
 					lbl企画コード3.Visible = False
 					txt企画コード3.Visible = False
-					gobjSyohn.mbln有効(C_数量計) = False
+					gobjSyohn.mbln有効(64) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -2189,7 +2189,7 @@ Partial Public Class frmMT1210
 							txt企画コード3.TabIndex = mudt項目Data(lngWork).mintIndex
 							txt企画コード3.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt企画コード3.Tag = mudt項目Data(lngWork).mintTag
-							gobjSyohn.mbln有効(C_数量計) = True
+							gobjSyohn.mbln有効(64) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfEtc) Then
 								mintLastFieldOfEtc = mudt項目Data(lngWork).mintIndex
@@ -2202,7 +2202,7 @@ Partial Public Class frmMT1210
 				Case 83 '企画コード4
 					lbl企画コード4.Visible = False
 					txt企画コード4.Visible = False
-					gobjSyohn.mbln有効(C_原価計) = False
+					gobjSyohn.mbln有効(65) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -2216,7 +2216,7 @@ Partial Public Class frmMT1210
 							txt企画コード4.TabIndex = mudt項目Data(lngWork).mintIndex
 							txt企画コード4.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt企画コード4.Tag = mudt項目Data(lngWork).mintTag
-							gobjSyohn.mbln有効(C_原価計) = True
+							gobjSyohn.mbln有効(65) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfEtc) Then
 								mintLastFieldOfEtc = mudt項目Data(lngWork).mintIndex
@@ -2229,7 +2229,7 @@ Partial Public Class frmMT1210
 				Case 84 '企画コード5
 					lbl企画コード5.Visible = False
 					txt企画コード5.Visible = False
-					gobjSyohn.mbln有効(C_売価計) = False
+					gobjSyohn.mbln有効(66) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -2243,7 +2243,7 @@ Partial Public Class frmMT1210
 							txt企画コード5.TabIndex = mudt項目Data(lngWork).mintIndex
 							txt企画コード5.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt企画コード5.Tag = mudt項目Data(lngWork).mintTag
-							gobjSyohn.mbln有効(C_売価計) = True
+							gobjSyohn.mbln有効(66) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfEtc) Then
 								mintLastFieldOfEtc = mudt項目Data(lngWork).mintIndex
@@ -2256,7 +2256,7 @@ Partial Public Class frmMT1210
 				Case 85 '企画コード6
 					lbl企画コード6.Visible = False
 					txt企画コード6.Visible = False
-					gobjSyohn.mbln有効(C_商品名その他) = False
+					gobjSyohn.mbln有効(67) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -2270,7 +2270,7 @@ Partial Public Class frmMT1210
 							txt企画コード6.TabIndex = mudt項目Data(lngWork).mintIndex
 							txt企画コード6.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt企画コード6.Tag = mudt項目Data(lngWork).mintTag
-							gobjSyohn.mbln有効(C_商品名その他) = True
+							gobjSyohn.mbln有効(67) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfEtc) Then
 								mintLastFieldOfEtc = mudt項目Data(lngWork).mintIndex
@@ -2282,7 +2282,7 @@ Partial Public Class frmMT1210
 				Case 86 '顧客販売単価１
 					lbl顧客販売単価１.Visible = False
 					txt顧客販売単価1.Visible = False
-					gobjSyohn.mbln有効(C_税抜売単価3) = False
+					gobjSyohn.mbln有効(51) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -2296,7 +2296,7 @@ Partial Public Class frmMT1210
 							txt顧客販売単価1.TabIndex = mudt項目Data(lngWork).mintIndex
 							txt顧客販売単価1.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt顧客販売単価1.Tag = mudt項目Data(lngWork).mintTag
-							gobjSyohn.mbln有効(C_税抜売単価3) = True
+							gobjSyohn.mbln有効(51) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfEtc) Then
 								mintLastFieldOfEtc = mudt項目Data(lngWork).mintIndex
@@ -2306,7 +2306,7 @@ Partial Public Class frmMT1210
 				Case 87 '顧客販売単価２
 					lbl顧客販売単価２.Visible = False
 					txt顧客販売単価2.Visible = False
-					gobjSyohn.mbln有効(C_税込原単価3) = False
+					gobjSyohn.mbln有効(52) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -2320,7 +2320,7 @@ Partial Public Class frmMT1210
 							txt顧客販売単価2.TabIndex = mudt項目Data(lngWork).mintIndex
 							txt顧客販売単価2.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt顧客販売単価2.Tag = mudt項目Data(lngWork).mintTag
-							gobjSyohn.mbln有効(C_税込原単価3) = True
+							gobjSyohn.mbln有効(52) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfEtc) Then
 								mintLastFieldOfEtc = mudt項目Data(lngWork).mintIndex
@@ -2330,7 +2330,7 @@ Partial Public Class frmMT1210
 				Case 88 '顧客販売単価３
 					lbl顧客販売単価３.Visible = False
 					txt顧客販売単価3.Visible = False
-					gobjSyohn.mbln有効(C_税抜原単価3) = False
+					gobjSyohn.mbln有効(53) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -2344,7 +2344,7 @@ Partial Public Class frmMT1210
 							txt顧客販売単価3.TabIndex = mudt項目Data(lngWork).mintIndex
 							txt顧客販売単価3.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt顧客販売単価3.Tag = mudt項目Data(lngWork).mintTag
-							gobjSyohn.mbln有効(C_税抜原単価3) = True
+							gobjSyohn.mbln有効(53) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfEtc) Then
 								mintLastFieldOfEtc = mudt項目Data(lngWork).mintIndex
@@ -2355,7 +2355,7 @@ Partial Public Class frmMT1210
 					lbl品番区分1.Visible = False
 					txt品番区分1.Visible = False
 					lbl品番区分名1.Visible = False
-					gobjSyohn.mbln有効(C_部門名その他) = False
+					gobjSyohn.mbln有効(68) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -2372,7 +2372,7 @@ Partial Public Class frmMT1210
 							txt品番区分1.TabIndex = mudt項目Data(lngWork).mintIndex
 							txt品番区分1.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt品番区分1.Tag = mudt項目Data(lngWork).mintTag
-							gobjSyohn.mbln有効(C_部門名その他) = True
+							gobjSyohn.mbln有効(68) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfEtc) Then
 								mintLastFieldOfEtc = mudt項目Data(lngWork).mintIndex
@@ -2383,7 +2383,7 @@ Partial Public Class frmMT1210
 					lbl品番区分2.Visible = False
 					txt品番区分2.Visible = False
 					lbl品番区分名２.Visible = False
-					gobjSyohn.mbln有効(C_品番) = False
+					gobjSyohn.mbln有効(69) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -2400,7 +2400,7 @@ Partial Public Class frmMT1210
 							txt品番区分2.TabIndex = mudt項目Data(lngWork).mintIndex
 							txt品番区分2.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt品番区分2.Tag = mudt項目Data(lngWork).mintTag
-							gobjSyohn.mbln有効(C_品番) = True
+							gobjSyohn.mbln有効(69) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfEtc) Then
 								mintLastFieldOfEtc = mudt項目Data(lngWork).mintIndex
@@ -2411,7 +2411,7 @@ Partial Public Class frmMT1210
 				Case 91 'Open1
 					lblOpen1.Visible = False
 					txtOpen1.Visible = False
-					gobjSyohn.mbln有効(C_サイズ番号) = False
+					gobjSyohn.mbln有効(73) = False
 					mbln有効(lngWork) = False
 					'---旧00.00.00でこの項目を使用していたお客様がアップグレードする際に
 					'   行高さを縮めることをご検討ください。
@@ -2427,7 +2427,7 @@ Partial Public Class frmMT1210
 							txtOpen1.TabIndex = mudt項目Data(lngWork).mintIndex
 							txtOpen1.TabStop = mudt項目Data(lngWork).mintTabStop
 							txtOpen1.Tag = mudt項目Data(lngWork).mintTag
-							gobjSyohn.mbln有効(C_サイズ番号) = True
+							gobjSyohn.mbln有効(73) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfMain) Then
 								mintLastFieldOfMain = mudt項目Data(lngWork).mintIndex
@@ -2437,7 +2437,7 @@ Partial Public Class frmMT1210
 				Case 92 '最初仕入
 					lbl最初仕入.Visible = False
 					txt最初仕入.Visible = False
-					gobjSyohn.mbln有効(C_部門名発注) = False
+					gobjSyohn.mbln有効(55) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -2451,7 +2451,7 @@ Partial Public Class frmMT1210
 							txt最初仕入.TabIndex = mudt項目Data(lngWork).mintIndex
 							txt最初仕入.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt最初仕入.Tag = mudt項目Data(lngWork).mintTag
-							gobjSyohn.mbln有効(C_部門名発注) = True
+							gobjSyohn.mbln有効(55) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfEtc) Then
 								mintLastFieldOfEtc = mudt項目Data(lngWork).mintIndex
@@ -2461,7 +2461,7 @@ Partial Public Class frmMT1210
 				Case 93 '最終仕入
 					lbl最終仕入.Visible = False
 					txt最終仕入.Visible = False
-					gobjSyohn.mbln有効(C_発注区分) = False
+					gobjSyohn.mbln有効(56) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -2475,7 +2475,7 @@ Partial Public Class frmMT1210
 							txt最終仕入.TabIndex = mudt項目Data(lngWork).mintIndex
 							txt最終仕入.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt最終仕入.Tag = mudt項目Data(lngWork).mintTag
-							gobjSyohn.mbln有効(C_発注区分) = True
+							gobjSyohn.mbln有効(56) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfEtc) Then
 								mintLastFieldOfEtc = mudt項目Data(lngWork).mintIndex
@@ -2488,7 +2488,7 @@ Partial Public Class frmMT1210
 					lbl緊急登録.Visible = False
 					txt緊急登録.Visible = False
 					lbl緊急登録ｺﾒﾝﾄ.Visible = False
-					gobjSyohn.mbln有効(C_季節番号) = False
+					gobjSyohn.mbln有効(74) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -2505,7 +2505,7 @@ Partial Public Class frmMT1210
 							txt緊急登録.TabIndex = mudt項目Data(lngWork).mintIndex
 							txt緊急登録.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt緊急登録.Tag = mudt項目Data(lngWork).mintTag
-							gobjSyohn.mbln有効(C_季節番号) = True
+							gobjSyohn.mbln有効(74) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfMain) Then
 								mintLastFieldOfMain = mudt項目Data(lngWork).mintIndex
@@ -2532,7 +2532,7 @@ Partial Public Class frmMT1210
 						End If
 					End If
 				' Item 96 only ever raises its flags and never clears them in its own case.
-				' mbln有効(96) and gobjSyohn.mbln有効(C_原価) rely on the clearing loops at the top to
+				' mbln有効(96) and gobjSyohn.mbln有効(75) rely on the clearing loops at the top to
 				' start False.
 				Case 96 '決済日付
 					lbl決済日付.Visible = False
@@ -2549,7 +2549,7 @@ Partial Public Class frmMT1210
 							txt決済日付.TabIndex = mudt項目Data(lngWork).mintIndex
 							txt決済日付.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt決済日付.Tag = mudt項目Data(lngWork).mintTag
-							gobjSyohn.mbln有効(C_原価) = True
+							gobjSyohn.mbln有効(75) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfEtc) Then
 								mintLastFieldOfEtc = mudt項目Data(lngWork).mintIndex
@@ -2767,13 +2767,13 @@ Partial Public Class frmMT1210
 							End If
 						End If
 					End If
-				' C_税分類名称売単価1 is also written by items 99, 111 and 124. Since each clears it
+				' Class flag 99 is also written by items 99, 111 and 124. Since each clears it
 				' first, the highest of these within mintMax_項目 decides its final value.
 				Case 105 '税分類名称2_売価
 					lbl税分類名称2_売価.Visible = False
 					lbl税分類名称2_1_売価.Visible = False
 					lbl税分類名称2_2_売価.Visible = False
-					gobjSyohn.mbln有効(C_税分類名称売単価1) = False
+					gobjSyohn.mbln有効(99) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -2781,20 +2781,20 @@ Partial Public Class frmMT1210
 							lbl税分類名称2_1_売価.Visible = True
 							lbl税分類名称2_2_売価.Visible = True
 							lbl税分類名称2_売価.Text = mudt項目Data(lngWork).mstrName.Trim
-							gobjSyohn.mbln有効(C_税分類名称売単価1) = True
+							gobjSyohn.mbln有効(99) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfMain) Then
 								mintLastFieldOfMain = mudt項目Data(lngWork).mintIndex
 							End If
 						End If
 					End If
-				' C_税率売単価1 is also written by items 100 and 112, and the highest of these within
+				' Class flag 100 is also written by items 100 and 112, and the highest of these within
 				' mintMax_項目 decides its final value.
 				Case 106 '税率2_売価
 					lbl税率2_売価.Visible = False
 					lbl税率2_1_売価.Visible = False
 					lbl税率2_2_売価.Visible = False
-					gobjSyohn.mbln有効(C_税率売単価1) = False
+					gobjSyohn.mbln有効(100) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -2802,19 +2802,19 @@ Partial Public Class frmMT1210
 							lbl税率2_1_売価.Visible = True
 							lbl税率2_2_売価.Visible = True
 							lbl税率2_売価.Text = mudt項目Data(lngWork).mstrName.Trim
-							gobjSyohn.mbln有効(C_税率売単価1) = True
+							gobjSyohn.mbln有効(100) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfMain) Then
 								mintLastFieldOfMain = mudt項目Data(lngWork).mintIndex
 							End If
 						End If
 					End If
-				' C_税分類コード原単価1 is also written by items 101 and 113, and the highest of these
+				' Class flag 101 is also written by items 101 and 113, and the highest of these
 				' within mintMax_項目 decides its final value.
 				Case 107 '税分類2_原価
 					lbl税分類2_原価.Visible = False
 					txt税分類2_1_原価.Visible = False
-					gobjSyohn.mbln有効(C_税分類コード原単価1) = False
+					gobjSyohn.mbln有効(101) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -2824,45 +2824,45 @@ Partial Public Class frmMT1210
 							txt税分類2_1_原価.TabIndex = mudt項目Data(lngWork).mintIndex
 							txt税分類2_1_原価.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt税分類2_1_原価.Tag = mudt項目Data(lngWork).mintTag
-							gobjSyohn.mbln有効(C_税分類コード原単価1) = True
+							gobjSyohn.mbln有効(101) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfMain) Then
 								mintLastFieldOfMain = mudt項目Data(lngWork).mintIndex
 							End If
 						End If
 					End If
-				' C_税分類名称原単価1 is also written by items 102 and 114, and the highest of these
+				' Class flag 102 is also written by items 102 and 114, and the highest of these
 				' within mintMax_項目 decides its final value.
 				Case 108 '税分類名称2_原価
 					lbl税分類名称2_原価.Visible = False
 					lbl税分類名称2_1_原価.Visible = False
-					gobjSyohn.mbln有効(C_税分類名称原単価1) = False
+					gobjSyohn.mbln有効(102) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
 							lbl税分類名称2_原価.Visible = True
 							lbl税分類名称2_1_原価.Visible = True
 							lbl税分類名称2_原価.Text = mudt項目Data(lngWork).mstrName.Trim
-							gobjSyohn.mbln有効(C_税分類名称原単価1) = True
+							gobjSyohn.mbln有効(102) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfMain) Then
 								mintLastFieldOfMain = mudt項目Data(lngWork).mintIndex
 							End If
 						End If
 					End If
-				' C_税率原単価1 is also written by items 103 and 115, and the highest of these within
+				' Class flag 103 is also written by items 103 and 115, and the highest of these within
 				' mintMax_項目 decides its final value.
 				Case 109 '税率2_原価
 					lbl税率2_原価.Visible = False
 					lbl税率2_1_原価.Visible = False
-					gobjSyohn.mbln有効(C_税率原単価1) = False
+					gobjSyohn.mbln有効(103) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
 							lbl税率2_原価.Visible = True
 							lbl税率2_1_原価.Visible = True
 							lbl税率2_原価.Text = mudt項目Data(lngWork).mstrName.Trim
-							gobjSyohn.mbln有効(C_税率原単価1) = True
+							gobjSyohn.mbln有効(103) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfMain) Then
 								mintLastFieldOfMain = mudt項目Data(lngWork).mintIndex
@@ -2895,7 +2895,7 @@ Partial Public Class frmMT1210
 					lbl税分類名称3_売価.Visible = False
 					lbl税分類名称3_1_売価.Visible = False
 					lbl税分類名称3_2_売価.Visible = False
-					gobjSyohn.mbln有効(C_税分類名称売単価1) = False
+					gobjSyohn.mbln有効(99) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -2903,7 +2903,7 @@ Partial Public Class frmMT1210
 							lbl税分類名称3_1_売価.Visible = True
 							lbl税分類名称3_2_売価.Visible = True
 							lbl税分類名称3_売価.Text = mudt項目Data(lngWork).mstrName.Trim
-							gobjSyohn.mbln有効(C_税分類名称売単価1) = True
+							gobjSyohn.mbln有効(99) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfMain) Then
 								mintLastFieldOfMain = mudt項目Data(lngWork).mintIndex
@@ -2914,7 +2914,7 @@ Partial Public Class frmMT1210
 					lbl税率3_売価.Visible = False
 					lbl税率3_1_売価.Visible = False
 					lbl税率3_2_売価.Visible = False
-					gobjSyohn.mbln有効(C_税率売単価1) = False
+					gobjSyohn.mbln有効(100) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -2922,7 +2922,7 @@ Partial Public Class frmMT1210
 							lbl税率3_1_売価.Visible = True
 							lbl税率3_2_売価.Visible = True
 							lbl税率3_売価.Text = mudt項目Data(lngWork).mstrName.Trim
-							gobjSyohn.mbln有効(C_税率売単価1) = True
+							gobjSyohn.mbln有効(100) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfMain) Then
 								mintLastFieldOfMain = mudt項目Data(lngWork).mintIndex
@@ -2932,7 +2932,7 @@ Partial Public Class frmMT1210
 				Case 113 '税分類3_原価
 					lbl税分類3_原価.Visible = False
 					txt税分類3_1_原価.Visible = False
-					gobjSyohn.mbln有効(C_税分類コード原単価1) = False
+					gobjSyohn.mbln有効(101) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -2942,7 +2942,7 @@ Partial Public Class frmMT1210
 							txt税分類3_1_原価.TabIndex = mudt項目Data(lngWork).mintIndex
 							txt税分類3_1_原価.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt税分類3_1_原価.Tag = mudt項目Data(lngWork).mintTag
-							gobjSyohn.mbln有効(C_税分類コード原単価1) = True
+							gobjSyohn.mbln有効(101) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfMain) Then
 								mintLastFieldOfMain = mudt項目Data(lngWork).mintIndex
@@ -2952,14 +2952,14 @@ Partial Public Class frmMT1210
 				Case 114 '税分類名称3_原価
 					lbl税分類名称3_原価.Visible = False
 					lbl税分類名称3_1_原価.Visible = False
-					gobjSyohn.mbln有効(C_税分類名称原単価1) = False
+					gobjSyohn.mbln有効(102) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
 							lbl税分類名称3_原価.Visible = True
 							lbl税分類名称3_1_原価.Visible = True
 							lbl税分類名称3_原価.Text = mudt項目Data(lngWork).mstrName.Trim
-							gobjSyohn.mbln有効(C_税分類名称原単価1) = True
+							gobjSyohn.mbln有効(102) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfMain) Then
 								mintLastFieldOfMain = mudt項目Data(lngWork).mintIndex
@@ -2969,14 +2969,14 @@ Partial Public Class frmMT1210
 				Case 115 '税率3_原価
 					lbl税率3_原価.Visible = False
 					lbl税率3_1_原価.Visible = False
-					gobjSyohn.mbln有効(C_税率原単価1) = False
+					gobjSyohn.mbln有効(103) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
 							lbl税率3_原価.Visible = True
 							lbl税率3_1_原価.Visible = True
 							lbl税率3_原価.Text = mudt項目Data(lngWork).mstrName.Trim
-							gobjSyohn.mbln有効(C_税率原単価1) = True
+							gobjSyohn.mbln有効(103) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfMain) Then
 								mintLastFieldOfMain = mudt項目Data(lngWork).mintIndex
@@ -2984,12 +2984,12 @@ Partial Public Class frmMT1210
 						End If
 					End If
 				' Item 124 runs only when mintMax_項目 is at least 124, because numbers 116 to 123
-				' have no case. It writes C_税分類名称売単価1 after items 99, 105 and 111, so when it runs
+				' have no case. It writes class flag 99 after items 99, 105 and 111, so when it runs
 				' its result is the one that remains.
 				Case 124  '付与ポイント
 					lbl付与ポイント.Visible = False
 					txt付与ポイント.Visible = False
-					gobjSyohn.mbln有効(C_税分類名称売単価1) = False
+					gobjSyohn.mbln有効(99) = False
 					mbln有効(lngWork) = False
 					If (mudt項目Data(lngWork).mintLevel > 0) Then
 						If (mudt項目Data(lngWork).mintLevel >= gintIni端末Level Or mudt項目Data(lngWork).mintLevel >= gintIni担当Level) Then
@@ -3003,7 +3003,7 @@ Partial Public Class frmMT1210
 							txt付与ポイント.TabIndex = mudt項目Data(lngWork).mintIndex
 							txt付与ポイント.TabStop = mudt項目Data(lngWork).mintTabStop
 							txt付与ポイント.Tag = mudt項目Data(lngWork).mintTag
-							gobjSyohn.mbln有効(C_税分類名称売単価1) = True
+							gobjSyohn.mbln有効(99) = True
 							mbln有効(lngWork) = True
 							If (mudt項目Data(lngWork).mintIndex > mintLastFieldOfEtc) Then
 								mintLastFieldOfEtc = mudt項目Data(lngWork).mintIndex

@@ -392,7 +392,7 @@ Partial Public Class frmMT1210
     Private Sub subFkey_Function()
         Dim intfunc As Integer
 
-        For intfunc = 1 To C_容量
+        For intfunc = 1 To 24
             ' Copies the Fkey flags into the footer and redraws it. A change to Fkey is not shown
             ' until this runs.
             CntFP.mcntFPintF_FUNC(intfunc) = Fkey(intfunc)
@@ -419,7 +419,7 @@ Partial Public Class frmMT1210
             ' that flag is True only while Shift is down.
             If Me.txt商品.Focused = True Then
                 '変更003-------------------------------------START
-                For intF_Guide = 1 To C_容量
+                For intF_Guide = 1 To 24
                     CntFP.mcntFPintF_FUNC(intF_Guide) = False
                 Next
                 '変更003---------------------------------------END
@@ -434,13 +434,13 @@ Partial Public Class frmMT1210
                 CntFP.cntsubFP_Disp(2)          '変更017
             End If
 
-        ElseIf e.KeyCode >= C_税率売単価3 And e.KeyCode <= System.Windows.Forms.Keys.F24 Then
+        ElseIf e.KeyCode >= System.Windows.Forms.Keys.F1 And e.KeyCode <= System.Windows.Forms.Keys.F24 Then
 
             ' The difference is handed to CntFP as the key number. Keys 1, 3, 5, 6 and 7 leave
             ' focus in place and only turn off NnsExitCheckSh for the call. Any other key first
             ' moves focus to CntFP, so the current field's Leave handling runs before the key
             ' action.
-            Select Case e.KeyCode - C_税分類名称売単価3
+            Select Case e.KeyCode - 111
                 Case 1, 3, 5, 6, 7
 
                     NnsTextBox.NnsTextBox.NnsExitCheckSh = False
@@ -451,7 +451,7 @@ Partial Public Class frmMT1210
 
             End Select
 
-            CntFP.cntFkey_Down_Chk(e.KeyCode - C_税分類名称売単価3)
+            CntFP.cntFkey_Down_Chk(e.KeyCode - 111)
 
             NnsTextBox.NnsTextBox.NnsExitCheckSh = True
             e.Handled = True
@@ -936,7 +936,7 @@ Partial Public Class frmMT1210
                         If gobjTanto.mintPassWord = gobjPassWord.mintPassWord Then
                             Call subTANTO_OK(LngTANTO_CD)
                         Else
-                            gobjCommDB.FncGET_MSG(C_税込売単価1, 0)              'ﾒｯｾｰｼﾞ№取得
+                            gobjCommDB.FncGET_MSG(32, 0)              'ﾒｯｾｰｼﾞ№取得
                             MsgBox(gobjCommDB.mstrMsg_1)
                             mblnERR_On = True
                             Call subHome_Key_Down(0)

@@ -67,11 +67,10 @@ Partial Public Class frmMT1210
     Private cntTextBox(mintMax_項目) As TextBox
 
     ''' <summary>
-    ''' Fkey and Fkey_Back hold indices 0 to C_入り数 - 1. The load loop writes indices 1 to C_容量, so
-    ''' C_容量 must stay within that bound.
+    ''' Fkey and Fkey_Back hold indices 0 to 24; the load loop writes indices 1 to 24, one per function key.
     ''' </summary>
-    Private Fkey(C_入り数 - 1) As Boolean
-    Private Fkey_Back(C_入り数 - 1) As Boolean
+    Private Fkey(24) As Boolean
+    Private Fkey_Back(24) As Boolean
 
     Private mconCONTROL As New Control
     Private mlbl処理区分 As New Label
@@ -107,11 +106,7 @@ Partial Public Class frmMT1210
     Public gobjTax As New cls共通.mclsTAX
     Public gblnUseLabel As Boolean = False
     Public gcolFフリー As Color = Color.Black
-    ''' <summary>
-    ''' The red and blue channels come from C_仕入先2, which must be 0 to 255 or FromArgb throws when
-    ''' the form is created.
-    ''' </summary>
-    Public gcolF新規 As Color = Color.FromArgb(C_仕入先2, 255, C_仕入先2)
+    Public gcolF新規 As Color = Color.FromArgb(40, 255, 40)
     Public gcolF変更 As Color = Color.FromArgb(255, 130, 0)
     Public gcolF削除 As Color = Color.FromArgb(255, 0, 130)
     Public gcolF印字 As Color = Color.FromArgb(0, 130, 255)
@@ -436,7 +431,7 @@ Partial Public Class frmMT1210
 
         ' Fkey is a copy of the enabled flags, taken only here. Keep this loop after every
         ' mcntFPintF_FUNC setting above, or Fkey will not match the panel. Index 0 is not copied.
-        For intcnt As Integer = 1 To C_容量
+        For intcnt As Integer = 1 To 24
 
             Fkey(intcnt) = CntFP.mcntFPintF_FUNC(intcnt)
 

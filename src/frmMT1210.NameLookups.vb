@@ -33,7 +33,7 @@ Partial Public Class frmMT1210
             ' Only the new furigana is cut to 32 characters after being turned into half-width
             ' katakana. It is appended to the existing kana, so the total length can grow beyond
             ' 32.
-            Me.txtカナ.Text = Me.txtカナ.Text & Microsoft.VisualBasic.Left(StrConv(StrConv(strFurigana, VbStrConv.Katakana), VbStrConv.Narrow), Me.C_税込売単価1)
+            Me.txtカナ.Text = Me.txtカナ.Text & Microsoft.VisualBasic.Left(StrConv(StrConv(strFurigana, VbStrConv.Katakana), VbStrConv.Narrow), 32)
         Else
             Me.txtカナ.Text = ""
         End If
@@ -60,7 +60,7 @@ Partial Public Class frmMT1210
 
             Case "tab発注"
                 If mintLastFieldOfHatyu = 0 Then
-                    Call gobjCommDB.FncGET_MSG(C_最初仕入, 0) 'まずは仕入を入力してください**
+                    Call gobjCommDB.FncGET_MSG(92, 0) 'まずは仕入を入力してください**
                     MsgBox(gobjCommDB.mstrMsg_1, MsgBoxStyle.OkOnly, "警告")
                     Tab商品.SelectedIndex = 0
                 Else
@@ -81,7 +81,7 @@ Partial Public Class frmMT1210
                 ' Val gives 0 for blank or non-numeric text, so an empty set kind also blocks this
                 ' tab.
                 If Val(txtセット物区分.Text) = 0 Then
-                    Call gobjCommDB.FncGET_MSG(C_OPEN1, 0)  'まずはセット物１－７区分を入力してください
+                    Call gobjCommDB.FncGET_MSG(91, 0)  'まずはセット物１－７区分を入力してください
                     MsgBox(gobjCommDB.mstrMsg_1, MsgBoxStyle.OkOnly, "警告")
                     Tab商品.SelectedIndex = 0
                     txtセット物区分.Focus()
@@ -102,7 +102,7 @@ Partial Public Class frmMT1210
 
             Case "tabその他"
                 If mintLastFieldOfEtc = 0 Then
-                    Call gobjCommDB.FncGET_MSG(C_最初仕入, 0) 'まずは仕入を入力してください**
+                    Call gobjCommDB.FncGET_MSG(92, 0) 'まずは仕入を入力してください**
                     MsgBox(gobjCommDB.mstrMsg_1, MsgBoxStyle.OkOnly, "警告")
                     Tab商品.SelectedIndex = 0
                 Else

@@ -415,9 +415,9 @@ Partial Public Class frmMT1210
                 txt顧客販売単価3.Text = Format(.mdecKUKIN3, "###,###,##0.00")
 
                 txt品番区分1.Text = Format(.mintHINKUBN1, "#0")
-                lbl品番区分名1.Text = fncGetSName(C_税分類名称売単価1, .mintHINKUBN1).Trim '品番区分名1
+                lbl品番区分名1.Text = fncGetSName(99, .mintHINKUBN1).Trim '品番区分名1
                 txt品番区分2.Text = Format(.mintHINKUBN2, "#0")
-                lbl品番区分名２.Text = fncGetSName(C_税分類名称売単価1, .mintHINKUBN2).Trim '品番区分名2
+                lbl品番区分名２.Text = fncGetSName(99, .mintHINKUBN2).Trim '品番区分名2
 
                 txt最初仕入.Text = Format(.mintSSDATE, "0000/00/00")
                 txt最終仕入.Text = Format(.mintESDATE, "0000/00/00")
@@ -425,7 +425,7 @@ Partial Public Class frmMT1210
                 txt決済日付.Text = Format(.mintKDATE, "0000/00/00")
 
                 txt免税区分.Text = Format(.mintMENKUBN, "0")
-                lbl免税区分名.Text = fncGetSName(C_発注停止日, .mintMENKUBN) '免税区分名
+                lbl免税区分名.Text = fncGetSName(60, .mintMENKUBN) '免税区分名
 
                 '税率分類の表示
                 ReDim vo仕入先税分類(2)

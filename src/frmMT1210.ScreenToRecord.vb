@@ -60,7 +60,7 @@ Partial Public Class frmMT1210
             '商品名
             If mbln有効(8) Then .mstrNM = Fncバイトカット(txt商品名.Text.Trim, 50)
             'かな
-            If mbln有効(9) Then .mstrKANA = Fncバイトカット(txtカナ.Text.Trim, C_税込売単価1)
+            If mbln有効(9) Then .mstrKANA = Fncバイトカット(txtカナ.Text.Trim, 32)
             '規格
             If mbln有効(10) Then .mstrKIKAKU = txt規格.Text.Trim()
             'クラス

@@ -336,13 +336,13 @@ Partial Public Class frmMT1210
             .txt品番区分1.Text = Format(CInt(Val(mudt項目Data(C_品番区分1).mstrNewSet)), "#0")
 
             ''品番区分1	
-            .lbl品番区分名1.Text = fncGetSName(C_税分類名称売単価1, CInt(Val(mudt項目Data(C_品番区分1).mstrNewSet))).Trim()
+            .lbl品番区分名1.Text = fncGetSName(99, CInt(Val(mudt項目Data(C_品番区分1).mstrNewSet))).Trim()
 
             ' 品番区分2
             .txt品番区分2.Text = Format(CInt(Val(mudt項目Data(C_品番区分2).mstrNewSet)), "#0")
 
             ''品番区分2	
-            .lbl品番区分名２.Text = fncGetSName(C_税分類名称売単価1, CInt(Val(mudt項目Data(C_品番区分2).mstrNewSet))).Trim()
+            .lbl品番区分名２.Text = fncGetSName(99, CInt(Val(mudt項目Data(C_品番区分2).mstrNewSet))).Trim()
 
             ''OPEN1	
             .txtOpen1.Text = Format(CInt(Val(mudt項目Data(C_OPEN1).mstrNewSet)), "#0")
@@ -354,7 +354,7 @@ Partial Public Class frmMT1210
             .txt免税区分.Text = Format(CInt(Val(mudt項目Data(C_免税区分).mstrNewSet)), "0")
 
             ''免税区分	
-            .lbl免税区分名.Text = fncGetSName(C_発注停止日, CInt(.txt免税区分.Text))
+            .lbl免税区分名.Text = fncGetSName(60, CInt(.txt免税区分.Text))
 
         End With
 

@@ -342,7 +342,7 @@ Partial Public Class frmMT1210
             intMenZei = CInt(Val(txt免税区分.Text))
             txt免税区分.Text = Format(intMenZei, "#0")
 
-            strMenZei = fncGetSName(C_発注停止日, intMenZei)
+            strMenZei = fncGetSName(60, intMenZei)
             If strMenZei = Nothing Then
                 ' Code 0 means no duty-free class and is accepted with an empty name.
                 If intMenZei = 0 Then

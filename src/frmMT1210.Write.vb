@@ -544,9 +544,9 @@ Partial Public Class frmMT1210
                         .mudtSYOHN(0).mlngCD = glngJAN
                         '変更店舗と異なるときは、以下に示す店設定を有効にしない
                         If intTen_No <> gintTENPO Then
-                            .mbln有効(C_商品名発注) = False
-                            .mbln有効(C_部門名発注) = False
-                            .mbln有効(C_発注区分) = False
+                            .mbln有効(54) = False
+                            .mbln有効(55) = False
+                            .mbln有効(56) = False
                         End If
 
                         .subSYOHN_UpDate_SQL(strSQL)
@@ -597,9 +597,9 @@ Partial Public Class frmMT1210
         With gobjSyohn
             ' Puts back the flags turned off for other stores in the loop, copying values from the
             ' form's own mbln有効 so the next run does not start with them off.
-            .mbln有効(C_商品名発注) = mbln有効(C_最終買上日)
-            .mbln有効(C_部門名発注) = mbln有効(C_最初仕入)
-            .mbln有効(C_発注区分) = mbln有効(C_最終仕入)
+            .mbln有効(54) = mbln有効(C_最終買上日)
+            .mbln有効(55) = mbln有効(C_最初仕入)
+            .mbln有効(56) = mbln有効(C_最終仕入)
 
         End With
     End Function
