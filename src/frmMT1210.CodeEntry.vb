@@ -64,12 +64,12 @@ Partial Public Class frmMT1210
             End With
 
         Else
-            Dim z As frmMASTER_GET.mfrmMASTER_GET
-            z = New frmMASTER_GET.mfrmMASTER_GET
-            With z
+            Dim objFrmMASTER_GET As frmMASTER_GET.mfrmMASTER_GET
+            objFrmMASTER_GET = New frmMASTER_GET.mfrmMASTER_GET
+            With objFrmMASTER_GET
                 .mobjCmn = gobjCommDB
                 .mcnnMate = gobjCommDB.mcnnMate
-                If (CInt(Replace(z.ProductVersion, ".", "")) >= 2000) Then
+                If (CInt(Replace(objFrmMASTER_GET.ProductVersion, ".", "")) >= 2000) Then
                     .intDispSort_03 = gintDispSort_03 '一般1 譜面
                     .intDispSort_07 = gintDispSort_07 '一般2 商品群
                     .intDispSort_06 = gintDispSort_06 '一般SS 店舗グループ
@@ -212,7 +212,7 @@ Partial Public Class frmMT1210
                         Case 13
                             ' Sub-master 10 leaves every field unchanged; the category fields fall
                             ' through to Case Else by control name.
-                            Select Case z.mintInMasterSub
+                            Select Case objFrmMASTER_GET.mintInMasterSub
                                 Case 18
                                     txt単位.Text = Format$(.mlngOutCD, "#0")
                                 Case 21
@@ -271,7 +271,7 @@ Partial Public Class frmMT1210
                     End If
                 End If
             End With
-            z = Nothing
+            objFrmMASTER_GET = Nothing
 
         End If
 
@@ -291,12 +291,12 @@ Partial Public Class frmMT1210
                 txt部門.Text = "0"
             End If
             intCD = CInt(txt部門.Text)
-            Dim z As frmMASTER_GET.mfrmMASTER_GET
-            z = New frmMASTER_GET.mfrmMASTER_GET
-            With z
+            Dim objFrmMASTER_GET As frmMASTER_GET.mfrmMASTER_GET
+            objFrmMASTER_GET = New frmMASTER_GET.mfrmMASTER_GET
+            With objFrmMASTER_GET
                 .mobjCmn = gobjCommDB
                 .mcnnMate = gobjCommDB.mcnnMate
-                If (CInt(Replace(z.ProductVersion, ".", "")) >= 2000) Then
+                If (CInt(Replace(objFrmMASTER_GET.ProductVersion, ".", "")) >= 2000) Then
                     .intDispSort_03 = gintDispSort_03 '一般1 譜面
                     .intDispSort_07 = gintDispSort_07 '一般2 商品群
                     .intDispSort_06 = gintDispSort_06 '一般SS 店舗グループ

@@ -6,7 +6,7 @@ Partial Public Class frmMT1210
 #Region " メソッド "
 
     Private Sub txt税抜原単価1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt税抜原単価1.LostFocus
-        Dim A1 As New cls共通.mclsTAX
+        Dim objTax As New cls共通.mclsTAX
         Dim sngRitu As Decimal
         Dim sngPr As Decimal
 
@@ -28,7 +28,7 @@ Partial Public Class frmMT1210
         Else
             ' Cost prices are rounded to 2 decimals by the rule in gintHasuu. The format below
             ' shows the same 2 digits.
-            sngPr = A1.GetPriceWithTax(sngPr, sngRitu, 2, gintHasuu)
+            sngPr = objTax.GetPriceWithTax(sngPr, sngRitu, 2, gintHasuu)
             txt税込原単価1.Text = Format(sngPr, "#,##0.00")
         End If
     End Sub
@@ -129,7 +129,7 @@ Partial Public Class frmMT1210
     End Sub
 
     Private Sub txt税抜売単価2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt税抜売単価2.LostFocus
-        Dim A2 As New cls共通.mclsTAX
+        Dim objTax As New cls共通.mclsTAX
         Dim sngRitu As Decimal
         Dim sngPr As Decimal
 
@@ -144,7 +144,7 @@ Partial Public Class frmMT1210
 
         Else
             ' Selling prices are rounded to whole units, matching the "#,##0" format.
-            sngPr = A2.GetPriceWithTax(sngPr, sngRitu, 0, gintHasuu)
+            sngPr = objTax.GetPriceWithTax(sngPr, sngRitu, 0, gintHasuu)
             txt税込売単価2.Text = Format(sngPr, "#,##0")
         End If
 
@@ -170,7 +170,7 @@ Partial Public Class frmMT1210
     End Sub
 
     Private Sub txt税抜売単価2_2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt税抜売単価2_2.LostFocus
-        Dim A2 As New cls共通.mclsTAX
+        Dim objTax As New cls共通.mclsTAX
         Dim sngRitu As Decimal
         Dim sngPr As Decimal
 
@@ -184,13 +184,13 @@ Partial Public Class frmMT1210
 
 
         Else
-            sngPr = A2.GetPriceWithTax(sngPr, sngRitu, 0, gintHasuu)
+            sngPr = objTax.GetPriceWithTax(sngPr, sngRitu, 0, gintHasuu)
             txt税込売単価2_2.Text = Format(sngPr, "#,##0")
         End If
     End Sub
 
     Private Sub txt税抜原単価2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt税抜原単価2.LostFocus
-        Dim A1 As New cls共通.mclsTAX
+        Dim objTax As New cls共通.mclsTAX
         Dim sngRitu As Decimal
         Dim sngPr As Decimal
 
@@ -203,7 +203,7 @@ Partial Public Class frmMT1210
             txt税込原単価2.Text = txt税抜原単価2.Text
 
         Else
-            sngPr = A1.GetPriceWithTax(sngPr, sngRitu, 2, gintHasuu)
+            sngPr = objTax.GetPriceWithTax(sngPr, sngRitu, 2, gintHasuu)
             txt税込原単価2.Text = Format(sngPr, "#,##0.00")
         End If
 
@@ -229,7 +229,7 @@ Partial Public Class frmMT1210
     End Sub
 
     Private Sub txt税抜売単価3_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt税抜売単価3.LostFocus
-        Dim A3 As New cls共通.mclsTAX
+        Dim objTax As New cls共通.mclsTAX
         Dim sngRitu As Decimal
         Dim sngPr As Decimal
 
@@ -243,7 +243,7 @@ Partial Public Class frmMT1210
 
 
         Else
-            sngPr = A3.GetPriceWithTax(sngPr, sngRitu, 0, gintHasuu)
+            sngPr = objTax.GetPriceWithTax(sngPr, sngRitu, 0, gintHasuu)
             txt税込売単価3.Text = Format(sngPr, "#,##0")
         End If
 
@@ -270,7 +270,7 @@ Partial Public Class frmMT1210
     End Sub
 
     Private Sub txt税抜売単価3_2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt税抜売単価3_2.LostFocus
-        Dim A3 As New cls共通.mclsTAX
+        Dim objTax As New cls共通.mclsTAX
         Dim sngRitu As Decimal
         Dim sngPr As Decimal
 
@@ -284,13 +284,13 @@ Partial Public Class frmMT1210
 
 
         Else
-            sngPr = A3.GetPriceWithTax(sngPr, sngRitu, 0, gintHasuu)
+            sngPr = objTax.GetPriceWithTax(sngPr, sngRitu, 0, gintHasuu)
             txt税込売単価3_2.Text = Format(sngPr, "#,##0")
         End If
     End Sub
 
     Private Sub txt税抜原単価3_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt税抜原単価3.LostFocus
-        Dim A1 As New cls共通.mclsTAX
+        Dim objTax As New cls共通.mclsTAX
         Dim sngRitu As Decimal
         Dim sngPr As Decimal
 
@@ -303,7 +303,7 @@ Partial Public Class frmMT1210
             txt税込原単価3.Text = txt税抜原単価3.Text
 
         Else
-            sngPr = A1.GetPriceWithTax(sngPr, sngRitu, 2, gintHasuu)
+            sngPr = objTax.GetPriceWithTax(sngPr, sngRitu, 2, gintHasuu)
             txt税込原単価3.Text = Format(sngPr, "#,##0.00")
         End If
 
@@ -370,7 +370,7 @@ Partial Public Class frmMT1210
     End Sub
 
     Private Sub txt税分類1_1_売価_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt税分類1_1_売価.LostFocus
-        Dim A1 As cls共通.mclsTAX
+        Dim objTax As cls共通.mclsTAX
         Dim sngRitu As Decimal
         Dim sngPr As Decimal
         Dim strER As String = ""
@@ -402,7 +402,7 @@ Partial Public Class frmMT1210
             End If
         End If
 
-        A1 = New cls共通.mclsTAX
+        objTax = New cls共通.mclsTAX
         sngPr = Val(Replace(txt税抜売単価1.Text, ",", ""))
         sngRitu = lbl税率1_1_売価.Text.Replace(",", "").Replace("%", "")
 
@@ -412,7 +412,7 @@ Partial Public Class frmMT1210
             txt税込売単価1.Text = txt税抜売単価1.Text
 
         Else
-            sngPr = A1.GetPriceWithTax(sngPr, sngRitu, 0, gintHasuu)
+            sngPr = objTax.GetPriceWithTax(sngPr, sngRitu, 0, gintHasuu)
             txt税込売単価1.Text = Format(sngPr, "#,##0")
         End If
 
@@ -435,7 +435,7 @@ Partial Public Class frmMT1210
 
 
     Private Sub txt税分類1_2_売価_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt税分類1_2_売価.LostFocus
-        Dim A1 As cls共通.mclsTAX
+        Dim objTax As cls共通.mclsTAX
         Dim sngRitu As Decimal
         Dim sngPr As Decimal
         Dim strER As String = ""
@@ -460,7 +460,7 @@ Partial Public Class frmMT1210
             End If
         End If
 
-        A1 = New cls共通.mclsTAX
+        objTax = New cls共通.mclsTAX
         sngPr = Val(Replace(txt税抜売単価1_2.Text, ",", ""))
         sngRitu = lbl税率1_2_売価.Text.Replace(",", "").Replace("%", "")
 
@@ -468,7 +468,7 @@ Partial Public Class frmMT1210
             txt税込売単価1_2.Text = txt税抜売単価1_2.Text
 
         Else
-            sngPr = A1.GetPriceWithTax(sngPr, sngRitu, 0, gintHasuu)
+            sngPr = objTax.GetPriceWithTax(sngPr, sngRitu, 0, gintHasuu)
             txt税込売単価1_2.Text = Format(sngPr, "#,##0")
         End If
 
