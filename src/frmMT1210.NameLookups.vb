@@ -48,7 +48,7 @@ Partial Public Class frmMT1210
                 For i = 7 To mintMax_項目
                     If mbln有効(i) Then
                         mblnChk_Cancel = True
-                        CType(cntTextBox(i), System.Windows.Forms.Control).Focus()
+                        cntTextBox(i).Focus()
                         ' Set again after Focus so the flag is still true when SelectNextControl
                         ' moves on.
                         mblnChk_Cancel = True
@@ -69,7 +69,7 @@ Partial Public Class frmMT1210
                     For i = C_商品名発注 To mintMax_項目
                         If mbln有効(i) Then
                             mblnChk_Cancel = True
-                            CType(cntTextBox(i), System.Windows.Forms.Control).Focus()
+                            cntTextBox(i).Focus()
                             mblnChk_Cancel = True
                             '   最初の入力欄にフォーカスを置く
                             Me.SelectNextControl(cntTextBox(i), True, True, True, True)
@@ -109,7 +109,7 @@ Partial Public Class frmMT1210
                     For i = mintLastFieldOfSetmf + 1 To mintMax_項目
                         If mbln有効(i) Then
                             mblnChk_Cancel = True
-                            CType(cntTextBox(i), System.Windows.Forms.Control).Focus()  '2015/04/17 ここに一個追加
+                            cntTextBox(i).Focus()  '2015/04/17 ここに一個追加
                             mblnChk_Cancel = True
                             '   最初の入力欄にフォーカスを置く
                             Me.SelectNextControl(cntTextBox(i), True, True, True, True)
