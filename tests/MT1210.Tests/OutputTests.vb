@@ -138,6 +138,7 @@ Public Class OutputTests
                                                                      g.Close()
                                                                  End Sub)
                                lbl.txt枚数.Text = ""
+                               ' Without the count check the click throws; the asserts below then fail instead of the dialog staying open.
                                Try
                                    lbl.btn実行.PerformClick()
                                Catch ex As InvalidCastException
