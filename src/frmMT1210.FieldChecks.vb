@@ -431,7 +431,7 @@ Partial Public Class frmMT1210
 
         If Not mblnChk_Cancel And Not txt仕入先1_0.NnsErrValue Then                         'NumTextでデータ範囲エラー時は処理をしない
             lngCd = Val(txt仕入先1_0.Text)
-            txt仕入先1.Text = CStr(Format(lngCd, "#####0"))
+            txt仕入先1_0.Text = CStr(Format(lngCd, "#####0"))
             strSiire = fncGetSiireName(lngCd)
             If strSiire = vbNullString Then
                 If lngCd = 0 Then
@@ -461,7 +461,7 @@ Partial Public Class frmMT1210
 
         If Not mblnChk_Cancel And Not txt仕入先2_0.NnsErrValue Then                         'NumTextでデータ範囲エラー時は処理をしない
             lngCd = Val(txt仕入先2_0.Text)
-            txt仕入先2.Text = CStr(Format(lngCd, "#####0"))
+            txt仕入先2_0.Text = CStr(Format(lngCd, "#####0"))
             strSiire = fncGetSiireName(lngCd)
             If strSiire = vbNullString Then
                 If lngCd = 0 Then
@@ -491,7 +491,7 @@ Partial Public Class frmMT1210
 
         If Not mblnChk_Cancel And Not txt仕入先3_0.NnsErrValue Then                         'NumTextでデータ範囲エラー時は処理をしない
             lngCd = Val(txt仕入先3_0.Text)
-            txt仕入先3.Text = CStr(Format(lngCd, "#####0"))
+            txt仕入先3_0.Text = CStr(Format(lngCd, "#####0"))
             strSiire = fncGetSiireName(lngCd)
             If strSiire = vbNullString Then
                 If lngCd = 0 Then

@@ -227,6 +227,19 @@ Public Class ProductTests
     End Sub
 
     <Fact>
+    Public Sub Single_tax_supplier_code_is_tidied_in_its_own_box_and_leaves_the_hidden_supplier_box()
+        Dim frm As MT1210.frmMT1210 = SingleTaxNewProduct()
+        Try
+            Dim strHidden As String = Field(frm, "txt仕入先1")
+            Enter(frm, "txt仕入先1_0", "01")
+            Assert.Equal("1", Field(frm, "txt仕入先1_0"))
+            Assert.Equal(strHidden, Field(frm, "txt仕入先1"))
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Single_tax_cost_without_tax_follows_the_purchase_tax_class()
         Dim frm As MT1210.frmMT1210 = SingleTaxNewProduct()
         Try
